@@ -1,0 +1,3 @@
+Public Class DrgDrop
+
+End Class

@@ -1,0 +1,3 @@
+Public Class LatestFeaturesAndNews
+
+End Class
