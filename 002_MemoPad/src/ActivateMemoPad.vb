@@ -64,7 +64,7 @@ Public Class ActivateMemoPad
 
 
 
-                    MySqlConnection3.ConnectionString = "server=db4free.net;Port=3306; user id=talvivex; password=YOUR_DB_PASSWORD; database=klumbupremium"
+                    MySqlConnection3.ConnectionString = "server=" & My.Settings.LicenseServer & ";Port=3306; user id=talvivex; password=YOUR_DB_PASSWORD; database=klumbupremium"
 
                     Try
                         MySqlConnection3.Close()

@@ -32,7 +32,7 @@ Public Class DownloadUpdate
                 SplashScreenManager1.ShowWaitForm()
                 Dim MysqlConn As MySqlConnection
                 MysqlConn = New MySqlConnection
-                MysqlConn.ConnectionString = "server=db4free.net;Port=3306; user id=<db-user>; password=<db-password>; database=<db-name>"
+                MysqlConn.ConnectionString = "server=" & My.Settings.LicenseServer & ";Port=3306; user id=<db-user>; password=<db-password>; database=<db-name>"
                 Dim sqlCmd As MySqlCommand
                 Dim ExistsQ As MySqlDataReader
                 Dim UserExists As String

@@ -104,12 +104,12 @@ Partial Public Class Form1
                     RichEditControl.LoadDocument()
                 ElseIf DocPath = CStr("""MemoPadOptions""") Then
                     If My.Settings.Activated = True Then
-                        General_Settings.ShowDialog()
+                        OptimizeManually.ShowDialog()
                     Else
                         ' An unactivated copy opens options only while at least one run is left;
                         ' otherwise End closes the program at once.
                         If My.Settings.RunsLeft >= 1 Then
-                            General_Settings.ShowDialog()
+                            OptimizeManually.ShowDialog()
                         Else
                             MsgBox("Please register MemoPad to use this feature.", MsgBoxStyle.Exclamation, "Register MemoPad!")
                             End

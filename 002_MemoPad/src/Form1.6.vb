@@ -247,8 +247,8 @@ Partial Public Class Form1
         Try
             ' The selected text is used as the image location. Errors from loading it or showing
             ' the dialog go to the message below.
-            PictureBoxForm.PictureBox1.ImageLocation = Me.RichEditControl.Document.GetText(Me.RichEditControl.Document.Selection)
-            PictureBoxForm.ShowDialog()
+            DrgPic.PictureBox1.ImageLocation = Me.RichEditControl.Document.GetText(Me.RichEditControl.Document.Selection)
+            DrgPic.ShowDialog()
 
         Catch ex As Exception
             MsgBox("Could not collect image for URL. Please try again!", vbOKOnly + MsgBoxStyle.Information, "Info")

@@ -44,7 +44,7 @@ Public Class Manage_License
                     Try
                         SplashScreenManager2.ShowWaitForm()
                         MySqlConnection3 = New MySql.Data.MySqlClient.MySqlConnection
-                        MySqlConnection3.ConnectionString = "server=db4free.net;Port=3306; user id=<db-user>; password=<db-password>; database=<database>"
+                        MySqlConnection3.ConnectionString = "server=" & My.Settings.LicenseServer & ";Port=3306; user id=<db-user>; password=<db-password>; database=<database>"
                         Try : MySqlConnection3.Close() : Catch ex As Exception : End Try
                         MySqlConnection3.Open()
                         Dim mySQLAdapter = New MySql.Data.MySqlClient.MySqlDataAdapter

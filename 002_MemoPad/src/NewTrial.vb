@@ -113,7 +113,7 @@ Public Class NewTrial
             ElseIf InternetConnectionCheck.IsInternetConnected() Then
                 sqlquary3 = "SELECT * FROM MemoPadSerial WHERE NAME=@name AND SERIAL=@serial;"
                 SplashScreenManager2.ShowWaitForm()
-                MySqlConnection3.ConnectionString = "server=db4free.net;Port=3306; user id=talvivex; password=YOUR_DB_PASSWORD; database=klumbupremium"
+                MySqlConnection3.ConnectionString = "server=" & My.Settings.LicenseServer & ";Port=3306; user id=talvivex; password=YOUR_DB_PASSWORD; database=klumbupremium"
                 MySqlConnection3.Close()
                 MySqlConnection3.Open()
                 command3.Connection = MySqlConnection3

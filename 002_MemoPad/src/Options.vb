@@ -10,7 +10,7 @@ Public Class Options
 	End Sub
 	Private Sub TileItem2_ItemClick(ByVal sender As System.Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem2.ItemClick
 		Try
-			MemoPad.General_Settings.ShowDialog()
+			MemoPad.OptimizeManually.ShowDialog()
 		Catch ex As Exception
 			MsgBox(ex.Message, vbExclamation, "ERROR!")
 		End Try

@@ -1,0 +1,4 @@
+' Only code that never runs names this form, so it stays empty.
+Public Class ActivateGenuine
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class HowGetLicense
+
+End Class

@@ -1,0 +1,3 @@
+Public Class SnackHelp
+
+End Class
