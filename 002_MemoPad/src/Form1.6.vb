@@ -423,9 +423,9 @@ Partial Public Class Form1
 
 
             Select Case ch
-                ' '%' counts as punctuation for Char.IsPunctuation. Without this case the backward
-                ' scan would stop at the opening % and no placeholder would ever match.
-                Case "%"c
+                ' '%' and the brackets of "%(c)%" count as punctuation for Char.IsPunctuation. Without
+                ' this case the backward scan would stop before the opening % and no placeholder match.
+                Case "%"c, "("c, ")"c
                     Return False
                 ' CR and LF end the scan so a placeholder never spans a line break.
                 Case ChrW(13), ChrW(10)

@@ -2,8 +2,6 @@
 ' registry): a DocumentModel is a RichTextBox off screen, so plain text really becomes RTF and back; the ordinal
 ' based number converter writes English cardinal words. RtfWriter writes a RichTextBox's text and character
 ' formatting as RTF (Mono's own RTF writer mangles braces and non-ASCII characters).
-Imports System.Text
-Imports DevExpress.XtraRichEdit
 
 Namespace DevExpress.XtraRichEdit
     Friend Module RtfWriter
@@ -19,7 +17,7 @@ Namespace DevExpress.XtraRichEdit
                 Return If(at < 0, rtf, rtf.Remove(at, 4))
             End If
             Dim fonts As New List(Of String), colors As New List(Of Integer)
-            Dim body As New StringBuilder, last = "", picture = 0
+            Dim body As New System.Text.StringBuilder, last = "", picture = 0
             For i = 0 To text.Length - 1
                 box.Select(i, 1)
                 Dim f = If(box.SelectionFont, box.Font), color = box.SelectionColor.ToArgb(), offset = box.SelectionCharOffset
@@ -70,27 +68,27 @@ End Namespace
 Namespace DevExpress.XtraEditors.Controls.Rtf
     ''' <summary>Loads an edit value, given in a document format, into a document model.</summary>
     Public Class StringEditValueToDocumentModelConverter
-        Private ReadOnly fFormat As DocumentFormat
+        Private ReadOnly fFormat As XtraRichEdit.DocumentFormat
 
-        Public Sub New(format As DocumentFormat, encoding As Encoding)
+        Public Sub New(format As XtraRichEdit.DocumentFormat, encoding As System.Text.Encoding)
             fFormat = format
         End Sub
 
-        Public Sub ConvertToDocumentModel(model As Model.DocumentModel, value As Object)
-            If fFormat = DocumentFormat.Rtf Then model.Box.Rtf = CStr(value) Else model.Box.Text = CStr(value)
+        Public Sub ConvertToDocumentModel(model As XtraRichEdit.Model.DocumentModel, value As Object)
+            If fFormat = XtraRichEdit.DocumentFormat.Rtf Then model.Box.Rtf = CStr(value) Else model.Box.Text = CStr(value)
         End Sub
     End Class
 
     ''' <summary>Writes a document model out as a string in a document format.</summary>
     Public Class DocumentModelToStringConverter
-        Private ReadOnly fFormat As DocumentFormat
+        Private ReadOnly fFormat As XtraRichEdit.DocumentFormat
 
-        Public Sub New(format As DocumentFormat, encoding As Encoding)
+        Public Sub New(format As XtraRichEdit.DocumentFormat, encoding As System.Text.Encoding)
             fFormat = format
         End Sub
 
-        Public Function ConvertToEditValue(model As Model.DocumentModel) As Object
-            Return If(fFormat = DocumentFormat.Rtf, RtfWriter.Write(model.Box), model.Box.Text)
+        Public Function ConvertToEditValue(model As XtraRichEdit.Model.DocumentModel) As Object
+            Return If(fFormat = XtraRichEdit.DocumentFormat.Rtf, XtraRichEdit.RtfWriter.Write(model.Box), model.Box.Text)
         End Function
     End Class
 End Namespace

@@ -1,8 +1,6 @@
 ' Stand-in for DevExpress XtraRichEdit.API.Native (vendor library not served by any registry): the document API
 ' MemoPad calls. Document works on the RichEditControl's RichTextBox; a header or footer is a SubDocument holding
 ' its own text; sections hold the page settings set on them.
-Imports System.Drawing.Printing
-
 Namespace DevExpress.XtraRichEdit.API.Native
 
     Public Enum HeaderFooterType
@@ -90,7 +88,7 @@ Namespace DevExpress.XtraRichEdit.API.Native
     End Class
 
     Public Class SectionPage
-        Public Property PaperKind As PaperKind = PaperKind.A4
+        Public Property PaperKind As Drawing.Printing.PaperKind = Drawing.Printing.PaperKind.A4
         Public Property Landscape As Boolean
     End Class
 

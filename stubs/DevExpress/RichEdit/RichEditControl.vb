@@ -1,10 +1,6 @@
 ' Stand-in for DevExpress XtraRichEdit (vendor library not served by any registry): the RichEditControl MemoPad
 ' edits in, a Control hosting a Windows Forms RichTextBox, with its documents, views, options, events and the
 ' typing-time AutoCorrect (the AutoCorrect event and the replace table of IAutoCorrectService).
-Imports System.ComponentModel
-Imports System.IO
-Imports DevExpress.XtraRichEdit.API.Native
-Imports DevExpress.XtraRichEdit.Services
 
 Namespace DevExpress.XtraRichEdit
 
@@ -38,11 +34,11 @@ Namespace DevExpress.XtraRichEdit
 
     ''' <summary>The text range the AutoCorrect event offers: at first the character just typed.</summary>
     Public Class AutoCorrectInfo
-        Private ReadOnly fDoc As Document
+        Private ReadOnly fDoc As API.Native.Document
         Friend Start As Integer
         Friend ReadOnly [End] As Integer
 
-        Friend Sub New(doc As Document, start As Integer, [end] As Integer)
+        Friend Sub New(doc As API.Native.Document, start As Integer, [end] As Integer)
             fDoc = doc : Me.Start = start : Me.End = [end]
         End Sub
 
@@ -90,17 +86,17 @@ Namespace DevExpress.XtraRichEdit
     End Class
 
     ''' <summary>The replace tables in force: a word typed before a separator is looked up in them.</summary>
-    Friend Class AutoCorrectService : Implements IAutoCorrectService
+    Friend Class AutoCorrectService : Implements Services.IAutoCorrectService
         Private ReadOnly fTables As New List(Of AutoCorrectReplaceInfoCollection)
         Private fTable As AutoCorrectReplaceInfoCollection
 
-        Public Sub SetReplaceTable(table As AutoCorrectReplaceInfoCollection) Implements IAutoCorrectService.SetReplaceTable
+        Public Sub SetReplaceTable(table As AutoCorrectReplaceInfoCollection) Implements Services.IAutoCorrectService.SetReplaceTable
             If fTable IsNot Nothing Then fTables.Remove(fTable)
             fTable = table
             If table IsNot Nothing Then fTables.Insert(0, table)
         End Sub
 
-        Public Sub RegisterProvider(provider As AutoCorrectReplaceInfoCollection) Implements IAutoCorrectService.RegisterProvider
+        Public Sub RegisterProvider(provider As AutoCorrectReplaceInfoCollection) Implements Services.IAutoCorrectService.RegisterProvider
             fTables.Add(provider)
         End Sub
 
@@ -178,10 +174,10 @@ Namespace DevExpress.XtraRichEdit
         Private ReadOnly fAutoCorrect As New AutoCorrectService
         Private fView As RichEditView
         Private fViewType As RichEditViewType
-        Private fModified, fLoading, fQuiet As Boolean
+        Private fLoading, fQuiet As Boolean
 
         Public Event AutoCorrect As EventHandler(Of AutoCorrectEventArgs)
-        Public Event DocumentClosing As CancelEventHandler
+        Public Event DocumentClosing As ComponentModel.CancelEventHandler
         Public Event DocumentLoaded As EventHandler
         Public Event EmptyDocumentCreated As EventHandler
         Public Event SelectionChanged As EventHandler
@@ -193,7 +189,7 @@ Namespace DevExpress.XtraRichEdit
 
         Public Sub New()
             SetStyle(ControlStyles.Selectable, True)
-            Document = New Document(Me)
+            Document = New API.Native.Document(Me)
             ActiveViewType = RichEditViewType.PrintLayout
             Controls.Add(Box)
             AddHandler Box.TextChanged, Sub() Guard(AddressOf OnBoxTextChanged)
@@ -202,7 +198,7 @@ Namespace DevExpress.XtraRichEdit
             AddHandler Box.MouseUp, Sub(s, e) OnMouseUp(e)
         End Sub
 
-        Public ReadOnly Property Document As Document
+        Public ReadOnly Property Document As API.Native.Document
         Public ReadOnly Property Options As New RichEditControlOptions
 
         Public ReadOnly Property ActiveView As RichEditView
@@ -250,13 +246,6 @@ Namespace DevExpress.XtraRichEdit
         End Property
 
         Public Property Modified As Boolean
-            Get
-                Return fModified
-            End Get
-            Set(value As Boolean)
-                fModified = value
-            End Set
-        End Property
 
         ''' <summary>There are no tables or floating objects in a RichTextBox, so neither can be selected.</summary>
         Public ReadOnly Property IsSelectionInTable As Boolean
@@ -280,13 +269,18 @@ Namespace DevExpress.XtraRichEdit
             Box.ClearUndo()
         End Sub
 
-        ''' <summary>Replaces the document with the given content without counting it as an edit.</summary>
+        ''' <summary>Replaces the document with the given content without counting it as an edit. PNG pictures become
+        ''' object marks with their images (the RichTextBox can't show pictures under Mono).</summary>
         Private Sub Replace(content As String, rtf As Boolean)
             fLoading = True
             Try
-                If rtf Then Box.Rtf = content Else Box.Text = content
                 Document.Hyperlinks.Clear()
                 Document.Images.Clear()
+                If rtf Then
+                    Box.Rtf = System.Text.RegularExpressions.Regex.Replace(content, "\{\\pict\\pngblip[^ ]* ([0-9A-Fa-f\s]+)\}", AddressOf TakePicture)
+                Else
+                    Box.Text = content
+                End If
             Finally
                 fLoading = False
             End Try
@@ -294,8 +288,15 @@ Namespace DevExpress.XtraRichEdit
             Box.ClearUndo()
         End Sub
 
+        Private Function TakePicture(m As System.Text.RegularExpressions.Match) As String
+            Dim hex = System.Text.RegularExpressions.Regex.Replace(m.Groups(1).Value, "\s", "")
+            Dim bytes = Enumerable.Range(0, hex.Length \ 2).Select(Function(i) Convert.ToByte(hex.Substring(i * 2, 2), 16)).ToArray()
+            Document.Images.Add(Image.FromStream(New IO.MemoryStream(bytes)))
+            Return "\u-4?"
+        End Function
+
         Private Function CloseDocument() As Boolean
-            Dim e As New CancelEventArgs
+            Dim e As New ComponentModel.CancelEventArgs
             RaiseEvent DocumentClosing(Me, e)
             Return Not e.Cancel
         End Function
@@ -309,7 +310,7 @@ Namespace DevExpress.XtraRichEdit
 
         ''' <summary>Opens an RTF file, or any other file as plain text.</summary>
         Public Sub LoadDocument(fileName As String)
-            Dim content = File.ReadAllText(fileName, System.Text.Encoding.Default)
+            Dim content = IO.File.ReadAllText(fileName, System.Text.Encoding.Default)
             If Not CloseDocument() Then Return
             Dim rtf = content.StartsWith("{\rtf")
             Replace(content, rtf)
@@ -329,17 +330,17 @@ Namespace DevExpress.XtraRichEdit
         Public Sub SaveDocument()
             Dim o = Options.DocumentSaveOptions
             If o.CurrentFileName = "" Then SaveDocumentAs() : Return
-            File.WriteAllText(o.CurrentFileName, If(o.CurrentFormat = DocumentFormat.PlainText, Box.Text, RtfText), System.Text.Encoding.Default)
+            IO.File.WriteAllText(o.CurrentFileName, If(o.CurrentFormat = DocumentFormat.PlainText, Box.Text, RtfText), System.Text.Encoding.Default)
             Modified = False
         End Sub
 
         Public Sub SaveDocumentAs()
             Dim o = Options.DocumentSaveOptions
-            Using d As New SaveFileDialog With {.Filter = FileFilter, .FileName = Path.GetFileName(o.CurrentFileName),
+            Using d As New SaveFileDialog With {.Filter = FileFilter, .FileName = IO.Path.GetFileName(o.CurrentFileName),
                 .FilterIndex = If(o.CurrentFormat = DocumentFormat.PlainText, 2, 1)}
                 If d.ShowDialog(FindForm()) <> DialogResult.OK Then Return
                 o.CurrentFileName = d.FileName
-                o.CurrentFormat = If(Path.GetExtension(d.FileName).ToLower() = ".txt", DocumentFormat.PlainText, DocumentFormat.Rtf)
+                o.CurrentFormat = If(IO.Path.GetExtension(d.FileName).ToLower() = ".txt", DocumentFormat.PlainText, DocumentFormat.Rtf)
             End Using
             SaveDocument()
         End Sub

@@ -1,0 +1,131 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Test support: every MemoPad test runs on one UI thread, as the program does. Message boxes are
+''' answered (their texts kept in Messages) and modal dialogs handed to the answers a test queued,
+''' from a timer that ticks inside the dialog's own message loop. Settings and files go to a
+''' temporary folder for the whole run.
+''' </summary>
+Friend Module Ui
+    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "MemoPad.Tests", Guid.NewGuid().ToString("N"))
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The button a message box is answered with, by its text; any other box is closed.</summary>
+    Public MessageAnswer As String = "OK"
+    Private ReadOnly Answers As New List(Of Func(Of Form, Boolean))
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private UiThread As Thread
+
+    ''' <summary>Runs the action on the UI thread and waits for it; its exception is thrown here.</summary>
+    Public Sub Run(ByVal Action As Action)
+        SyncLock Work
+            If UiThread Is Nothing Then
+                UiThread = New Thread(AddressOf RunQueue) With {.IsBackground = True}
+                UiThread.SetApartmentState(ApartmentState.STA)
+                UiThread.Start()
+            End If
+        End SyncLock
+        Dim Failure As Exception = Nothing
+        Dim Done As New ManualResetEventSlim()
+        Work.Add(Sub()
+                     Try
+                         Action()
+                         Pump()
+                     Catch ex As Exception
+                         Failure = ex
+                     Finally
+                         Done.Set()
+                     End Try
+                 End Sub)
+        If Not Done.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The UI thread did not finish.")
+        If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
+    End Sub
+
+    Private Sub RunQueue()
+        Directory.CreateDirectory(Folder)
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Folder, "config"))
+        Dim Timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler Timer.Tick, AddressOf Answer
+        Timer.Start()
+        For Each Action As Action In Work.GetConsumingEnumerable()
+            Action()
+        Next
+    End Sub
+
+    ''' <summary>Queues an answer for the next modal form of type T, shown while the test runs.</summary>
+    Public Sub WhenShown(Of T As Form)(ByVal Handle As Action(Of T))
+        Answers.Add(Function(f)
+                        If Not TypeOf f Is T Then Return False
+                        Handle(DirectCast(f, T))
+                        Return True
+                    End Function)
+    End Sub
+
+    Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible OrElse Not f.Modal Then Continue For
+            Dim Field As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If Field IsNot Nothing Then
+                If f.Tag Is Nothing Then
+                    f.Tag = "answered"
+                    Messages.Add(CStr(Field.GetValue(f)))
+                    Dim Choice As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = MessageAnswer)
+                    If Choice IsNot Nothing Then Choice.PerformClick() Else f.Close()
+                End If
+                Return
+            End If
+            Dim Match As Func(Of Form, Boolean) = Answers.FirstOrDefault(Function(a) a(f))
+            If Match IsNot Nothing Then
+                Answers.Remove(Match)
+                Return
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the windows handle what is waiting in their queue.</summary>
+    Public Sub Pump(Optional ByVal Milliseconds As Integer = 100)
+        Dim Until As Date = Date.Now.AddMilliseconds(Milliseconds)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop While Date.Now < Until
+    End Sub
+
+    ''' <summary>Calls a handler or other member the form keeps private, as its event would.</summary>
+    Public Function Invoke(ByVal Target As Object, ByVal Name As String, ParamArray Args() As Object) As Object
+        Dim Method As MethodInfo = Target.GetType().GetMethod(Name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static)
+        Try
+            Return Method.Invoke(Target, If(Args.Length = 0 AndAlso Method.GetParameters().Length = 2, {Target, EventArgs.Empty}, Args))
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Function
+
+    ''' <summary>MemoPad's default form instances, as its own code reaches them.</summary>
+    Public ReadOnly Property Forms As Global.MemoPad.My.MyProject.MyForms
+        Get
+            Return Global.MemoPad.My.MyProject.Forms
+        End Get
+    End Property
+
+    Public ReadOnly Property Settings As Global.MemoPad.My.MySettings
+        Get
+            Return Global.MemoPad.My.MySettings.Default
+        End Get
+    End Property
+
+    ''' <summary>Starts MemoPad as its start does (splash, then Form1), with the trial answered by Continue trial.</summary>
+    Public Sub StartMemoPad()
+        If Forms.Form1.Visible Then Return
+        Settings.Activated = False
+        If Settings.RunsLeft < 1 Then Settings.RunsLeft = 30
+        Dim Splash As Splash = Forms.Splash
+        Splash.Show()
+        Pump()
+        WhenShown(Of NewTrial)(Sub(f) Invoke(f, "CommandLink1_Click"))
+        Splash.Close()
+        Forms.Form1.Show()
+        Pump()
+    End Sub
+End Module
