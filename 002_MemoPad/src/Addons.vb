@@ -67,8 +67,8 @@ addonarea:  If My.Computer.FileSystem.DirectoryExists(Application.StartupPath + 
 
     Private Sub ListBoxControl1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBoxControl1.DoubleClick
         If ListBoxControl1.SelectedItem IsNot Nothing Then
-            ' The path is rebuilt from the displayed name.
-            System.Diagnostics.Process.Start(Application.StartupPath + "\Addons\" + ListBoxControl1.SelectedItem.ToString)
+            ' The path is rebuilt from the displayed name and the .exe the list leaves out.
+            System.Diagnostics.Process.Start(Application.StartupPath + "\Addons\" + ListBoxControl1.SelectedItem.ToString + ".exe")
             Me.Close()
         End If
     End Sub

@@ -119,8 +119,8 @@ Public Class FetchImage
 
     Private Sub TileItem5_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem5.ItemClick
         Try
-            ' This stores the resource name "Perse", not the tile caption "Purse".
-            My.Settings.MetroLocation = "Perse"
+            ' Stores "Purse", the name the start reads back (the resource itself is named Perse).
+            My.Settings.MetroLocation = "Purse"
             My.Settings.Save()
             My.Settings.Reload()
             MsgBox("Successfully set your metro background, to set it to default just select 'Default'.", MsgBoxStyle.Information, "Info")
