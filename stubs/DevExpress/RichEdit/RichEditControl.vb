@@ -403,10 +403,13 @@ Namespace DevExpress.XtraRichEdit
             End If
         End Sub
 
+        ''' <summary>An edit or a new document moves the selection, so SelectionChanged follows (the RichTextBox raises
+        ''' none when its selection collapses or its text is replaced).</summary>
         Private Sub OnBoxTextChanged()
             If Not fLoading Then Modified = True
             OnTextChanged(EventArgs.Empty)
             TryCast(fView, PageBasedRichEditView)?.CheckPageCount()
+            If Not fQuiet Then RaiseEvent SelectionChanged(Me, EventArgs.Empty)
         End Sub
 
         ''' <summary>Types the character itself, then offers the AutoCorrect event and the replace table.</summary>
