@@ -1,0 +1,453 @@
+' Jobs 28-34: licence and activation, purchase of runs, linked account, and the application menu's
+' My Music, ScreenSnap, Update, Feedback and Translate.
+Public Class LicenceTests
+    Inherits MenuSteps
+    Private Const Name As String = "Jane Example", Serial As String = "QX7310428"
+
+    ' Job 28: the trial dialog's activation (from Manage licence while not activated) asks the licence
+    ' server stand-in, which refuses a made-up name and serial.
+    <Fact>
+    Public Sub TrialDialogActivationIsRefusedByTheLicenceServer()
+        Ui.Run(Sub()
+            StartMemoPad()
+            Messages.Clear()
+            Dim State As String = ""
+            Answer(Of Manage_License)(Sub(m)
+                State = m.TileItem4.Text2
+                Ui.Invoke(m, "TileItem4_ItemClick", m.TileItem4, New DevExpress.XtraEditors.TileItemEventArgs)
+            End Sub)
+            Answer(Of NewTrial)(Sub(t)
+                Try
+                    Assert.Same(t.WizardPage1, t.WizardControl1.SelectedPage)
+                    t.TextEdit2.Text = Name
+                    t.TextEdit1.Text = Serial
+                    WizardButton(t.WizardControl1, t.WizardControl1.NextText).PerformClick()
+                    Assert.Same(t.WizardPage1, t.WizardControl1.SelectedPage)
+                Finally
+                    t.Close()
+                End Try
+            End Sub)
+            ClickMenu(Forms.BackstageControl.btnManageLicence)
+            Forms.NewTrial = Nothing
+            Done()
+            Assert.Equal("License: Trial", State)
+            Assert.Equal({"Your license might be incorrect, please try again or check your name or serial."}, Messages)
+            Assert.False(Settings.Activated)
+        End Sub)
+    End Sub
+
+    ' Job 28: the Licence screen (Settings) shows the state and opens the activation wizard, whose Next
+    ' is enabled only while both name and serial are typed; the server refuses them.
+    <Fact>
+    Public Sub ActivationWizardNeedsNameAndSerialAndIsRefused()
+        Ui.Run(Sub()
+            StartMemoPad()
+            Messages.Clear()
+            Dim Enabled As New List(Of Boolean)
+            Answer(Of Global.MemoPad.Settings)(Sub(s)
+                Try
+                    Assert.Equal("MemoPad is not currently activated with any serial!", s.LabelControl1.Text)
+                    Assert.False(s.SimpleButton1.Enabled)
+                    s.SimpleButton2.PerformClick()
+                Finally
+                    s.Close()
+                End Try
+            End Sub)
+            Answer(Of ActivateMemoPad)(Sub(a)
+                Dim NextButton = WizardButton(a.WizardControl1, a.WizardControl1.NextText)
+                Try
+                    NextButton.PerformClick()
+                    Assert.Same(a.WizardPage1, a.WizardControl1.SelectedPage)
+                    Dim Typed(,) = {{Name, ""}, {"", Serial}, {Name, Serial}, {"", Serial}, {Name, Serial}, {Name, ""}, {Name, Serial}}
+                    For i = 0 To Typed.GetLength(0) - 1
+                        a.TextEdit2.Text = Typed(i, 0)
+                        a.TextEdit1.Text = Typed(i, 1)
+                        Enabled.Add(NextButton.Enabled)
+                    Next
+                    NextButton.PerformClick()
+                    Assert.Same(a.WizardPage1, a.WizardControl1.SelectedPage)
+                Finally
+                    WizardButton(a.WizardControl1, "Cancel").PerformClick()
+                End Try
+            End Sub)
+            ClickMenu(Forms.BackstageControl.btnLicence)
+            Done()
+            Assert.Equal({False, False, True, False, True, False, True}, Enabled)
+            Assert.Equal({"Your license might be incorrect, please try again or check your name or serial."}, Messages)
+            Assert.False(Settings.Activated)
+        End Sub)
+    End Sub
+
+    ' Job 28: not activated, Manage licence's check and remove answer with their messages; the trial
+    ' dialog's offline activation wants both fields, then stores the key in the registry.
+    <Fact>
+    Public Sub OfflineKeyIsStoredAndManageLicenceAnswersNotActivated()
+        Ui.Run(Sub()
+            StartMemoPad()
+            Messages.Clear()
+            Dim Names = {"/MemoPad/CurrentLicense", "/MemoPad/CurrentLicenseName"}
+            Dim Hive = Microsoft.Win32.Registry.CurrentUser
+            Dim Before = Names.Select(Function(n) Hive.GetValue(n)).ToArray()
+            Dim Stored As Object() = Nothing
+            Try
+                Answer(Of Manage_License)(Sub(m)
+                    Dim Click As New DevExpress.XtraEditors.TileItemEventArgs
+                    Ui.Invoke(m, "tiSettings_ItemClick", Nothing, Click)
+                    Ui.Invoke(m, "TileItem1_ItemClick", m.TileItem1, Click)
+                    Ui.Invoke(m, "TileItem4_ItemClick", m.TileItem4, Click)
+                End Sub)
+                Answer(Of NewTrial)(Sub(t)
+                    Try
+                        Ui.Invoke(t, "SimpleButton1_Click")
+                        t.TextEdit2.Text = Name
+                        t.TextEdit1.Text = Serial
+                        Ui.Invoke(t, "SimpleButton1_Click")
+                        Stored = Names.Select(Function(n) Hive.GetValue(n)).ToArray()
+                    Finally
+                        t.Close()
+                    End Try
+                End Sub)
+                ClickMenu(Forms.BackstageControl.btnManageLicence)
+                Forms.NewTrial = Nothing
+                Done()
+            Finally
+                For i = 0 To Names.Length - 1
+                    If Before(i) Is Nothing Then Hive.DeleteValue(Names(i), False) Else Hive.SetValue(Names(i), Before(i))
+                Next
+            End Try
+            Assert.Equal({"There is no license to check, MemoPad is not activated so no license check can be started.",
+                          "There is no license to remove. Action aborted!", "Please type a genuine key and license name.",
+                          "When a internet connection is available, MemoPad will try and activate your key on startup."}, Messages)
+            Assert.Equal(New Object() {Serial, Name}, Stored)
+            Assert.False(Settings.Activated)
+        End Sub)
+    End Sub
+End Class
+
+Public Class AccountTests
+    Inherits MenuSteps
+
+    ' Job 29: buying runs from the trial dialog asks to log in and the sign-in stand-in refuses; a
+    ' signed-in purchase is left unpaid by the points stand-in. No runs are added.
+    <Fact>
+    Public Sub PurchaseRunsAsksToLogInAndAddsNoRuns()
+        Ui.Run(Sub()
+            StartMemoPad()
+            Messages.Clear()
+            Dim Runs = Settings.RunsLeft
+            Dim Buttons As New List(Of Boolean)
+            Dim Trial = Forms.NewTrial
+            Answer(Of PurchaseRuns)(Sub(p)
+                Try
+                    Buttons.AddRange({p.SimpleButton2.Enabled, p.SimpleButton1.Enabled})
+                    p.SimpleButton2.PerformClick()
+                Finally
+                    p.Close()
+                End Try
+            End Sub)
+            Answer(Of Status)(AddressOf SignIn)
+            Ui.Invoke(Trial, "LinkLabel2_LinkClicked", Trial.LinkLabel2, New LinkLabelLinkClickedEventArgs(Nothing))
+            Done()
+            Assert.Equal({True, False}, Buttons)
+            Assert.Equal(3, Messages.Count)
+            Assert.StartsWith("You need to login before purchasing", Messages(0))
+            Assert.StartsWith("Could not sign in", Messages(1))
+            Assert.StartsWith("You need to login or try again", Messages(2))
+            Messages.Clear()
+            Settings.KUsername = "tester"
+            Try
+                Answer(Of PurchaseRuns)(Sub(p)
+                    Try
+                        p.TrackBarControl1.Value = 5
+                        p.SimpleButton1.PerformClick()
+                    Finally
+                        p.Close()
+                    End Try
+                End Sub)
+                Ui.Invoke(Trial, "LinkLabel2_LinkClicked", Trial.LinkLabel2, New LinkLabelLinkClickedEventArgs(Nothing))
+                Done()
+            Finally
+                Settings.KUsername = ""
+            End Try
+            Assert.StartsWith("Talvivex Points did not accept the payment of 10 points for 5 runs", Assert.Single(Messages))
+            Assert.Equal(Runs, Settings.RunsLeft)
+        End Sub)
+    End Sub
+
+    ' Job 30: Link account's sign-in stand-in leaves MemoPad unlinked; Remove clears a linked account.
+    <Fact>
+    Public Sub LinkAccountStaysUnlinkedAndRemoveClearsTheAccount()
+        Ui.Run(Sub()
+            StartMemoPad()
+            Messages.Clear()
+            Answer(Of LinkAccount)(Sub(l)
+                Try
+                    Assert.False(l.SimpleButton2.Visible)
+                    l.SimpleButton1.PerformClick()
+                Finally
+                    l.Close()
+                End Try
+            End Sub)
+            Answer(Of PremiumLicenseCheck)(AddressOf SignIn)
+            ClickMenu(Forms.BackstageControl.btnLinkAccount)
+            Done()
+            Assert.StartsWith("Could not sign in", Assert.Single(Messages))
+            Assert.False(Settings.PremiumRegistered)
+            Assert.Equal("", Settings.PremiumEmail)
+            Settings.PremiumRegistered = True
+            Settings.PremiumEmail = "jane@example.com"
+            Settings.PremiumPassword = "secret"
+            Dim Closed As Boolean
+            Answer(Of LinkAccount)(Sub(l)
+                Try
+                    l.SimpleButton2.PerformClick()
+                    Closed = Not l.Visible
+                Finally
+                    l.Close()
+                End Try
+            End Sub)
+            ClickMenu(Forms.BackstageControl.btnLinkAccount)
+            Done()
+            Assert.True(Closed)
+            Assert.False(Settings.PremiumRegistered)
+            Assert.Equal("", Settings.PremiumEmail)
+            Assert.Equal("", Settings.PremiumPassword)
+        End Sub)
+    End Sub
+
+    ''' <summary>Signs in to a Talvivex stand-in with a made-up account, then leaves it.</summary>
+    Private Sub SignIn(ByVal Form As TalvivexSignIn)
+        Try
+            Form.TextEdit1.Text = "jane@example.com"
+            Form.TextEdit2.Text = "secret"
+            Form.AcceptButton.PerformClick()
+        Finally
+            Form.Close()
+        End Try
+    End Sub
+End Class
+
+Public Class MenuScreenTests
+    Inherits MenuSteps
+
+    ' Job 31: a file chosen in My Music shows in the application menu's music panel, which pauses and
+    ' plays it.
+    <Fact>
+    Public Sub MyMusicPlaysAndPausesTheChosenFile()
+        Ui.Run(Sub()
+            StartMemoPad()
+            Messages.Clear()
+            Dim Wav = Path.Combine(Folder, "Tune.wav")
+            Using w As New BinaryWriter(File.Create(Wav))
+                w.Write("RIFF".ToCharArray()) : w.Write(36 + 800) : w.Write("WAVEfmt ".ToCharArray())
+                w.Write(16) : w.Write(1S) : w.Write(1S) : w.Write(8000) : w.Write(8000) : w.Write(1S) : w.Write(8S)
+                w.Write("data".ToCharArray()) : w.Write(800) : w.Write(Enumerable.Repeat(CByte(128), 800).ToArray())
+            End Using
+            ClickMenu(Forms.BackstageControl.btnMusic)
+            Dim Music = Forms.MyMusic
+            Assert.True(Music.Visible)
+            Music.OpenFileDialog1.FileName = Wav
+            Ui.Invoke(Music, "OpenFileDialog1_FileOk", Music.OpenFileDialog1, New System.ComponentModel.CancelEventArgs)
+            Pump()
+            Assert.False(Music.Visible)
+            Dim Menu = Forms.BackstageControl
+            Ui.Invoke(Forms.Form1.RibbonControl1, "OnApplicationButton")
+            Try
+                Assert.True(Menu.Panel1.Visible)
+                Assert.Equal("Tune", Menu.Label1.Text)
+                Dim Shown As New List(Of String) From {Menu.Button1.Text}
+                For i = 1 To 3
+                    Menu.Button1.PerformClick()
+                    Shown.Add(Menu.Button1.Text)
+                Next
+                Assert.Equal({"Pause", "Play", "Pause", "Play"}, Shown)
+            Finally
+                Forms.Form1.RibbonControl1.HideApplicationButtonContentControl()
+            End Try
+            Assert.Empty(Messages)
+        End Sub)
+    End Sub
+
+    ' Job 32: ScreenSnap waits the chosen seconds (Count), then puts a screen capture into the document.
+    <Fact>
+    Public Sub ScreenSnapPutsACaptureIntoTheDocument()
+        Ui.Run(Sub()
+            StartMemoPad()
+            Messages.Clear()
+            Dim Editor = Forms.Form1.RichEditControl
+            Dim Wait As String = ""
+            Answer(Of Time_out)(Sub(t)
+                t.TrackBar1.Value = 3
+                Wait = t.Label1.Text
+                t.SimpleButton1.PerformClick()
+            End Sub)
+            ClickMenu(Forms.BackstageControl.btnScreenSnap)
+            Done()
+            Assert.Equal("Wait 3 Seconds until capture...", Wait)
+            Dim Counter = Forms.Count
+            Assert.True(Counter.Visible)
+            Assert.Equal("3", Counter.Label2.Text)
+            Assert.DoesNotContain("\pict", Editor.RtfText)
+            Pump(4500)
+            Dim After = Editor.RtfText
+            Editor.Modified = False
+            Editor.CreateNewDocument()
+            Assert.False(Counter.Visible)
+            Assert.Contains("\pict", After)
+            Assert.Empty(Messages)
+        End Sub)
+    End Sub
+
+    ' Job 33: Update downloads UpdateDownloadLink (a local server) to MemoPadUpdate.exe beside the
+    ' program; the start step in SplashScreen1.ProcessCommand then puts it in place of MemoPad.exe.
+    <Fact>
+    Public Sub UpdateIsDownloadedAndPutInPlaceOfMemoPad()
+        Ui.Run(Sub()
+            StartMemoPad()
+            Messages.Clear()
+            Dim Here = Application.StartupPath
+            Dim Program = Path.Combine(Here, "MemoPad.exe"), Update = Path.Combine(Here, "MemoPadUpdate.exe"), Old = Path.Combine(Here, "MemoPad_Old.exe")
+            Assert.False(File.Exists(Program) OrElse File.Exists(Update) OrElse File.Exists(Old), "the test host's folder holds a MemoPad file")
+            Dim Body = Text.Encoding.ASCII.GetBytes("MemoPad 12.1")
+            Dim Probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            Probe.Start()
+            Dim Address = "http://127.0.0.1:" & CType(Probe.LocalEndpoint, Net.IPEndPoint).Port & "/"
+            Probe.Stop()
+            Dim Server As New Net.HttpListener
+            Server.Prefixes.Add(Address)
+            Server.Start()
+            Dim Serving = Task.Run(Sub()
+                Dim c = Server.GetContext()
+                c.Response.ContentLength64 = Body.Length
+                c.Response.OutputStream.Write(Body, 0, Body.Length)
+                c.Response.Close()
+            End Sub)
+            Dim Form1 = Forms.Form1, Theme = Settings.Theme, Skin = Form1.DefaultLookAndFeel1.LookAndFeel.SkinName, Font = Form1.RichEditControl.Font
+            Try
+                Settings.UpdateDownloadLink = Address & "MemoPad.exe"
+                MessageAnswer = "No"
+                Answer(Of DownloadUpdate)(Sub(d) CloseStuck(d, 20000))
+                ClickMenu(Forms.BackstageControl.btnUpdate)
+                Done()
+                Assert.True(Serving.Wait(1000))
+                Assert.Equal(Body, File.ReadAllBytes(Update))
+                Assert.Contains("A restart is required to complete the update, all of your current work will be erased. Would you like to restart MemoPad now?", Messages)
+                MessageAnswer = "OK"
+                File.WriteAllText(Program, "MemoPad 12.0")
+                Using Start As New SplashScreen1
+                    Start.ProcessCommand(SplashScreen1.SplashScreenCommand.SomeCommandId, Nothing)
+                End Using
+                Assert.Equal(Body, File.ReadAllBytes(Program))
+                Assert.Equal("MemoPad 12.0", File.ReadAllText(Old))
+                Assert.False(File.Exists(Update))
+            Finally
+                MessageAnswer = "OK"
+                Server.Close()
+                Settings.UpdateDownloadLink = ""
+                Settings.Theme = Theme
+                Form1.DefaultLookAndFeel1.LookAndFeel.SkinName = Skin
+                Form1.RichEditControl.Font = Font
+                For Each f In {Program, Update, Old}
+                    File.Delete(f)
+                Next
+            End Try
+        End Sub)
+    End Sub
+
+    ' Job 33: with no UpdateDownloadLink, Update says so and fetches nothing.
+    <Fact>
+    Public Sub UpdateWithoutALinkSaysSo()
+        Ui.Run(Sub()
+            StartMemoPad()
+            Messages.Clear()
+            Settings.UpdateDownloadLink = ""
+            Answer(Of DownloadUpdate)(Sub(d) CloseStuck(d, 0))
+            ClickMenu(Forms.BackstageControl.btnUpdate)
+            Done()
+            Assert.Equal({"No update download source could be found, aborting operation!"}, Messages)
+            Assert.False(File.Exists(Path.Combine(Application.StartupPath, "MemoPadUpdate.exe")))
+        End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' DownloadUpdate's FormClosing refuses every close until its progress reads 100, its own Close
+    ''' after the "no source" message too: a dialog still open after the wait given is let go that way.
+    ''' </summary>
+    Private Sub CloseStuck(ByVal Dialog As DownloadUpdate, ByVal Milliseconds As Integer)
+        Dim Until = Date.Now.AddMilliseconds(Milliseconds)
+        Do While Dialog.Visible AndAlso Date.Now < Until
+            Pump(50)
+        Loop
+        If Not Dialog.Visible Then Return
+        Dialog.ProgressBarControl1.Text = "100"
+        Dialog.Close()
+    End Sub
+
+    ' Job 34: Feedback (status bar) and Translate (application menu) open their web pages with no
+    ' internet and stay usable.
+    <Fact>
+    Public Sub FeedbackAndTranslateOpenAndStayUsable()
+        Ui.Run(Sub()
+            StartMemoPad()
+            Messages.Clear()
+            Dim Opened As New List(Of String)
+            Answer(Of Feedback)(Sub(f)
+                Pump(500)
+                Opened.Add(f.Visible & " " & f.Size.ToString())
+                f.Close()
+            End Sub)
+            Forms.Form1.BarStaticItem2.PerformClick()
+            Answer(Of Translate)(Sub(f)
+                Pump(500)
+                Opened.Add(f.Visible & " " & f.Web.Visible)
+                f.Close()
+            End Sub)
+            ClickMenu(Forms.BackstageControl.btnTranslate)
+            Done()
+            Assert.Equal({"True {Width=759, Height=469}", "True True"}, Opened)
+            Assert.Empty(Messages)
+        End Sub)
+    End Sub
+End Class
+
+''' <summary>Steps the tests above share.</summary>
+Public MustInherit Class MenuSteps
+    Private Shared Failure As Exception
+
+    ''' <summary>
+    ''' Answers the next modal T from its own message loop once nothing it opened (such as a message box
+    ''' in its Load) is up, so that what the answer opens is answered in turn; a failure is kept for Done.
+    ''' </summary>
+    Protected Shared Sub Answer(Of T As Form)(ByVal Handle As Action(Of T))
+        Ui.WhenShown(Of T)(Sub(f)
+            Dim Wait As New Timer With {.Interval = 20}
+            AddHandler Wait.Tick, Sub()
+                If Application.OpenForms.Cast(Of Form)().SkipWhile(Function(o) o IsNot f).Skip(1).Any(Function(o) o.Visible AndAlso o.Modal) Then Return
+                Wait.Dispose()
+                Try
+                    Handle(f)
+                Catch ex As Exception
+                    If Failure Is Nothing Then Failure = ex
+                End Try
+            End Sub
+            Wait.Start()
+        End Sub)
+    End Sub
+
+    ''' <summary>Throws the first failure met in an answer since the last call.</summary>
+    Protected Shared Sub Done()
+        Dim Met = Failure
+        Failure = Nothing
+        If Met IsNot Nothing Then Throw New Exception(Met.Message, Met)
+    End Sub
+
+    ''' <summary>Clicks an entry of the application menu, opening the menu with the application button first.</summary>
+    Protected Shared Sub ClickMenu(ByVal Entry As Button)
+        If Not Entry.Visible Then Ui.Invoke(Forms.Form1.RibbonControl1, "OnApplicationButton")
+        Entry.PerformClick()
+    End Sub
+
+    Protected Shared Function WizardButton(ByVal Wizard As DevExpress.XtraWizard.WizardControl, ByVal Caption As String) As Button
+        Return Wizard.Controls.OfType(Of Button)().First(Function(b) b.Text = Caption)
+    End Function
+End Class
