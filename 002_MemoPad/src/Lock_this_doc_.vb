@@ -38,6 +38,8 @@ Public Class Lock_this_doc_
 
         Me.Hide()
         Form1.Hide()
+        ' The locked screen is shown again on a later lock: its last unlock must not let this one close.
+        LockedDoc.allowclose = False
         LockedDoc.ShowDialog()
         Form1.Show()
         Me.Close()

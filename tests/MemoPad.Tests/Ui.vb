@@ -16,6 +16,7 @@ Friend Module Ui
     Private ReadOnly Answers As New List(Of Func(Of Form, Boolean))
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private UiThread As Thread
+    Private Blocked As Boolean
 
     ''' <summary>Runs the action on the UI thread and waits for it; its exception is thrown here.</summary>
     Public Sub Run(ByVal Action As Action)
@@ -26,6 +27,7 @@ Friend Module Ui
                 UiThread.Start()
             End If
         End SyncLock
+        If Blocked Then Throw New TimeoutException("The UI thread is still held by an earlier test.")
         Dim Failure As Exception = Nothing
         Dim Done As New ManualResetEventSlim()
         Work.Add(Sub()
@@ -38,7 +40,10 @@ Friend Module Ui
                          Done.Set()
                      End Try
                  End Sub)
-        If Not Done.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The UI thread did not finish.")
+        If Not Done.Wait(TimeSpan.FromMinutes(2)) Then
+            Blocked = True
+            Throw New TimeoutException("The UI thread did not finish.")
+        End If
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
     End Sub
 

@@ -273,6 +273,13 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        ''' <summary>Without a data source the selected item itself is the value (Nothing when none is selected).</summary>
+        Public Shadows ReadOnly Property SelectedValue As Object
+            Get
+                Return If(DataSource Is Nothing, SelectedItem, MyBase.SelectedValue)
+            End Get
+        End Property
+
         Public Shadows Property BorderStyle As XtraEditors.Controls.BorderStyles
             Get
                 Return If(MyBase.BorderStyle = Windows.Forms.BorderStyle.None, XtraEditors.Controls.BorderStyles.NoBorder, XtraEditors.Controls.BorderStyles.Simple)

@@ -192,6 +192,7 @@ Namespace DevExpress.XtraRichEdit
             Document = New API.Native.Document(Me)
             ActiveViewType = RichEditViewType.PrintLayout
             Controls.Add(Box)
+            Box.Font = Font
             AddHandler Box.TextChanged, Sub() Guard(AddressOf OnBoxTextChanged)
             AddHandler Box.SelectionChanged, Sub() If Not fQuiet Then Guard(Sub() RaiseEvent SelectionChanged(Me, EventArgs.Empty))
             AddHandler Box.KeyPress, Sub(s, e) Guard(Sub() OnBoxKeyPress(e))
@@ -200,6 +201,13 @@ Namespace DevExpress.XtraRichEdit
 
         Public ReadOnly Property Document As API.Native.Document
         Public ReadOnly Property Options As New RichEditControlOptions
+
+        ''' <summary>Font is the font of text without a font of its own. The text box's text always has its own, so only
+        ''' an empty document takes Font (typing starts in it); text already there keeps its formatting.</summary>
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            If Box.TextLength = 0 Then Box.Font = Font
+        End Sub
 
         Public ReadOnly Property ActiveView As RichEditView
             Get

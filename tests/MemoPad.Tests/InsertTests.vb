@@ -1,0 +1,166 @@
+' Jobs 15-18: date and time, font presets, download of the selected address, picture of the selected address.
+Public Class InsertTests
+    Private Const Hidden As System.Reflection.BindingFlags = System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance
+
+    <Fact>
+    Public Sub DateAndTimeInsertsTheChosenFormatAtTheCaretOrAsksForAChoice()
+        Ui.Run(Sub()
+                   StartMemoPad()
+                   Write("A", "", "B")
+                   Dim Before As Integer = Messages.Count, StayedOpen As Boolean, Chosen As String = Nothing
+                   Later(Of Date_and_time)(Sub(d)
+                                               d.SimpleButton3.PerformClick()
+                                               StayedOpen = d.Visible
+                                               d.ListBoxControl1.SelectedIndex = 0
+                                               Chosen = CStr(d.ListBoxControl1.SelectedItem)
+                                               d.SimpleButton3.PerformClick()
+                                           End Sub)
+                   Forms.Form1.BarButtonItem21.PerformClick()
+                   Assert.Equal(Before + 1, Messages.Count)
+                   Assert.True(StayedOpen)
+                   Assert.Equal("A" & Chosen & "B", Forms.Form1.RichEditControl.Text)
+                   Clean()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FontPresetsArePreviewedAndAClickFormatsTheSelection()
+        Ui.Run(Sub()
+                   StartMemoPad()
+                   Dim F As Form1 = Forms.Form1
+                   Dim Items = F.RibbonGalleryBarItem1.Gallery.GetAllItems()
+                   Assert.All(Items, Sub(i) Assert.Equal(New Size(66, 49), i.Image.Size))
+                   ' The Arial preset is drawn in its colour 192,0,0.
+                   Dim Red As Bitmap = Items(4).Image
+                   Assert.True(Enumerable.Range(0, 66 * 49).Select(Function(n) Red.GetPixel(n Mod 66, n \ 66)).Any(Function(c) c.R > 150 AndAlso c.G < 60))
+                   Write("hello ", "world")
+                   F.RibbonControl1.SelectedPage = F.HomeRibbonPage1
+                   Pump()
+                   Dim Box As RichTextBox = Editor()
+                   ClickTile(F, Items(4))
+                   Box.Select(6, 5)
+                   Assert.Equal(New Font("Arial", 12).Name, Box.SelectionFont.Name)
+                   Assert.Equal(12.0F, Box.SelectionFont.SizeInPoints)
+                   Assert.True(Box.SelectionFont.Bold)
+                   Assert.Equal(Color.FromArgb(192, 0, 0).ToArgb(), Box.SelectionColor.ToArgb())
+                   ' The Georgia preset is italic only: the bold of the last preset goes.
+                   ClickTile(F, Items(3))
+                   Box.Select(6, 5)
+                   Assert.Equal(New Font("Georgia", 12).Name, Box.SelectionFont.Name)
+                   Assert.True(Box.SelectionFont.Italic)
+                   Assert.False(Box.SelectionFont.Bold)
+                   Clean()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DownloadSavesTheSelectedAddressAndLinksTheSelectionToTheFile()
+        Ui.Run(Sub()
+                   StartMemoPad()
+                   Dim F As Form1 = Forms.Form1
+                   Dim Target As String = Path.Combine(Folder, "download.txt")
+                   Using Server As System.Net.HttpListener = Serve("Downloaded by MemoPad")
+                       Write("", Server.Prefixes.First() & "notes.txt")
+                       Later(Of Form)(Sub(d)
+                                          All(d).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Target
+                                          All(d).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
+                                      End Sub)
+                       F.BarButtonItem24.PerformClick()
+                   End Using
+                   Assert.Equal("Downloaded by MemoPad", File.ReadAllText(Target))
+                   Dim Links As IEnumerable(Of Object) = GetType(DevExpress.XtraRichEdit.API.Native.Document).GetProperty("Hyperlinks", Hidden).GetValue(F.RichEditControl.Document)
+                   Assert.Equal(Target, Links.Single().NavigateUri)
+                   Clean()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ShowImageDisplaysThePictureOfTheSelectedAddress()
+        Ui.Run(Sub()
+                   StartMemoPad()
+                   Dim Png As New MemoryStream
+                   Using Picture As New Bitmap(7, 5)
+                       Picture.Save(Png, Imaging.ImageFormat.Png)
+                   End Using
+                   Dim Shown As Size
+                   Using Server As System.Net.HttpListener = Serve(Png.ToArray())
+                       Write("", Server.Prefixes.First() & "picture.png")
+                       Later(Of DrgPic)(Sub(d)
+                                            ' The picture box shows its loading image until the picture has come.
+                                            Dim Until As Date = Date.Now.AddSeconds(10)
+                                            Do
+                                                Pump()
+                                                If d.PictureBox1.Image IsNot Nothing Then Shown = d.PictureBox1.Image.Size
+                                            Loop Until Shown = New Size(7, 5) OrElse Date.Now > Until
+                                            d.Close()
+                                        End Sub)
+                       Forms.Form1.BarButtonItem34.PerformClick()
+                   End Using
+                   Assert.Equal(New Size(7, 5), Shown)
+                   Clean()
+               End Sub)
+    End Sub
+
+    ''' <summary>Serves Body (text or bytes) to every request on a free port of 127.0.0.1 until disposed.</summary>
+    Private Shared Function Serve(ByVal Body As Object) As System.Net.HttpListener
+        Dim Bytes As Byte() = If(TypeOf Body Is String, System.Text.Encoding.UTF8.GetBytes(CStr(Body)), Body)
+        Dim Probe As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
+        Probe.Start()
+        Dim Port As Integer = CType(Probe.LocalEndpoint, System.Net.IPEndPoint).Port
+        Probe.Stop()
+        Dim Server As New System.Net.HttpListener
+        Server.Prefixes.Add("http://127.0.0.1:" & Port & "/")
+        Server.Start()
+        Task.Run(Sub()
+                     Try
+                         Do
+                             Dim Context = Server.GetContext()
+                             Context.Response.ContentLength64 = Bytes.Length
+                             Context.Response.OutputStream.Write(Bytes, 0, Bytes.Length)
+                             Context.Response.Close()
+                         Loop
+                     Catch ex As Exception
+                     End Try
+                 End Sub)
+        Return Server
+    End Function
+
+    Private Shared Function All(ByVal Parent As Control) As IEnumerable(Of Control)
+        Return Parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(All(c)))
+    End Function
+
+    ''' <summary>Runs the action once the dialog of type T is up, from its own message loop; its failure goes to Messages.</summary>
+    Friend Shared Sub Later(Of T As Form)(ByVal Action As Action(Of T))
+        WhenShown(Of T)(Sub(f) f.BeginInvoke(New MethodInvoker(Sub()
+                                                                  Try
+                                                                      Action(f)
+                                                                  Catch ex As Exception
+                                                                      Messages.Add(ex.ToString())
+                                                                      f.Close()
+                                                                  End Try
+                                                              End Sub)))
+    End Sub
+
+    ''' <summary>A new document reading Before, Selected, After, with Selected selected (or the caret there).</summary>
+    Friend Shared Sub Write(ByVal Before As String, ByVal Selected As String, Optional ByVal After As String = "")
+        Dim Doc = Forms.Form1.RichEditControl.Document
+        Forms.Form1.RichEditControl.CreateNewDocument()
+        Doc.InsertText(Doc.CreatePosition(0), Before & After)
+        Doc.Selection = Doc.InsertText(Doc.CreatePosition(Before.Length), Selected)
+    End Sub
+
+    ''' <summary>The text box inside the editor, to read the formatting the document shows.</summary>
+    Friend Shared Function Editor() As RichTextBox
+        Return GetType(DevExpress.XtraRichEdit.RichEditControl).GetField("Box", Hidden).GetValue(Forms.Form1.RichEditControl)
+    End Function
+
+    Friend Shared Sub Clean()
+        Forms.Form1.RichEditControl.CreateNewDocument()
+        Forms.Form1.RichEditControl.Modified = False
+    End Sub
+
+    ''' <summary>Clicks the gallery tile that shows the item on the ribbon.</summary>
+    Private Shared Sub ClickTile(ByVal F As Form, ByVal Item As DevExpress.XtraBars.Ribbon.GalleryItem)
+        Ui.Invoke(All(F).First(Function(c) c.GetType().Name = "GalleryTile" AndAlso c.GetType().GetField("Item", Hidden).GetValue(c) Is Item), "OnClick", EventArgs.Empty)
+    End Sub
+End Class
