@@ -229,10 +229,6 @@ Public Class DocumentTests
                End Sub)
     End Sub
 
-    Private Shared Function Descendants(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))
-    End Function
-
     <Fact>
     Public Sub AutoCorrectReplacesPlaceholdersAndTableWordsAsTheyAreTyped()
         OnNewDocument(Sub()

@@ -61,10 +61,7 @@ Public Class InsertTests
                    Dim Target As String = Path.Combine(Folder, "download.txt")
                    Using Server As System.Net.HttpListener = Serve("Downloaded by MemoPad")
                        Write("", Server.Prefixes.First() & "notes.txt")
-                       Later(Of Form)(Sub(d)
-                                          All(d).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Target
-                                          All(d).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
-                                      End Sub)
+                       WhenShown(Of Form)(ScreensTests.Choose(Target))
                        F.BarButtonItem24.PerformClick()
                    End Using
                    Assert.Equal("Downloaded by MemoPad", File.ReadAllText(Target))
@@ -125,10 +122,6 @@ Public Class InsertTests
         Return Server
     End Function
 
-    Private Shared Function All(ByVal Parent As Control) As IEnumerable(Of Control)
-        Return Parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(All(c)))
-    End Function
-
     ''' <summary>Runs the action once the dialog of type T is up, from its own message loop; its failure goes to Messages.</summary>
     Friend Shared Sub Later(Of T As Form)(ByVal Action As Action(Of T))
         WhenShown(Of T)(Sub(f) f.BeginInvoke(New MethodInvoker(Sub()
@@ -161,6 +154,6 @@ Public Class InsertTests
 
     ''' <summary>Clicks the gallery tile that shows the item on the ribbon.</summary>
     Private Shared Sub ClickTile(ByVal F As Form, ByVal Item As DevExpress.XtraBars.Ribbon.GalleryItem)
-        Ui.Invoke(All(F).First(Function(c) c.GetType().Name = "GalleryTile" AndAlso c.GetType().GetField("Item", Hidden).GetValue(c) Is Item), "OnClick", EventArgs.Empty)
+        Ui.Invoke(Descendants(F).First(Function(c) c.GetType().Name = "GalleryTile" AndAlso c.GetType().GetField("Item", Hidden).GetValue(c) Is Item), "OnClick", EventArgs.Empty)
     End Sub
 End Class

@@ -97,6 +97,11 @@ Friend Module Ui
         Loop While Date.Now < Until
     End Sub
 
+    ''' <summary>Every control inside the parent, at any depth.</summary>
+    Public Function Descendants(ByVal Parent As Control) As IEnumerable(Of Control)
+        Return Parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
+    End Function
+
     ''' <summary>Calls a handler or other member the form keeps private, as its event would.</summary>
     Public Function Invoke(ByVal Target As Object, ByVal Name As String, ParamArray Args() As Object) As Object
         Dim Method As MethodInfo = Target.GetType().GetMethod(Name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static)
