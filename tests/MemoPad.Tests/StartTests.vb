@@ -75,7 +75,8 @@ Public Class StartTests
 
     ''' <summary>
     ''' A virtual display of its own (Xvfb) with one MemoPad at a time started on it, as the start
-    ''' command starts it, with its settings in a folder of its own.
+    ''' command starts it, with its settings in a folder of its own. It does not reset when its last
+    ''' client goes, which would refuse the next MemoPad that connects meanwhile.
     ''' </summary>
     Private Class Display
         Implements IDisposable
@@ -85,7 +86,7 @@ Public Class StartTests
         Public Program As Process
 
         Public Sub New()
-            Server = Process.Start(New ProcessStartInfo("Xvfb", "-displayfd 1 -screen 0 1280x1024x24 -nolisten tcp") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Server = Process.Start(New ProcessStartInfo("Xvfb", "-displayfd 1 -screen 0 1280x1024x24 -nolisten tcp -noreset") With {.UseShellExecute = False, .RedirectStandardOutput = True})
             Name = ":" & Server.StandardOutput.ReadLine().Trim()
             Directory.CreateDirectory(Path.Combine(Config, "MemoPad"))
         End Sub
