@@ -42,7 +42,9 @@ Friend Module Ui
                  End Sub)
         If Not Done.Wait(TimeSpan.FromMinutes(2)) Then
             Blocked = True
-            Throw New TimeoutException("The UI thread did not finish.")
+            ' What is still open says where it stopped (read from this thread: a failure is all that is left).
+            Dim Open As String = String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & " """ & f.Text & """"))
+            Throw New TimeoutException("The UI thread did not finish. Open: " & Open & ". Messages: " & String.Join(" | ", Messages))
         End If
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
     End Sub
