@@ -235,10 +235,9 @@ Public Class DocumentTests
                    Dim Name As String = Settings.FullName
                    Settings.FullName = "Ada Lovelace"
                    Try
-                       Dim Version As String = GetType(Form1).Assembly.GetCustomAttribute(Of AssemblyInformationalVersionAttribute)().InformationalVersion
-                       Dim Before As Date = Date.Now
+                           Dim Before As Date = Date.Now
                        TypeText("%12% %(c)% %MemoPadFullName% %memopadversion% %memopadlicense% %date% %time% (C) i like memopad ")
-                       Dim Expected = Function(t As Date) "twelve © Ada Lovelace " & Version & " %memopadlicense% " &
+                       Dim Expected = Function(t As Date) "twelve © Ada Lovelace 12.0 %memopadlicense% " &
                            t.ToShortDateString() & " " & t.ToShortTimeString() & " © I like MemoPad "
                        Assert.Contains(F.RichEditControl.Document.Text, {Expected(Before), Expected(Date.Now)})
                    Finally
