@@ -16,7 +16,7 @@ Public Class DownloadUpdate
             Else
                 AllowClose = False
             End If
-            If AllowClose = True Then
+            If AllowClose = True And WebClient1.IsBusy Then
                 e.Cancel = True
             End If
         Catch ex As Exception

@@ -19,6 +19,8 @@ Partial Public Class Form1
 
 
         Try
+            ApplyUpdate()
+            ApplyMetroBackground()
 
             Try
 
@@ -155,6 +157,7 @@ Partial Public Class Form1
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
+            RestoreToolbar()
 
         Catch ex As Exception
 

@@ -36,38 +36,7 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
         'BackImage
-        Try
-            ' MetroLocation holds either one of the built-in theme names below or, failing those,
-            ' a value handed to ImagePic; any failure there falls back to GreenBack.
-            If My.Settings.MetroLocation = "Default" Then
-                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.GreenBack
-            ElseIf My.Settings.MetroLocation = "Royal Blue" Then
-                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Classic
-            ElseIf My.Settings.MetroLocation = "Lime" Then
-                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Gas
-            ElseIf My.Settings.MetroLocation = "Ziggy" Then
-                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Crazy_Pyramids
-            ElseIf My.Settings.MetroLocation = "Dreaming" Then
-                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Cloudy
-            ElseIf My.Settings.MetroLocation = "Bathroom Tiles" Then
-                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Bathroom_Tiles
-            ElseIf My.Settings.MetroLocation = "Stones" Then
-                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Stones
-            ElseIf My.Settings.MetroLocation = "Ice" Then
-                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Ice
-            ElseIf My.Settings.MetroLocation = "Purse" Then
-                ' The setting name "Purse" maps to the resource named Perse.
-                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Perse
-            Else
-                Try
-                    ImagePic.GetImagesContent(My.Settings.MetroLocation)
-                    BackstageControl.pnlMain.BackgroundImage = ImagePic.img
-                Catch ex As Exception
-                    BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.GreenBack
-                End Try
-            End If
-        Catch ex As Exception
-        End Try
+        ApplyMetroBackground()
         'END-Img
         Try
             DevExpress.UserSkins.BonusSkins.Register()
@@ -184,28 +153,7 @@ Partial Public Class Form1
             End Try
 
             'Update
-            Try
-
-                ' The copy moved aside by a previous update is removed on the next start, once it
-                ' is no longer running.
-                If My.Computer.FileSystem.FileExists((Application.StartupPath & "\MemoPad_Old.exe")) Then
-                    My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\MemoPad_Old.exe")
-                End If
-                If My.Computer.FileSystem.FileExists((Application.StartupPath & "\MemoPadUpdate.exe")) Then
-                    ' Windows lets a running executable be renamed but not deleted, so the current
-                    ' program is moved aside first; this must precede the next rename, whose
-                    ' target name would otherwise already exist.
-                    My.Computer.FileSystem.RenameFile(Application.StartupPath & "\MemoPad.exe", "MemoPad_Old.exe")
-                    My.Computer.FileSystem.RenameFile(Application.StartupPath & "\MemoPadUpdate.exe", "MemoPad.exe")
-                End If
-                If My.Computer.FileSystem.FileExists((Application.StartupPath & "\MemoPadUpdate.exe")) Then
-                    My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\MemoPadUpdate.exe")
-                End If
-
-            Catch ex As Exception
-                MsgBox(ex.Message)
-
-            End Try
+            ApplyUpdate()
 
             Try
                 ' Load runs once per form, so the link is added to the printing system only once.
@@ -264,22 +212,7 @@ Partial Public Class Form1
                 MsgBox(ex.Message, MsgBoxStyle.OkOnly, Nothing)
             End Try
 
-            Try
-                ' Failures here are reported but do not stop the remaining steps.
-                RibbonControl1.Toolbar.RestoreLayoutFromRegistry("HKEY_CURRENT_USER\Software\MemoPad\AccessBarItems")
-            Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, Nothing)
-            End Try
-
-            ' A missing ToolbarLocation value reads as "Above"; any stored value other than
-            ' "Above" or "Below" leaves the location unchanged. If the key itself is absent,
-            ' GetValue returns Nothing, ToString throws, and the outer Catch skips every step
-            ' after this one.
-            If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\MemoPad\", "ToolbarLocation", "Above").ToString = "Above" Then
-                RibbonControl1.ToolbarLocation = RibbonQuickAccessToolbarLocation.Above
-            ElseIf My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\MemoPad\", "ToolbarLocation", "Below").ToString = "Below" Then
-                RibbonControl1.ToolbarLocation = RibbonQuickAccessToolbarLocation.Below
-            End If
+            RestoreToolbar()
 
             Try
                 RichEditControl.Options.DocumentSaveOptions.CurrentFormat = DocumentFormat.Rtf
@@ -295,6 +228,87 @@ Partial Public Class Form1
 
     End Sub
 
+
+    ''' <summary>Shows the saved Metro background (MetroLocation) behind the application menu.</summary>
+    Private Sub ApplyMetroBackground()
+        Try
+            ' MetroLocation holds either one of the built-in theme names below or, failing those,
+            ' a value handed to ImagePic; any failure there falls back to GreenBack.
+            If My.Settings.MetroLocation = "Default" Then
+                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.GreenBack
+            ElseIf My.Settings.MetroLocation = "Royal Blue" Then
+                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Classic
+            ElseIf My.Settings.MetroLocation = "Lime" Then
+                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Gas
+            ElseIf My.Settings.MetroLocation = "Ziggy" Then
+                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Crazy_Pyramids
+            ElseIf My.Settings.MetroLocation = "Dreaming" Then
+                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Cloudy
+            ElseIf My.Settings.MetroLocation = "Bathroom Tiles" Then
+                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Bathroom_Tiles
+            ElseIf My.Settings.MetroLocation = "Stones" Then
+                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Stones
+            ElseIf My.Settings.MetroLocation = "Ice" Then
+                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Ice
+            ElseIf My.Settings.MetroLocation = "Purse" Then
+                ' The setting name "Purse" maps to the resource named Perse.
+                BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.Perse
+            Else
+                Try
+                    ImagePic.GetImagesContent(My.Settings.MetroLocation)
+                    BackstageControl.pnlMain.BackgroundImage = ImagePic.img
+                Catch ex As Exception
+                    BackstageControl.pnlMain.BackgroundImage = My.Resources.SelectThemeResource.GreenBack
+                End Try
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>Puts an update downloaded by DownloadUpdate in place of MemoPad.exe.</summary>
+    Private Sub ApplyUpdate()
+        Try
+
+            ' The copy moved aside by a previous update is removed on the next start, once it
+            ' is no longer running.
+            If My.Computer.FileSystem.FileExists((Application.StartupPath & "\MemoPad_Old.exe")) Then
+                My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\MemoPad_Old.exe")
+            End If
+            If My.Computer.FileSystem.FileExists((Application.StartupPath & "\MemoPadUpdate.exe")) Then
+                ' Windows lets a running executable be renamed but not deleted, so the current
+                ' program is moved aside first; this must precede the next rename, whose
+                ' target name would otherwise already exist.
+                My.Computer.FileSystem.RenameFile(Application.StartupPath & "\MemoPad.exe", "MemoPad_Old.exe")
+                My.Computer.FileSystem.RenameFile(Application.StartupPath & "\MemoPadUpdate.exe", "MemoPad.exe")
+            End If
+            If My.Computer.FileSystem.FileExists((Application.StartupPath & "\MemoPadUpdate.exe")) Then
+                My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\MemoPadUpdate.exe")
+            End If
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+
+        End Try
+    End Sub
+
+    ''' <summary>Restores the quick access toolbar's items and location saved at close.</summary>
+    Private Sub RestoreToolbar()
+        Try
+            ' Failures here are reported but do not stop the remaining steps.
+            RibbonControl1.Toolbar.RestoreLayoutFromRegistry("HKEY_CURRENT_USER\Software\MemoPad\AccessBarItems")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, Nothing)
+        End Try
+
+        ' A missing ToolbarLocation value reads as "Above"; any stored value other than
+        ' "Above" or "Below" leaves the location unchanged. If the key itself is absent,
+        ' GetValue returns Nothing and ToString throws to the caller.
+        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\MemoPad\", "ToolbarLocation", "Above").ToString = "Above" Then
+            RibbonControl1.ToolbarLocation = RibbonQuickAccessToolbarLocation.Above
+        ElseIf My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\MemoPad\", "ToolbarLocation", "Below").ToString = "Below" Then
+            RibbonControl1.ToolbarLocation = RibbonQuickAccessToolbarLocation.Below
+        End If
+    End Sub
 
     ''' <summary>
     ''' Indexes 0 to 3 expect four thumbnail buttons; with fewer, the buttons before the missing

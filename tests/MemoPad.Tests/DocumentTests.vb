@@ -140,21 +140,39 @@ Public Class DocumentTests
     End Sub
 
     ''' <summary>Every way the close goes on ends the program (VB's End), so it runs in a second test host started on
-    ''' this test alone; as that host ends it writes down what the close put in the registry.</summary>
+    ''' this test alone, where MemoPad starts anew on what an earlier run left: the toolbar below the ribbon, one's own
+    ''' Metro background and a downloaded update. As that host ends it writes down what the start applied and what the
+    ''' close put in the registry.</summary>
     <Fact>
-    Public Sub ClosingWithSaveWritesTheFileAndStoresTheToolbarInTheRegistry()
+    Public Sub StartAppliesWhatWasSavedAndClosingWithSaveStoresIt()
         Const Key As String = "HKEY_CURRENT_USER\Software\MemoPad\"
         Dim Child As String = Environment.GetEnvironmentVariable("MEMOPAD_TESTS_CLOSE")
+        Dim Program As String = Path.Combine(Application.StartupPath, "MemoPad.exe"), Old As String = Path.Combine(Application.StartupPath, "MemoPad_Old.exe")
         If Child IsNot Nothing Then
+            Dim Started As String = ""
             AddHandler AppDomain.CurrentDomain.ProcessExit,
-                Sub() File.WriteAllText(Child & ".reg", Microsoft.Win32.Registry.GetValue(Key, "ToolbarLocation", "") & "|" &
+                Sub() File.WriteAllText(Child & ".reg", Started & "|" & Microsoft.Win32.Registry.GetValue(Key, "ToolbarLocation", "") & "|" &
                                         Microsoft.Win32.Registry.GetValue(Key & "AccessBarItems", "ItemLinks", ""))
-            OnNewDocument(Sub()
+            Ui.Run(Sub()
                        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\MemoPad")
-                           k.DeleteValue("ToolbarLocation", False)
+                           k.SetValue("ToolbarLocation", "Below")
                            k.DeleteSubKeyTree("AccessBarItems", False)
                        End Using
+                       Dim Picture As String = Path.Combine(Folder, "background.png")
+                       Using Bitmap As New Bitmap(5, 3)
+                           Bitmap.Save(Picture, Imaging.ImageFormat.Png)
+                       End Using
+                       Settings.MetroLocation = Picture
+                       File.WriteAllText(Program, "MemoPad 12.0")
+                       File.WriteAllText(Path.Combine(Application.StartupPath, "MemoPadUpdate.exe"), "MemoPad 12.1")
+                   End Sub)
+            OnNewDocument(Sub()
+                       Started = F.RibbonControl1.ToolbarLocation.ToString() & " " & Forms.BackstageControl.pnlMain.BackgroundImage.Size.ToString() &
+                           " " & File.ReadAllText(Program) & " " & File.ReadAllText(Old)
+                       ' The toolbar moved back above, then below again: the close writes where it is.
+                       Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\MemoPad", True).DeleteValue("ToolbarLocation")
                        F.RibbonControl1.ToolbarLocation = DevExpress.XtraBars.Ribbon.RibbonQuickAccessToolbarLocation.Above
+                       F.RibbonControl1.ToolbarLocation = DevExpress.XtraBars.Ribbon.RibbonQuickAccessToolbarLocation.Below
                        F.RichEditControl.LoadDocument(Child)
                        TypeText("closing ")
                        Answer("Save")
@@ -165,16 +183,21 @@ Public Class DocumentTests
         Dim Doc As String = Path.Combine(Directory.CreateDirectory(Folder).FullName, "close.txt")
         File.WriteAllText(Doc, "text")
         Dim Start As New ProcessStartInfo("dotnet", String.Format("test ""{0}"" --filter FullyQualifiedName={1}.{2}",
-            GetType(DocumentTests).Assembly.Location, GetType(DocumentTests).FullName, NameOf(ClosingWithSaveWritesTheFileAndStoresTheToolbarInTheRegistry))) With
+            GetType(DocumentTests).Assembly.Location, GetType(DocumentTests).FullName, NameOf(StartAppliesWhatWasSavedAndClosingWithSaveStoresIt))) With
             {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = Folder}
         Start.EnvironmentVariables("MEMOPAD_TESTS_CLOSE") = Doc
-        Using p As Process = Process.Start(Start)
-            p.BeginOutputReadLine()
-            p.BeginErrorReadLine()
-            p.WaitForExit()
-        End Using
-        Assert.Equal("closing text", File.ReadAllText(Doc))
-        Assert.Equal("Above|BarButtonItem22;BarButtonItem7", File.ReadAllText(Doc & ".reg"))
+        Try
+            Using p As Process = Process.Start(Start)
+                p.BeginOutputReadLine()
+                p.BeginErrorReadLine()
+                p.WaitForExit()
+            End Using
+            Assert.Equal("Below {Width=5, Height=3} MemoPad 12.1 MemoPad 12.0|Below|BarButtonItem22;BarButtonItem7", File.ReadAllText(Doc & ".reg"))
+            Assert.Equal("closing text", File.ReadAllText(Doc))
+        Finally
+            File.Delete(Program)
+            File.Delete(Old)
+        End Try
     End Sub
 
     <Fact>

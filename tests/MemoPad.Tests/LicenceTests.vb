@@ -299,9 +299,9 @@ Public Class MenuScreenTests
     End Sub
 
     ' Job 33: Update downloads UpdateDownloadLink (a local server) to MemoPadUpdate.exe beside the
-    ' program; the start step in SplashScreen1.ProcessCommand then puts it in place of MemoPad.exe.
+    ' program (the next start puts it in place of MemoPad.exe: DocumentTests' start test).
     <Fact>
-    Public Sub UpdateIsDownloadedAndPutInPlaceOfMemoPad()
+    Public Sub UpdateIsDownloadedBesideMemoPad()
         Ui.Run(Sub()
             StartMemoPad()
             Messages.Clear()
@@ -322,31 +322,17 @@ Public Class MenuScreenTests
                 c.Response.OutputStream.Write(Body, 0, Body.Length)
                 c.Response.Close()
             End Sub)
-            Dim Form1 = Forms.Form1, Theme = Settings.Theme, Skin = Form1.DefaultLookAndFeel1.LookAndFeel.SkinName, Font = Form1.RichEditControl.Font
             Try
                 Settings.UpdateDownloadLink = Address & "MemoPad.exe"
                 MessageAnswer = "No"
-                Answer(Of DownloadUpdate)(Sub(d) CloseStuck(d, 20000))
                 ClickMenu(Forms.BackstageControl.btnUpdate)
-                Done()
                 Assert.True(Serving.Wait(1000))
                 Assert.Equal(Body, File.ReadAllBytes(Update))
                 Assert.Contains("A restart is required to complete the update, all of your current work will be erased. Would you like to restart MemoPad now?", Messages)
-                MessageAnswer = "OK"
-                File.WriteAllText(Program, "MemoPad 12.0")
-                Using Start As New SplashScreen1
-                    Start.ProcessCommand(SplashScreen1.SplashScreenCommand.SomeCommandId, Nothing)
-                End Using
-                Assert.Equal(Body, File.ReadAllBytes(Program))
-                Assert.Equal("MemoPad 12.0", File.ReadAllText(Old))
-                Assert.False(File.Exists(Update))
             Finally
                 MessageAnswer = "OK"
                 Server.Close()
                 Settings.UpdateDownloadLink = ""
-                Settings.Theme = Theme
-                Form1.DefaultLookAndFeel1.LookAndFeel.SkinName = Skin
-                Form1.RichEditControl.Font = Font
                 For Each f In {Program, Update, Old}
                     File.Delete(f)
                 Next
@@ -354,33 +340,18 @@ Public Class MenuScreenTests
         End Sub)
     End Sub
 
-    ' Job 33: with no UpdateDownloadLink, Update says so and fetches nothing.
+    ' Job 33: with no UpdateDownloadLink, Update says so, fetches nothing and closes.
     <Fact>
     Public Sub UpdateWithoutALinkSaysSo()
         Ui.Run(Sub()
             StartMemoPad()
             Messages.Clear()
             Settings.UpdateDownloadLink = ""
-            Answer(Of DownloadUpdate)(Sub(d) CloseStuck(d, 0))
+            ' ShowDialog returns once the window has closed itself.
             ClickMenu(Forms.BackstageControl.btnUpdate)
-            Done()
             Assert.Equal({"No update download source could be found, aborting operation!"}, Messages)
             Assert.False(File.Exists(Path.Combine(Application.StartupPath, "MemoPadUpdate.exe")))
         End Sub)
-    End Sub
-
-    ''' <summary>
-    ''' DownloadUpdate's FormClosing refuses every close until its progress reads 100, its own Close
-    ''' after the "no source" message too: a dialog still open after the wait given is let go that way.
-    ''' </summary>
-    Private Sub CloseStuck(ByVal Dialog As DownloadUpdate, ByVal Milliseconds As Integer)
-        Dim Until = Date.Now.AddMilliseconds(Milliseconds)
-        Do While Dialog.Visible AndAlso Date.Now < Until
-            Pump(50)
-        Loop
-        If Not Dialog.Visible Then Return
-        Dialog.ProgressBarControl1.Text = "100"
-        Dialog.Close()
     End Sub
 
     ' Job 34: Feedback (status bar) and Translate (application menu) open their web pages with no

@@ -285,6 +285,7 @@ Namespace DevExpress.XtraBars.Ribbon
             If all Then
                 Clear(quickBar, 0)
                 BarItem.AddViews(quickBar.Controls, Toolbar.ItemLinks, False)
+                If Toolbar.ShowCustomizeItem Then quickBar.Controls.Add(CustomizeButton())
             End If
             If all OrElse selected IsNot builtPage Then
                 builtPage = selected
@@ -310,6 +311,19 @@ Namespace DevExpress.XtraBars.Ribbon
             End If
             ResumeLayout()
         End Sub
+
+        ''' <summary>The toolbar's customize button: its menu moves the toolbar below or above the ribbon.</summary>
+        Private Function CustomizeButton() As Button
+            Dim customize As New Button With {.Text = "▾", .Size = New Size(24, 24), .FlatStyle = FlatStyle.Flat}
+            AddHandler customize.Click, Sub()
+                                            Dim below As Boolean = fLocation = RibbonQuickAccessToolbarLocation.Below
+                                            Dim menu As New ContextMenuStrip
+                                            menu.Items.Add("Show Quick Access Toolbar " & If(below, "Above", "Below") & " the Ribbon", Nothing,
+                                                           Sub() ToolbarLocation = If(below, RibbonQuickAccessToolbarLocation.Above, RibbonQuickAccessToolbarLocation.Below))
+                                            menu.Show(customize, New Point(0, customize.Height))
+                                        End Sub
+            Return customize
+        End Function
 
         Private Shared Sub Clear(panel As Control, keep As Integer)
             For Each c As Control In panel.Controls.Cast(Of Control).Skip(keep).ToArray()
