@@ -54,9 +54,6 @@ Namespace C1.Win.C1Win7Pack
         Public Event ButtonClick As EventHandler(Of TaskDialogButtonClickEventArgs)
         Public Event Initialized As EventHandler
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(container As System.ComponentModel.IContainer)
             container.Add(Me)
         End Sub
@@ -154,35 +151,18 @@ Namespace C1.Win.C1Win7Pack
     End Class
 
     Public Class ThumbButton
-        Friend Owner As C1TaskbarButton
         Public Property Name As String
         Public Property ToolTip As String
         Public Property Enabled As Boolean = True
-
-        ' What the taskbar does when the user clicks this thumbnail button.
-        Public Sub PerformClick()
-            If Enabled AndAlso Owner IsNot Nothing Then Owner.OnThumbButtonClick(Me)
-        End Sub
     End Class
 
     Public Class ThumbButtonCollection
         Inherits System.Collections.ObjectModel.Collection(Of ThumbButton)
-        Private ReadOnly _owner As C1TaskbarButton
-        Friend Sub New(owner As C1TaskbarButton)
-            _owner = owner
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As ThumbButton)
-            item.Owner = _owner
-            MyBase.InsertItem(index, item)
-        End Sub
     End Class
 
     Public Class TaskbarThumbnail
         Public Property Tooltip As String
-        Public ReadOnly Property Buttons As ThumbButtonCollection
-        Friend Sub New(owner As C1TaskbarButton)
-            Buttons = New ThumbButtonCollection(owner)
-        End Sub
+        Public ReadOnly Property Buttons As New ThumbButtonCollection
     End Class
 
     Public Class ThumbButtonEventArgs
@@ -198,25 +178,16 @@ Namespace C1.Win.C1Win7Pack
 
         Public Event ThumbButtonClick As EventHandler(Of ThumbButtonEventArgs)
 
-        Public Sub New()
-            Thumbnail = New TaskbarThumbnail(Me)
-        End Sub
-
         Public Sub New(container As System.ComponentModel.IContainer)
-            Me.New()
             container.Add(Me)
         End Sub
 
         Public Property ContainerForm As Form
         Public ReadOnly Property JumpList As New TaskbarJumpList
-        Public ReadOnly Property Thumbnail As TaskbarThumbnail
+        Public ReadOnly Property Thumbnail As New TaskbarThumbnail
         Public Property OverlayAccessibilityText As String
         Public Property OverlayIcon As Icon
         Public Property WindowAppID As String
-
-        Friend Sub OnThumbButtonClick(button As ThumbButton)
-            RaiseEvent ThumbButtonClick(Me, New ThumbButtonEventArgs(button))
-        End Sub
     End Class
 
 End Namespace

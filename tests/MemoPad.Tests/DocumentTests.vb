@@ -94,7 +94,7 @@ Public Class DocumentTests
                    TypeText("unsaved")
                    ' The taskbar's New button asks the same question as the ribbon's.
                    Answer("Cancel")
-                   F.C1TaskbarButton1.Thumbnail.Buttons.Single(Function(b) b.Name = "New Document").PerformClick()
+                   Ui.Invoke(F, "C1TaskbarButton1_ThumbButtonClick", F.C1TaskbarButton1, New C1.Win.C1Win7Pack.ThumbButtonEventArgs(F.C1TaskbarButton1.Thumbnail.Buttons.Single(Function(b) b.Name = "New Document")))
                    AllAnswered()
                    Assert.Equal("Do you want to save changes to Untitled?", F.C1TaskDialog1.MainInstruction)
                    Assert.Equal("unsaved", F.RichEditControl.Document.Text)

@@ -5,7 +5,7 @@ Public Class MenuTests
         Ui.Run(Sub()
                    StartMemoPad()
                    Dim Ribbon = Forms.Form1.RibbonControl1
-                   Dim AppButton As Button = Ribbon.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).OfType(Of Button)().First(Function(b) b.Text = Ribbon.ApplicationButtonText)
+                   Dim AppButton As Button = Ribbon.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).OfType(Of Button)().First(Function(b) b.Text = "File")
                    Dim Menu As Panel = Forms.BackstageControl.Panel2
                    Dim Screens = {"Export:Export", "Document wizard:DocumentWizzard", "Jotter:Jotter", "Add-ons:Addons", "Metro background:FetchImage",
                                   "Themes:Themes", "Options:Options", "Manage licence:Manage_License", "Licence:Settings", "Link account:LinkAccount",

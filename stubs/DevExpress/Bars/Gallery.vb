@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress XtraBars galleries (vendor library not served by any registry): gallery items drawn as
-' tiles (their image, or their text through the custom-draw events) that raise GalleryItemClick when clicked.
+' tiles (their image, or their caption) that raise GalleryItemClick when clicked.
 
 Namespace DevExpress.XtraBars
 
@@ -22,11 +22,6 @@ Namespace DevExpress.XtraBars
         Friend Sub RaiseGalleryItemClick(e As Ribbon.GalleryItemClickEventArgs)
             RaiseEvent GalleryItemClick(Me, e)
         End Sub
-
-        Friend Sub RaiseCustomDraw(e As Ribbon.GalleryItemCustomDrawEventArgs)
-            RaiseEvent GalleryCustomDrawItemText(Me, e)
-            If Not e.Handled Then RaiseEvent CustomDrawItemText(Me, e)
-        End Sub
     End Class
 
 End Namespace
@@ -38,10 +33,9 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Class GalleryItemClickEventArgs
         Inherits EventArgs
-        Public ReadOnly Property Gallery As Gallery.BaseGallery
         Public ReadOnly Property Item As GalleryItem
-        Public Sub New(gallery As Gallery.BaseGallery, item As GalleryItem)
-            Me.Gallery = gallery : Me.Item = item
+        Public Sub New(item As GalleryItem)
+            Me.Item = item
         End Sub
     End Class
 
@@ -50,12 +44,8 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property Cache As Utils.GraphicsCache
         Public ReadOnly Property Item As GalleryItem
         Public ReadOnly Property ItemInfo As Object
-        Public ReadOnly Property Bounds As Rectangle
         ''' <summary>Set by a handler that drew the text itself.</summary>
         Public Property Handled As Boolean
-        Public Sub New(cache As Utils.GraphicsCache, info As ViewInfo.GalleryItemViewInfo)
-            Me.Cache = cache : Item = info.Item : ItemInfo = info : Bounds = info.Bounds
-        End Sub
     End Class
 
     Public Class GalleryItem
@@ -96,22 +86,12 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property Items As New List(Of GalleryItem)
     End Class
 
-    ''' <summary>A control showing a gallery's items as tiles.</summary>
     Public Class GalleryControl
         Inherits Control
-        Public ReadOnly Property Gallery As New Gallery.GalleryControlGallery
-
-        Protected Overrides Sub OnHandleCreated(e As EventArgs)
-            MyBase.OnHandleCreated(e)
-            Dim p As FlowLayoutPanel = Gallery.CreatePanel()
-            p.Dock = DockStyle.Fill
-            Controls.Add(p)
-        End Sub
     End Class
 
     Public Class GalleryControlClient
         Inherits Control
-        Public Property GalleryControl As GalleryControl
     End Class
 
 End Namespace
@@ -121,8 +101,6 @@ Namespace DevExpress.XtraBars.Ribbon.Gallery
     Public Class BaseGallery
         Private ReadOnly panels As New List(Of FlowLayoutPanel)
         Public ReadOnly Property Groups As New List(Of GalleryItemGroup)
-        ''' <summary>Whether tiles show the item text (through the custom-draw events) under the image.</summary>
-        Public Property ShowItemText As Boolean
 
         Public Function GetAllItems() As List(Of GalleryItem)
             Return Groups.SelectMany(Function(g) g.Items).ToList()
@@ -150,8 +128,6 @@ Namespace DevExpress.XtraBars.Ribbon.Gallery
 
         Friend Overridable Sub OnItemClick(item As GalleryItem)
         End Sub
-        Friend Overridable Sub OnCustomDraw(e As Ribbon.GalleryItemCustomDrawEventArgs)
-        End Sub
     End Class
 
     Public Class InRibbonGallery
@@ -161,18 +137,11 @@ Namespace DevExpress.XtraBars.Ribbon.Gallery
             Me.owner = owner
         End Sub
         Friend Overrides Sub OnItemClick(item As GalleryItem)
-            owner.RaiseGalleryItemClick(New GalleryItemClickEventArgs(Me, item))
-        End Sub
-        Friend Overrides Sub OnCustomDraw(e As Ribbon.GalleryItemCustomDrawEventArgs)
-            owner.RaiseCustomDraw(e)
+            owner.RaiseGalleryItemClick(New GalleryItemClickEventArgs(item))
         End Sub
     End Class
 
-    Public Class GalleryControlGallery
-        Inherits BaseGallery
-    End Class
-
-    ''' <summary>One item of a gallery: its image, its text when the gallery shows item text; a frame when checked.</summary>
+    ''' <summary>One item of a gallery: its image, else its caption; a frame when checked.</summary>
     Friend Class GalleryTile
         Inherits Control
         Friend ReadOnly Item As GalleryItem
@@ -188,7 +157,7 @@ Namespace DevExpress.XtraBars.Ribbon.Gallery
 
         Private Sub OnItemChanged(sender As Object, e As EventArgs)
             Dim imageSize As Size = If(Item.Image?.Size, New Size(64, 20))
-            Size = New Size(Math.Max(imageSize.Width, 64) + 8, imageSize.Height + 8 + If(gallery.ShowItemText, 32, 0))
+            Size = New Size(Math.Max(imageSize.Width, 64) + 8, imageSize.Height + 8)
             Invalidate()
         End Sub
 
@@ -196,20 +165,9 @@ Namespace DevExpress.XtraBars.Ribbon.Gallery
             Dim g As Graphics = e.Graphics
             g.Clear(If(Item.Checked, Color.FromArgb(255, 232, 166), SystemColors.Window))
             If Item.Checked Then g.DrawRectangle(Pens.DarkOrange, 0, 0, Width - 1, Height - 1)
-            Dim top As Integer = 4
             If Item.Image IsNot Nothing Then
                 g.DrawImage(Item.Image, (Width - Item.Image.Width) \ 2, 4, Item.Image.Width, Item.Image.Height)
-                top += Item.Image.Height
-            End If
-            Dim info As New ViewInfo.GalleryItemViewInfo(Item, ClientRectangle, New Rectangle(4, top, Width - 8, 16), New Rectangle(4, top + 16, Width - 8, 16))
-            If gallery.ShowItemText Then
-                Dim args As New GalleryItemCustomDrawEventArgs(New Utils.GraphicsCache(g), info)
-                gallery.OnCustomDraw(args)
-                If Not args.Handled Then
-                    info.PaintAppearance.ItemCaptionAppearance.Normal.DrawString(args.Cache, Item.Caption, info.CaptionBounds)
-                    info.PaintAppearance.ItemDescriptionAppearance.Normal.DrawString(args.Cache, Item.Description, info.DescriptionBounds)
-                End If
-            ElseIf Item.Image Is Nothing Then
+            Else
                 TextRenderer.DrawText(g, Item.Caption, Font, ClientRectangle, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
             End If
         End Sub
@@ -234,16 +192,11 @@ Namespace DevExpress.XtraBars.Ribbon.ViewInfo
         Public ReadOnly Property ItemDescriptionAppearance As New Utils.StateAppearances
     End Class
 
-    ''' <summary>Where a gallery tile draws its item.</summary>
+    ''' <summary>What a custom-draw handler reads; the tiles draw their captions themselves and raise no custom draw.</summary>
     Public Class GalleryItemViewInfo
-        Public ReadOnly Property Item As GalleryItem
-        Public ReadOnly Property Bounds As Rectangle
         Public ReadOnly Property CaptionBounds As Rectangle
         Public ReadOnly Property DescriptionBounds As Rectangle
         Public ReadOnly Property PaintAppearance As New GalleryItemPaintAppearance
-        Friend Sub New(item As GalleryItem, bounds As Rectangle, captionBounds As Rectangle, descriptionBounds As Rectangle)
-            Me.Item = item : Me.Bounds = bounds : Me.CaptionBounds = captionBounds : Me.DescriptionBounds = descriptionBounds
-        End Sub
     End Class
 
 End Namespace

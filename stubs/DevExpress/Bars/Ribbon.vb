@@ -8,7 +8,6 @@ Namespace DevExpress.XtraBars.Ribbon
         [Default]
         Office2007
         Office2010
-        Office2013
     End Enum
 
     Public Enum RibbonQuickAccessToolbarLocation
@@ -29,7 +28,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Private fVisible As Boolean = True
         Friend Ribbon As RibbonControl
         Public Property Name As String
-        Public Property Text As String = BarItem.CommandCaption(Me)
+        Public Property Text As String = ""
         Public ReadOnly Property Groups As New List(Of RibbonPageGroup)
 
         ''' <summary>A hidden page has no tab.</summary>
@@ -46,7 +45,7 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Class RibbonPageGroup
         Inherits ComponentModel.Component
         Public Property Name As String
-        Public Property Text As String = BarItem.CommandCaption(Me)
+        Public Property Text As String = ""
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection
     End Class
 
@@ -54,7 +53,7 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Class RibbonPageCategory
         Inherits ComponentModel.Component
         Public Property Name As String
-        Public Property Text As String = BarItem.CommandCaption(Me)
+        Public Property Text As String = ""
         Public Property Visible As Boolean = True
         Public ReadOnly Property Pages As New List(Of RibbonPage)
     End Class
@@ -112,7 +111,7 @@ Namespace DevExpress.XtraBars.Ribbon
             For Each c As Control In Controls.Cast(Of Control).ToArray()
                 c.Dispose()
             Next
-            BarItem.AddViews(Controls, ItemLinks, False)
+            BarItem.AddViews(Controls, ItemLinks)
         End Sub
     End Class
 
@@ -128,15 +127,13 @@ Namespace DevExpress.XtraBars.Ribbon
         Private ReadOnly content As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 126, .WrapContents = False, .AutoScroll = True}
         Private ReadOnly appButton As New Button With {.Text = "File", .AutoSize = True, .FlatStyle = FlatStyle.Flat}
         Private initializing As Boolean, builtPage As RibbonPage, fSelected As RibbonPage
-        Private fStyle As RibbonControlStyle, fLocation As RibbonQuickAccessToolbarLocation, fIcon As Bitmap, fAppText As String = "File"
+        Private fStyle As RibbonControlStyle, fLocation As RibbonQuickAccessToolbarLocation, fIcon As Bitmap
         Private partsHeight As Integer
         Private shown As Control, shownParent As Control, shownDock As DockStyle, shownBounds As Rectangle
-        Public Event ItemClick As ItemClickEventHandler
         Public Event ApplicationButtonClick As EventHandler
         Public ReadOnly Property Items As New List(Of BarItem)
         Public ReadOnly Property Pages As New List(Of RibbonPage)
         Public ReadOnly Property PageCategories As New List(Of RibbonPageCategory)
-        Public ReadOnly Property RepositoryItems As New List(Of XtraEditors.Repository.RepositoryItem)
         Public ReadOnly Property Toolbar As RibbonQuickAccessToolbar
         Public Property StatusBar As RibbonStatusBar
         ''' <summary>The control shown by ShowApplicationButtonContentControl (the application menu).</summary>
@@ -157,14 +154,6 @@ Namespace DevExpress.XtraBars.Ribbon
             End Get
             Set(value As RibbonControlStyle)
                 fStyle = value : ShowApplicationButton()
-            End Set
-        End Property
-        Public Property ApplicationButtonText As String
-            Get
-                Return fAppText
-            End Get
-            Set(value As String)
-                fAppText = value : ShowApplicationButton()
             End Set
         End Property
         Public Property ApplicationIcon As Bitmap
@@ -198,10 +187,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Private Function VisiblePages() As List(Of RibbonPage)
             Return Pages.Where(Function(p) p.Visible).Concat(PageCategories.Where(Function(c) c.Visible).SelectMany(Function(c) c.Pages.Where(Function(p) p.Visible))).ToList()
         End Function
-
-        Friend Sub RaiseItemClick(e As ItemClickEventArgs)
-            RaiseEvent ItemClick(Me, e)
-        End Sub
 
         Private Sub OnApplicationButton(sender As Object, e As EventArgs)
             If shown IsNot Nothing Then
@@ -238,7 +223,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Private Sub ShowApplicationButton()
             appButton.Image = If(fStyle = RibbonControlStyle.Office2007, fIcon, Nothing)
-            appButton.Text = If(appButton.Image Is Nothing, fAppText, "")
+            appButton.Text = If(appButton.Image Is Nothing, "File", "")
         End Sub
 
         Private Sub ArrangeParts()
@@ -261,9 +246,6 @@ Namespace DevExpress.XtraBars.Ribbon
         ''' <summary>Builds the tabs, and the groups of the selected page when it changed or all is set.</summary>
         Friend Sub BuildView(all As Boolean)
             If initializing OrElse Not IsHandleCreated Then Return
-            For Each item As BarItem In Items
-                item.Ribbon = Me
-            Next
             For Each p As RibbonPage In Pages.Concat(PageCategories.SelectMany(Function(c) c.Pages))
                 p.Ribbon = Me
             Next
@@ -284,7 +266,7 @@ Namespace DevExpress.XtraBars.Ribbon
             Next
             If all Then
                 Clear(quickBar, 0)
-                BarItem.AddViews(quickBar.Controls, Toolbar.ItemLinks, False)
+                BarItem.AddViews(quickBar.Controls, Toolbar.ItemLinks)
             End If
             If all OrElse selected IsNot builtPage Then
                 builtPage = selected
@@ -292,7 +274,7 @@ Namespace DevExpress.XtraBars.Ribbon
                 For Each g As RibbonPageGroup In If(selected?.Groups, New List(Of RibbonPageGroup))
                     Dim box As New GroupBox With {.Text = g.Text, .Margin = New Padding(2)}
                     Dim views As New List(Of Object)
-                    BarItem.AddViews(views, g.ItemLinks, False)
+                    BarItem.AddViews(views, g.ItemLinks)
                     ' The items fill columns of up to 80 pixels, as on a ribbon.
                     Dim x As Integer = 6, y As Integer = 18, columnWidth As Integer = 0
                     For Each c As Control In views

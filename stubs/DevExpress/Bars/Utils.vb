@@ -14,7 +14,6 @@ Namespace DevExpress.Utils
         [Default]
         Top
         Center
-        Bottom
     End Enum
 
     Public Enum WordWrap
@@ -25,8 +24,6 @@ Namespace DevExpress.Utils
 
     Public Enum ToolTipIconType
         None
-        Information
-        Warning
         [Error]
     End Enum
 
@@ -46,7 +43,7 @@ Namespace DevExpress.Utils
         Friend ReadOnly Property ContentAlignment As ContentAlignment
             Get
                 Dim col As Integer = If(HAlignment = HorzAlignment.Center, 1, If(HAlignment = HorzAlignment.Far, 2, 0))
-                Dim row As Integer = If(VAlignment = VertAlignment.Center, 1, If(VAlignment = VertAlignment.Bottom, 2, 0))
+                Dim row As Integer = If(VAlignment = VertAlignment.Center, 1, 0)
                 Return CType(1 << (row * 4 + col), ContentAlignment)
             End Get
         End Property
@@ -162,8 +159,6 @@ Namespace DevExpress.Utils
         Inherits ComponentModel.Component
         Friend ReadOnly Tip As New ToolTip
 
-        Public Sub New()
-        End Sub
         Public Sub New(container As ComponentModel.IContainer)
             container?.Add(Me)
         End Sub
@@ -179,19 +174,11 @@ Namespace DevExpress.Utils
     Public Class ImageCollectionStreamer
     End Class
 
-    ''' <summary>Images by index with names; naming an index not filled yet makes room for it.</summary>
+    ''' <summary>The collection's images; the key names set are not kept, as nothing reads them.</summary>
     Public Class ImageCollectionImages
         Inherits List(Of Image)
-        Friend ReadOnly Keys As New List(Of String)
 
         Public Sub SetKeyName(index As Integer, name As String)
-            While Count <= index
-                Add(Nothing)
-            End While
-            While Keys.Count <= index
-                Keys.Add("")
-            End While
-            Keys(index) = name
         End Sub
     End Class
 
@@ -202,8 +189,6 @@ Namespace DevExpress.Utils
         Public Property ImageSize As Size = New Size(16, 16)
         Public Property ImageStream As ImageCollectionStreamer
 
-        Public Sub New()
-        End Sub
         Public Sub New(container As ComponentModel.IContainer)
             container?.Add(Me)
         End Sub
@@ -218,9 +203,6 @@ Namespace DevExpress.Utils
     ''' namespace would hide System.Drawing from files importing DevExpress.Utils, e.g. Drawing.Printing.PaperKind.)</summary>
     Public Class GraphicsCache
         Public ReadOnly Property Graphics As Graphics
-        Public Sub New(g As Graphics)
-            Graphics = g
-        End Sub
     End Class
 
     Public Class ResourceImageHelper

@@ -23,8 +23,6 @@ Namespace DevExpress.LookAndFeel
         Inherits System.ComponentModel.Component
         Public ReadOnly Property LookAndFeel As UserLookAndFeel = UserLookAndFeel.Default
 
-        Public Sub New()
-        End Sub
         Public Sub New(container As System.ComponentModel.IContainer)
             container?.Add(Me)
         End Sub
@@ -34,14 +32,10 @@ End Namespace
 
 Namespace DevExpress.Skins
     Public Class SkinManager
-        Public Shared Property AllowFormSkins As Boolean
-
         Public Shared Sub EnableFormSkins()
-            AllowFormSkins = True
         End Sub
 
         Public Shared Sub DisableFormSkins()
-            AllowFormSkins = False
         End Sub
     End Class
 End Namespace
@@ -69,21 +63,10 @@ Namespace DevExpress.XtraSpellChecker
         Inherits System.ComponentModel.Component
         Public Event UnhandledException As EventHandler(Of SpellCheckerUnhandledExceptionEventArgs)
         Public Event BeforeCheck As EventHandler(Of BeforeCheckEventArgs)
-
-        Public Sub New()
-        End Sub
-        Public Sub New(container As System.ComponentModel.IContainer)
-            container?.Add(Me)
-        End Sub
     End Class
 
     Public Class SharedDictionaryStorage
         Inherits System.ComponentModel.Component
-        Public Sub New()
-        End Sub
-        Public Sub New(container As System.ComponentModel.IContainer)
-            container?.Add(Me)
-        End Sub
     End Class
 
 End Namespace

@@ -40,17 +40,13 @@ Namespace DevExpress.XtraEditors
         ScrollButtons
     End Enum
 
-    ''' <summary>A list that tells its owner when it changes.</summary>
+    ''' <summary>A list that tells its owner when an item is added.</summary>
     Public Class TileList(Of T)
         Inherits System.Collections.ObjectModel.Collection(Of T)
         Friend Changed As Action
 
         Protected Overrides Sub InsertItem(index As Integer, item As T)
             MyBase.InsertItem(index, item)
-            Changed?.Invoke()
-        End Sub
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
             Changed?.Invoke()
         End Sub
     End Class
@@ -61,7 +57,6 @@ Namespace DevExpress.XtraEditors
 
     Public Class TileItemEventArgs
         Inherits EventArgs
-        Public Property Item As TileItem
     End Class
 
     Public Class TileItemElement
@@ -179,7 +174,7 @@ Namespace DevExpress.XtraEditors
                 If fButton Is Nothing Then
                     fButton = New Button With {.FlatStyle = FlatStyle.Flat, .BackColor = Color.SteelBlue, .ForeColor = Color.White, .TextImageRelation = TextImageRelation.ImageAboveText,
                         .BackgroundImageLayout = ImageLayout.Zoom}
-                    AddHandler fButton.Click, Sub() RaiseEvent ItemClick(Me, New TileItemEventArgs With {.Item = Me})
+                    AddHandler fButton.Click, Sub() RaiseEvent ItemClick(Me, New TileItemEventArgs)
                 End If
                 Return fButton
             End Get

@@ -14,11 +14,10 @@ Namespace DevExpress.XtraWizard
     Public Class WizardCommandButtonClickEventArgs
         Inherits EventArgs
         Public Property Page As BaseWizardPage
-        Public Property Handled As Boolean
     End Class
 
     ''' <summary>
-    ''' Next goes to the next page of Pages (on the last page it is Finish) unless NextClick is handled; whenever
+    ''' Next goes to the next page of Pages (on the last page it is Finish) unless a NextClick handler moved on; whenever
     ''' the selection moves forward, the page left raises PageCommit after the switch. Finish and Cancel close
     ''' the form when it is shown modally and the event is not cancelled.
     ''' </summary>
@@ -115,7 +114,7 @@ Namespace DevExpress.XtraWizard
             End If
             Dim e As New WizardCommandButtonClickEventArgs With {.Page = fSelected}
             RaiseEvent NextClick(Me, e)
-            If Not e.Handled AndAlso e.Page Is fSelected Then SelectedPageIndex += 1
+            If e.Page Is fSelected Then SelectedPageIndex += 1
         End Sub
 
         Private Sub GoBack()

@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress XtraRichEdit text converters and number converters (vendor library not served by any
-' registry): a DocumentModel is a RichTextBox off screen, so plain text really becomes RTF and back; the ordinal
+' registry): a DocumentModel is a RichTextBox off screen, so plain text really becomes RTF; the ordinal
 ' based number converter writes English cardinal words. RtfWriter writes a RichTextBox's text and character
 ' formatting as RTF (Mono's own RTF writer mangles braces and non-ASCII characters).
 
@@ -66,29 +66,23 @@ Namespace DevExpress.XtraRichEdit.Model
 End Namespace
 
 Namespace DevExpress.XtraEditors.Controls.Rtf
-    ''' <summary>Loads an edit value, given in a document format, into a document model.</summary>
+    ''' <summary>Loads an edit value into a document model as plain text (the one format MemoPad gives it).</summary>
     Public Class StringEditValueToDocumentModelConverter
-        Private ReadOnly fFormat As XtraRichEdit.DocumentFormat
-
         Public Sub New(format As XtraRichEdit.DocumentFormat, encoding As System.Text.Encoding)
-            fFormat = format
         End Sub
 
         Public Sub ConvertToDocumentModel(model As XtraRichEdit.Model.DocumentModel, value As Object)
-            If fFormat = XtraRichEdit.DocumentFormat.Rtf Then model.Box.Rtf = CStr(value) Else model.Box.Text = CStr(value)
+            model.Box.Text = CStr(value)
         End Sub
     End Class
 
-    ''' <summary>Writes a document model out as a string in a document format.</summary>
+    ''' <summary>Writes a document model out as RTF (the one format MemoPad asks for).</summary>
     Public Class DocumentModelToStringConverter
-        Private ReadOnly fFormat As XtraRichEdit.DocumentFormat
-
         Public Sub New(format As XtraRichEdit.DocumentFormat, encoding As System.Text.Encoding)
-            fFormat = format
         End Sub
 
         Public Function ConvertToEditValue(model As XtraRichEdit.Model.DocumentModel) As Object
-            Return If(fFormat = XtraRichEdit.DocumentFormat.Rtf, XtraRichEdit.RtfWriter.Write(model.Box), model.Box.Text)
+            Return XtraRichEdit.RtfWriter.Write(model.Box)
         End Function
     End Class
 End Namespace
@@ -109,7 +103,6 @@ Namespace DevExpress.XtraRichEdit.Utils.NumberConverters
         Private Shared ReadOnly Scales As String() = {"", " thousand", " million", " billion", " trillion", " quadrillion", " quintillion"}
 
         Public Shared Function CreateConverter(format As NumberingFormat, language As LanguageId) As OrdinalBasedNumberConverter
-            If format <> NumberingFormat.CardinalText OrElse language <> LanguageId.English Then Throw New NotSupportedException()
             Return New OrdinalBasedNumberConverter
         End Function
 

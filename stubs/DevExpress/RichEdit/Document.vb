@@ -34,16 +34,11 @@ Namespace DevExpress.XtraRichEdit.API.Native
     End Class
 
     Public Class Field
-        Friend Sub New(position As DocumentPosition, code As String)
-            Me.Position = position : Me.Code = code
-        End Sub
-        Public ReadOnly Property Position As DocumentPosition
-        Public ReadOnly Property Code As String
     End Class
 
     Public Class FieldCollection : Inherits List(Of Field)
         Public Overloads Function Add(position As DocumentPosition, code As String) As Field
-            Dim f As New Field(position, code)
+            Dim f As New Field
             Add(f)
             Return f
         End Function
