@@ -1,11 +1,4 @@
+' No user reaches this form (ActivateMemoPad hides the Help button that opens it; the other callers have no Handles), so it stays empty.
 Public Class PasteKeyDirect
-
-    ''' <summary>
-    ''' Puts the pasted name and key into the activation page; Next there checks them as usual.
-    ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ActivateMemoPad.TextEdit2.Text = TextBox1.Text.Trim
-        ActivateMemoPad.TextEdit1.Text = TextBox2.Text.Trim
-        Me.Close()
-    End Sub
+    Inherits System.Windows.Forms.Form
 End Class
