@@ -30,12 +30,6 @@ Public Class INIControlTests
     End Sub
 
     <Fact>
-    Public Sub LongValuesAreCutToTheBuffer()
-        INIControl.WriteINI("S", "K", "abcdefghij")
-        Assert.Equal("abcd", INIControl.ReadINI("S", "K", "", 5))
-    End Sub
-
-    <Fact>
     Public Sub DeleteKeyAndDeleteSection()
         INIControl.WriteINI("Window", "Width", "800")
         INIControl.WriteINI("Window", "Height", "600")

@@ -58,7 +58,8 @@ Public Class LicenceTests
                 Try
                     NextButton.PerformClick()
                     Assert.Same(a.WizardPage1, a.WizardControl1.SelectedPage)
-                    Dim Typed(,) = {{Name, ""}, {"", Serial}, {Name, Serial}, {"", Serial}, {Name, Serial}, {Name, ""}, {Name, Serial}}
+                    ' One step a path of each field's handler: other field empty, Next on, Next off.
+                    Dim Typed(,) = {{Name, ""}, {"", Serial}, {Name, Serial}, {"", Serial}, {Name, ""}, {Name, Serial}}
                     For i = 0 To Typed.GetLength(0) - 1
                         a.TextEdit2.Text = Typed(i, 0)
                         a.TextEdit1.Text = Typed(i, 1)
@@ -72,7 +73,7 @@ Public Class LicenceTests
             End Sub)
             ClickMenu(Forms.BackstageControl.btnLicence)
             Done()
-            Assert.Equal({False, False, True, False, True, False, True}, Enabled)
+            Assert.Equal({False, False, True, False, False, True}, Enabled)
             Assert.Equal({"Your license might be incorrect, please try again or check your name or serial."}, Messages)
             Assert.False(Settings.Activated)
         End Sub)
