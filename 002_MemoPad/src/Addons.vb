@@ -75,7 +75,7 @@ addonarea:  If My.Computer.FileSystem.DirectoryExists(Application.StartupPath + 
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Try
-            System.Diagnostics.Process.Start("http://www.notepad-vendor.example/memopad/addons")
+            WebAddress.Open("http://www.notepad-vendor.example/memopad/addons")
         Catch ex As Exception
         End Try
 
@@ -91,7 +91,7 @@ addonarea:  If My.Computer.FileSystem.DirectoryExists(Application.StartupPath + 
                 AboutAddon.ShowDialog()
             Else
                 If My.Computer.FileSystem.FileExists(Application.StartupPath.ToString + "\Addons\" + Me.ListBoxControl1.SelectedItem.ToString + ".txt") = True Then
-                    AboutAddon.RichTextBox1.LoadFile(Application.StartupPath.ToString + "\Addons\" + Me.ListBoxControl1.SelectedItem.ToString + ".txt")
+                    AboutAddon.RichTextBox1.LoadFile(Application.StartupPath.ToString + "\Addons\" + Me.ListBoxControl1.SelectedItem.ToString + ".txt", RichTextBoxStreamType.PlainText)
                     AboutAddon.ShowDialog()
                 Else
                     AboutAddon.RichTextBox1.Text = "No Information is available for the selected addon."

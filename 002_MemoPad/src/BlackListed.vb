@@ -5,7 +5,7 @@ Public Class BlackListed
         Try
             ' If the browser cannot be started, the error is shown as a message and the dialog
             ' stays open.
-            Process.Start("http://www.Talvivex.co.uk/activatememopad")
+            WebAddress.Open("http://www.Talvivex.co.uk/activatememopad")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Info")
         End Try
@@ -22,7 +22,7 @@ Public Class BlackListed
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton3.Click
 
         Try
-            Process.Start("http://www.Talvivex.co.uk/")
+            WebAddress.Open("http://www.Talvivex.co.uk/")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Info")
         End Try

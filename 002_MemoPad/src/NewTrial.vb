@@ -92,7 +92,7 @@ Public Class NewTrial
 
     Private Sub CommandLink4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandLink4.Click
         Try
-            Process.Start("http://www.talvivex.co.uk/welcome.php")
+            WebAddress.Open("http://www.talvivex.co.uk/welcome.php")
         Catch ex As Exception
 
         End Try

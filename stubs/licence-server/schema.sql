@@ -18,3 +18,15 @@ CREATE TABLE IF NOT EXISTS Users (
 CREATE OR REPLACE USER 'talvivex'@'127.0.0.1' IDENTIFIED VIA mysql_native_password USING PASSWORD('YOUR_DB_PASSWORD');
 CREATE OR REPLACE USER 'talvivex'@'localhost' IDENTIFIED VIA mysql_native_password USING PASSWORD('YOUR_DB_PASSWORD');
 GRANT SELECT, UPDATE ON klumbupremium.* TO 'talvivex'@'127.0.0.1', 'talvivex'@'localhost';
+
+-- The first commit's placeholder account of Manage_License's check (MemoPadSerial in <database>) and
+-- DownloadUpdate's points update (Users in <db-name>): the same tables, the same empty licence table.
+CREATE DATABASE IF NOT EXISTS `<database>`;
+CREATE TABLE IF NOT EXISTS `<database>`.MemoPadSerial LIKE MemoPadSerial;
+DELETE FROM `<database>`.MemoPadSerial;
+CREATE DATABASE IF NOT EXISTS `<db-name>`;
+CREATE TABLE IF NOT EXISTS `<db-name>`.Users LIKE Users;
+CREATE OR REPLACE USER '<db-user>'@'127.0.0.1' IDENTIFIED VIA mysql_native_password USING PASSWORD('<db-password>');
+CREATE OR REPLACE USER '<db-user>'@'localhost' IDENTIFIED VIA mysql_native_password USING PASSWORD('<db-password>');
+GRANT SELECT ON `<database>`.* TO '<db-user>'@'127.0.0.1', '<db-user>'@'localhost';
+GRANT SELECT, UPDATE ON `<db-name>`.* TO '<db-user>'@'127.0.0.1', '<db-user>'@'localhost';

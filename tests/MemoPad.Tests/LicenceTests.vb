@@ -78,10 +78,11 @@ Public Class LicenceTests
         End Sub)
     End Sub
 
-    ' Job 28: not activated, Manage licence's check and remove answer with their messages; the trial
-    ' dialog's offline activation wants both fields, then stores the key in the registry.
+    ' Job 28: activated, Manage licence's check is refused by the licence server as not genuine, which
+    ' removes the activation; then its check and remove answer not activated; the trial dialog's offline
+    ' activation wants both fields, then stores the key in the registry.
     <Fact>
-    Public Sub OfflineKeyIsStoredAndManageLicenceAnswersNotActivated()
+    Public Sub ManageLicenceCheckIsRefusedAndOfflineKeyIsStored()
         Ui.Run(Sub()
             StartMemoPad()
             Messages.Clear()
@@ -89,9 +90,11 @@ Public Class LicenceTests
             Dim Hive = Microsoft.Win32.Registry.CurrentUser
             Dim Before = Names.Select(Function(n) Hive.GetValue(n)).ToArray()
             Dim Stored As Object() = Nothing
+            Settings.Activated = True : Settings.FullName = Name : Settings.Serial = Serial
             Try
                 Answer(Of Manage_License)(Sub(m)
                     Dim Click As New DevExpress.XtraEditors.TileItemEventArgs
+                    Ui.Invoke(m, "TileItem4_ItemClick", m.TileItem4, Click)
                     Ui.Invoke(m, "tiSettings_ItemClick", Nothing, Click)
                     Ui.Invoke(m, "TileItem1_ItemClick", m.TileItem1, Click)
                     Ui.Invoke(m, "TileItem4_ItemClick", m.TileItem4, Click)
@@ -111,15 +114,19 @@ Public Class LicenceTests
                 Forms.NewTrial = Nothing
                 Done()
             Finally
+                Settings.Activated = False
                 For i = 0 To Names.Length - 1
                     If Before(i) Is Nothing Then Hive.DeleteValue(Names(i), False) Else Hive.SetValue(Names(i), Before(i))
                 Next
             End Try
-            Assert.Equal({"There is no license to check, MemoPad is not activated so no license check can be started.",
+            Assert.Equal({"MemoPad is already activated, a license check will now be performed.",
+                          "You're license is not genuine, please re-activate MemoPad and try again.",
+                          "There is no license to check, MemoPad is not activated so no license check can be started.",
                           "There is no license to remove. Action aborted!", "Please type a genuine key and license name.",
                           "When a internet connection is available, MemoPad will try and activate your key on startup."}, Messages)
             Assert.Equal(New Object() {Serial, Name}, Stored)
             Assert.False(Settings.Activated)
+            Assert.Equal("", Settings.Serial)
         End Sub)
     End Sub
 End Class

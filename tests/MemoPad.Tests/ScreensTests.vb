@@ -104,7 +104,7 @@ Public Class ScreensTests
             ' A tiny script stands in for an add-on program: it only leaves a marker file.
             File.WriteAllText(Files(0), "#!/bin/sh" & vbLf & "echo started > '" & Marker & "'" & vbLf)
             Process.Start("chmod", "+x """ & Files(0) & """").WaitForExit()
-            File.WriteAllText(Files(1), "Says hello.")
+            File.WriteAllText(Files(1), "Says hello." & vbLf & "Twice.")
             File.WriteAllText(Files(2), "not a program")
             Ui.Run(Sub()
                        StartMemoPad()
@@ -124,7 +124,7 @@ Public Class ScreensTests
                                                     f.Close()
                                                 End Sub)
                        Ui.Invoke(Screen.LinkLabel2, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Screen.LinkLabel2.Links(0)))
-                       Assert.Equal("Says hello.", Info?.Trim())
+                       Assert.Equal({"Says hello.", "Twice."}, Info?.Trim().Split(vbLf))
                        Ui.Invoke(Screen.ListBoxControl1, "OnDoubleClick", EventArgs.Empty)
                        Dim Until As Date = Date.Now.AddSeconds(10)
                        Do While Not File.Exists(Marker) AndAlso Date.Now < Until

@@ -24,18 +24,14 @@ Public Class ToolsTests
     End Sub
 
     ''' <summary>
-    ''' Runs the action and gives the addresses a browser was started with. Mono 6.8's Process.Start(address) first
-    ''' runs the address itself as a program searched on PATH (its xdg-open fallback never starts anything), so each
-    ''' expected address is made such a program in a folder put first on PATH, which notes the address it was run as.
+    ''' Runs the action and gives the addresses a browser was started with: an xdg-open put first on PATH notes
+    ''' each argument it is given on a line of its own.
     ''' </summary>
     Private Function Started(ByVal Addresses As String(), ByVal Action As Action) As List(Of String)
         Dim Bin As String = Path.Combine(Folder, "browser"), Log As String = Path.Combine(Folder, "browser.log")
-        For Each Address As String In Addresses
-            Dim Program As String = Bin & "/" & Address
-            Directory.CreateDirectory(Program.Substring(0, Program.LastIndexOf("/")))
-            File.WriteAllText(Program, "#!/bin/sh" & vbLf & "printf '%s\n' ""$0"" >> '" & Log & "'" & vbLf)
-        Next
-        Process.Start(New ProcessStartInfo("chmod", "-R +x " & Bin) With {.UseShellExecute = False}).WaitForExit()
+        Directory.CreateDirectory(Bin)
+        File.WriteAllText(Bin & "/xdg-open", "#!/bin/sh" & vbLf & "printf '%s\n' ""$@"" >> '" & Log & "'" & vbLf)
+        Process.Start(New ProcessStartInfo("chmod", "+x " & Bin & "/xdg-open") With {.UseShellExecute = False}).WaitForExit()
         Dim OldPath As String = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", Bin & ":" & OldPath)
         Try
@@ -47,7 +43,7 @@ Public Class ToolsTests
         Do While (Not File.Exists(Log) OrElse File.ReadAllLines(Log).Length < Addresses.Length) AndAlso Date.Now < Until
             Pump()
         Loop
-        Return If(File.Exists(Log), File.ReadAllLines(Log).Select(Function(l) l.Substring(Bin.Length + 1)).ToList(), New List(Of String))
+        Return If(File.Exists(Log), File.ReadAllLines(Log).ToList(), New List(Of String))
     End Function
 
     <Fact>
