@@ -9,8 +9,13 @@ Public Class StartTests
             X.Store("Theme", "Blueprint")
             X.Start("")
             X.Click(X.WaitFor("^30 executions remaining$", "^Continue trial$"))
-            X.WaitFor("^MemoPad 12.0 - Untitled$")
+            Dim Editor As String = X.WaitFor("^MemoPad 12.0 - Untitled$")
             Assert.Equal("29", X.Setting("RunsLeft"))
+            ' After a ribbon tab click, the editor clicked into still takes the keys typed.
+            X.Click(X.WaitFor("^Insert$"))
+            X.Click(Editor, 400, 400)
+            X.Type("one two")
+            X.WaitFor("^Words: 2$")
             Assert.Equal("Office 2010 Blue", X.Setting("Theme"))
             ' The next start counts from there; Cancel ends the program.
             X.Start("")
@@ -119,8 +124,12 @@ Public Class StartTests
             Return Nothing
         End Function
 
-        Public Sub Click(ByVal Window As String)
-            Xdotool("mousemove --window " & Window & " 12 8 click 1")
+        Public Sub Click(ByVal Window As String, Optional ByVal X As Integer = 12, Optional ByVal Y As Integer = 8)
+            Xdotool("mousemove --window " & Window & " " & X & " " & Y & " click 1")
+        End Sub
+
+        Public Sub Type(ByVal Text As String)
+            Xdotool("type --delay 50 """ & Text & """")
         End Sub
 
         ''' <summary>

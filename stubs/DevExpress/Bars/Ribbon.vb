@@ -271,8 +271,9 @@ Namespace DevExpress.XtraBars.Ribbon
             Dim selected As RibbonPage = SelectedPage
             Clear(header, 1)
             For Each page As RibbonPage In VisiblePages()
-                Dim tab As New RadioButton With {.Appearance = Appearance.Button, .AutoCheck = False, .FlatStyle = FlatStyle.Flat,
-                    .Text = page.Text, .Checked = page Is selected, .TextAlign = ContentAlignment.MiddleCenter}
+                ' A tab is a label: as on the vendor's ribbon, clicking it leaves the focus where it was.
+                Dim tab As New Label With {.BorderStyle = BorderStyle.FixedSingle, .Text = page.Text, .TextAlign = ContentAlignment.MiddleCenter,
+                    .BackColor = If(page Is selected, SystemColors.ControlLightLight, SystemColors.Control)}
                 If page Is selected Then tab.Font = New Font(tab.Font, FontStyle.Bold)
                 tab.Size = New Size(TextRenderer.MeasureText(page.Text, tab.Font).Width + 16, 24)
                 Dim p As RibbonPage = page
@@ -312,6 +313,8 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Private Shared Sub Clear(panel As Control, keep As Integer)
+            ' Under Mono a form takes no more keys once its focused control is disposed: the ribbon takes the focus first.
+            If panel.ContainsFocus Then panel.Parent.Focus()
             For Each c As Control In panel.Controls.Cast(Of Control).Skip(keep).ToArray()
                 c.Dispose()
             Next
