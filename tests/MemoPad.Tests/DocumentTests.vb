@@ -130,7 +130,7 @@ Public Class DocumentTests
                    Answer(Doc)
                    F.BarButtonItem28.PerformClick()
                    AllAnswered()
-                   Assert.StartsWith("{\rtf", File.ReadAllText(Doc))
+                   Assert.StartsWith("{\rtf", Text.Encoding.ASCII.GetString(File.ReadAllBytes(Doc)))
                    Assert.False(F.RichEditControl.Modified)
                    TypeText(" second")
                    F.BarButtonItem5.PerformClick()
@@ -212,6 +212,11 @@ Public Class DocumentTests
                    Box.SelectedText = ""
                    Assert.Equal("Words: 0", F.BarButtonItem78.Caption)
                    Assert.Equal("Lines: 1", F.BarButtonItem79.Caption)
+                   ' An opened document shows its own counts.
+                   Dim Doc As String = Path.Combine(Folder, "counts.rtf")
+                   File.WriteAllText(Doc, "{\rtf1\ansi one two three \par four}")
+                   F.RichEditControl.LoadDocument(Doc)
+                   Assert.Equal({"Words: 4", "Lines: 2"}, {F.BarButtonItem78.Caption, F.BarButtonItem79.Caption})
                End Sub)
     End Sub
 
@@ -241,6 +246,10 @@ Public Class DocumentTests
                        Dim Expected = Function(t As Date) "twelve © Ada Lovelace " & Version & " %memopadlicense% " &
                            t.ToShortDateString() & " " & t.ToShortTimeString() & " © I like MemoPad "
                        Assert.Contains(F.RichEditControl.Document.Text, {Expected(Before), Expected(Date.Now)})
+                       ' Placeholders typed across the places where lines wrap are replaced too.
+                       F.RichEditControl.CreateNewDocument()
+                       TypeText(String.Concat(Enumerable.Repeat("%12% ", 60)))
+                       Assert.Equal(String.Concat(Enumerable.Repeat("twelve ", 60)), F.RichEditControl.Document.Text)
                    Finally
                        Settings.FullName = Name
                    End Try

@@ -286,6 +286,7 @@ Namespace DevExpress.XtraRichEdit
                 Document.Images.Clear()
                 If rtf Then
                     Box.Rtf = System.Text.RegularExpressions.Regex.Replace(content, "\{\\pict\\pngblip[^ ]* ([0-9A-Fa-f\s]+)\}", AddressOf TakePicture)
+                    Guard(AddressOf OnBoxTextChanged) ' Mono's RichTextBox raises no TextChanged when its Rtf is set.
                 Else
                     Box.Text = content
                 End If
@@ -338,7 +339,7 @@ Namespace DevExpress.XtraRichEdit
         Public Sub SaveDocument()
             Dim o = Options.DocumentSaveOptions
             If o.CurrentFileName = "" Then SaveDocumentAs() : Return
-            IO.File.WriteAllText(o.CurrentFileName, If(o.CurrentFormat = DocumentFormat.PlainText, Box.Text, RtfText), System.Text.Encoding.Default)
+            IO.File.WriteAllBytes(o.CurrentFileName, System.Text.Encoding.Default.GetBytes(If(o.CurrentFormat = DocumentFormat.PlainText, Box.Text, RtfText)))
             Modified = False
         End Sub
 
@@ -426,8 +427,10 @@ Namespace DevExpress.XtraRichEdit
             If Box.ReadOnly OrElse (Char.IsControl(ch) AndAlso ch <> vbCr AndAlso ch <> vbTab) Then Return
             e.Handled = True
             If ch = vbCr Then ch = vbLf
+            Dim caret = Box.SelectionStart + 1
             Box.SelectedText = ch
-            Dim caret = Box.SelectionStart
+            ' Under Mono the caret can land before a character typed where the line wraps: it is put after it.
+            Box.Select(caret, 0)
             Dim args As New AutoCorrectEventArgs(New AutoCorrectInfo(Document, caret - 1, caret))
             RaiseEvent AutoCorrect(Me, args)
             Dim info = args.AutoCorrectInfo
