@@ -128,6 +128,11 @@ Public Class ToolsTests
                    Assert.Equal(BodyFont, Box.SelectionFont.Name)
                    Assert.Equal(12.0F, Box.SelectionFont.SizeInPoints)
                    Assert.False(Box.SelectionFont.Bold)
+                   ' Saved as RTF and opened again, the title keeps its own paragraph.
+                   F.RichEditControl.Options.DocumentSaveOptions.CurrentFileName = Path.Combine(Folder, "wizard.rtf")
+                   F.BarButtonItem5.PerformClick()
+                   F.RichEditControl.LoadDocument(Path.Combine(Folder, "wizard.rtf"))
+                   Assert.Equal("IntroMy Title" & vbLf & "This is your document text style...", Box.Text)
                    InsertTests.Clean()
                End Sub)
     End Sub

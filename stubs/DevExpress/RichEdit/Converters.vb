@@ -9,12 +9,11 @@ Namespace DevExpress.XtraRichEdit
         Friend Const ObjectMark As Char = ChrW(&HFFFC)
 
         ''' <summary>Writes the box's text as RTF. Plain ASCII text without RTF's special characters comes from the box's
-        ''' own writer, less the paragraph mark it ends with; other text run by run (this moves the box's selection).</summary>
+        ''' own writer, less a paragraph mark just before its closing brace; other text run by run (this moves the box's selection).</summary>
         Friend Function Write(box As RichTextBox, Optional images As IList(Of Image) = Nothing) As String
             Dim text = box.Text
             If Not text.Any(Function(ch) AscW(ch) > 127 OrElse "\{}".IndexOf(ch) >= 0) Then
-                Dim rtf = box.Rtf, at = rtf.LastIndexOf("\par")
-                Return If(at < 0, rtf, rtf.Remove(at, 4))
+                Return System.Text.RegularExpressions.Regex.Replace(box.Rtf, "\\par(?=\s*\}\s*$)", "")
             End If
             Dim fonts As New List(Of String), colors As New List(Of Integer)
             Dim body As New System.Text.StringBuilder, last = "", picture = 0
