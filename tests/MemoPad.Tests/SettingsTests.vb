@@ -10,8 +10,9 @@ Public Class SettingsTests
                    Dim Ribbon = Forms.Form1.RibbonControl1
                    Dim Look = Forms.Form1.DefaultLookAndFeel1.LookAndFeel
                    Dim Before = (Settings.Theme, Look.SkinName, Ribbon.RibbonStyle, Ribbon.ApplicationIcon)
-                   ' The wizard: a free theme is saved and applied; Cancel writes back the theme it opened with.
+                   ' The wizard: a free theme is saved and applied, and Apply keeps it; Cancel writes back the theme it opened with.
                    Dim Wizard As Themes = Forms.Themes
+                   Dim Press = Sub(Text As String) Wizard.WizardControl1.Controls.OfType(Of Button)().First(Function(b) b.Text = Text).PerformClick()
                    Wizard.Show()
                    Pump()
                    Wizard.SimpleButton5.PerformClick()
@@ -20,9 +21,17 @@ Public Class SettingsTests
                    Assert.Equal("Office 2007 Black", Look.SkinName)
                    Assert.Equal(RibbonControlStyle.Office2007, Ribbon.RibbonStyle)
                    Assert.Same(Wizard.CompletionWizardPage1, Wizard.WizardControl1.SelectedPage)
-                   Wizard.WizardControl1.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
+                   Press("&Apply")
                    Settings.Reload()
-                   Assert.Equal(Before.Item1, Settings.Theme)
+                   Assert.Equal("Office2007Black", Settings.Theme)
+                   Assert.False(Wizard.Visible)
+                   Wizard = Forms.Themes
+                   Wizard.Show()
+                   Pump()
+                   Wizard.SimpleButton4.PerformClick()
+                   Press("Cancel")
+                   Settings.Reload()
+                   Assert.Equal("Office2007Black", Settings.Theme)
                    Assert.False(Wizard.Visible)
                    ' The picker: a free tile, then a premium one whose purchase answers unpaid.
                    Dim Picker As SelectTheme = Forms.SelectTheme

@@ -142,7 +142,8 @@ Namespace DevExpress.XtraWizard
             backButton.Text = PreviousText
             backButton.Enabled = fSelected IsNot Nothing AndAlso SelectedPageIndex > 0 AndAlso fSelected.AllowBack
             nextButton.Text = If(OnLastPage, FinishText, NextText)
-            nextButton.Enabled = fSelected IsNot Nothing AndAlso fSelected.AllowNext
+            ' On the last page the button is Finish, which AllowNext does not govern (the vendor's AllowFinish, True by default).
+            nextButton.Enabled = fSelected IsNot Nothing AndAlso (OnLastPage OrElse fSelected.AllowNext)
         End Sub
 
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
