@@ -18,7 +18,7 @@ Public Class Clipart
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If ListBox1.SelectedItem Is Nothing Then Exit Sub
         Try
-            Form1.RichEditControl.Document.InsertImage(Form1.RichEditControl.Document.CaretPosition, Image.FromFile(Application.StartupPath & "\Clipart\" & ListBox1.SelectedItem))
+            Form1.RichEditControl.Document.InsertImage(Form1.RichEditControl.Document.CaretPosition, Image.FromFile(IO.Path.Combine(Application.StartupPath, "Clipart", ListBox1.SelectedItem)))
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "ERROR!")

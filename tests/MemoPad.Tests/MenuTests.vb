@@ -62,6 +62,11 @@ Public Class MenuTests
 
     <Fact>
     Public Sub SnackHelpAndClipartOpenFromTheirRibbonButtons()
+        ' A picture in the Clipart folder beside the running program (here the test host's, shared with other runs).
+        Dim Picture As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Clipart")).FullName, Guid.NewGuid().ToString("N") & ".png")
+        Using Dot As New Bitmap(4, 3)
+            Dot.Save(Picture, Imaging.ImageFormat.Png)
+        End Using
         Ui.Run(Sub()
                    StartMemoPad()
                    Dim Opened As New List(Of String)
@@ -74,7 +79,17 @@ Public Class MenuTests
                        Pump()
                    Next
                    Assert.Equal({"SnackHelp", "Clipart"}, Opened)
+                   ' Insert puts the chosen picture into the document.
+                   InsertTests.Later(Of Clipart)(Sub(c)
+                                                     c.ListBox1.SelectedItem = Path.GetFileName(Picture)
+                                                     c.Button1.PerformClick()
+                                                     c.Close()
+                                                 End Sub)
+                   Forms.Form1.BarButtonItem81.PerformClick()
+                   Assert.Contains("\pict", Forms.Form1.RichEditControl.RtfText)
+                   InsertTests.Clean()
                End Sub)
+        File.Delete(Picture)
     End Sub
 
     ''' <summary>The application menu's entry with this text.</summary>
