@@ -61,7 +61,7 @@ Namespace C1.Win.C1Win7Pack
             container.Add(Me)
         End Sub
 
-        Public Property WindowTitle As String = "MemoPad"
+        Public Property WindowTitle As String = ""
         Public ReadOnly Property ProgressBar As New TaskDialogProgressBar
         Public ReadOnly Property CustomButtons As New List(Of TaskDialogButton)
 
