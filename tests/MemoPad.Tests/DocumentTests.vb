@@ -158,7 +158,7 @@ Public Class DocumentTests
                            k.SetValue("ToolbarLocation", "Below")
                            k.DeleteSubKeyTree("AccessBarItems", False)
                        End Using
-                       Dim Picture As String = Path.Combine(Folder, "background.png")
+                       Dim Picture As String = Path.Combine(Pictures, "background.png")
                        Using Bitmap As New Bitmap(5, 3)
                            Bitmap.Save(Picture, Imaging.ImageFormat.Png)
                        End Using

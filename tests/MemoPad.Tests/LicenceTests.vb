@@ -395,7 +395,7 @@ Public MustInherit Class MenuSteps
 
     ''' <summary>
     ''' Answers the next modal T from its own message loop once nothing it opened (such as a message box
-    ''' in its Load) is up, so that what the answer opens is answered in turn; a failure is kept for Done.
+    ''' in its Load) is up, so that what the answer opens is answered in turn; a failure closes T and is kept for Done.
     ''' </summary>
     Protected Shared Sub Answer(Of T As Form)(ByVal Handle As Action(Of T))
         Ui.WhenShown(Of T)(Sub(f)
@@ -407,6 +407,7 @@ Public MustInherit Class MenuSteps
                     Handle(f)
                 Catch ex As Exception
                     If Failure Is Nothing Then Failure = ex
+                    f.Close()
                 End Try
             End Sub
             Wait.Start()

@@ -33,7 +33,7 @@ Public Class ScreensTests
                                 Screen.tiStats, Screen.tiBanks, Screen.TileItem1, Screen.TileItem4}
                    Dim Kinds = {"pdf", "html", "mht", "rtf", "xls", "xlsx", "csv", "txt", "png"}
                    For i As Integer = 0 To Tiles.Length - 1
-                       Dim File As String = Path.Combine(Folder, "export." & Kinds(i))
+                       Dim File As String = Path.Combine(If(Kinds(i) = "png", Pictures, Folder), "export." & Kinds(i))
                        ' The image tile offers seven picture types; PNG is the fourth.
                        WhenShown(Of Form)(Choose(File, If(Kinds(i) = "png", 4, 0)))
                        Click(Tiles(i))
@@ -158,7 +158,7 @@ Public Class ScreensTests
                    Assert.StartsWith("Successfully set your metro background", Messages.Last())
                    Assert.False(Screen.Visible)
                    ' One's own picture: its path is kept and the picture becomes the background.
-                   Dim Picture As String = Path.Combine(Folder, "background.png")
+                   Dim Picture As String = Path.Combine(Pictures, "background.png")
                    Using Bitmap As New Bitmap(5, 3)
                        Bitmap.Save(Picture, Imaging.ImageFormat.Png)
                    End Using

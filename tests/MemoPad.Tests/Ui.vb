@@ -10,13 +10,17 @@ Imports System.Threading
 ''' </summary>
 Friend Module Ui
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "MemoPad.Tests", Guid.NewGuid().ToString("N"))
+    ''' <summary>Pictures go here, a folder no file dialog shows: Mono's dialog makes thumbnails of the pictures in
+    ''' the folder it shows on a thread that deadlocks with the UI thread when the dialog closes meanwhile.</summary>
+    Public ReadOnly Pictures As String = Path.Combine(Folder, "pictures")
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>The button a message box is answered with, by its text; any other box is closed.</summary>
     Public MessageAnswer As String = "OK"
     Private ReadOnly Answers As New List(Of Func(Of Form, Boolean))
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private UiThread As Thread
-    Private Blocked As Boolean
+    Private Blocked As String
+    Private AnswerFailure As Exception
 
     ''' <summary>Runs the action on the UI thread and waits for it; its exception is thrown here.</summary>
     Public Sub Run(ByVal Action As Action)
@@ -27,7 +31,7 @@ Friend Module Ui
                 UiThread.Start()
             End If
         End SyncLock
-        If Blocked Then Throw New TimeoutException("The UI thread is still held by an earlier test.")
+        If Blocked IsNot Nothing Then Throw New TimeoutException("The UI thread is still held by an earlier test: " & Blocked)
         Dim Failure As Exception = Nothing
         Dim Done As New ManualResetEventSlim()
         Work.Add(Sub()
@@ -37,21 +41,25 @@ Friend Module Ui
                      Catch ex As Exception
                          Failure = ex
                      Finally
+                         If Failure Is Nothing Then Failure = AnswerFailure
+                         AnswerFailure = Nothing
                          Done.Set()
                      End Try
                  End Sub)
         If Not Done.Wait(TimeSpan.FromMinutes(2)) Then
-            Blocked = True
-            ' What is still open says where it stopped (read from this thread: a failure is all that is left).
-            Dim Open As String = String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & " """ & f.Text & """"))
-            Throw New TimeoutException("The UI thread did not finish. Open: " & Open & ". Messages: " & String.Join(" | ", Messages))
+            ' Which test, and what is still open, say where it stopped (read from this thread: a failure is all that is left).
+            Blocked = New StackTrace().GetFrames().Select(Function(s) s.GetMethod()).Last(Function(m) m.DeclaringType IsNot Nothing AndAlso m.DeclaringType.Name.EndsWith("Tests")).Name
+            Blocked &= ", open: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & " """ & f.Text & """")) & ". Messages: " & String.Join(" | ", Messages)
+            Throw New TimeoutException("The UI thread did not finish in " & Blocked)
         End If
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
     End Sub
 
     Private Sub RunQueue()
-        Directory.CreateDirectory(Folder)
+        Directory.CreateDirectory(Pictures)
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Folder, "config"))
+        ' What a handler throws inside a dialog's loop fails the test, where Mono would show its own dialog.
+        AddHandler Application.ThreadException, Sub(s, e) If AnswerFailure Is Nothing Then AnswerFailure = e.Exception
         Dim Timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler Timer.Tick, AddressOf Answer
         Timer.Start()
@@ -60,11 +68,17 @@ Friend Module Ui
         Next
     End Sub
 
-    ''' <summary>Queues an answer for the next modal form of type T, shown while the test runs.</summary>
+    ''' <summary>Queues an answer for the next modal form of type T, shown while the test runs. An answer that
+    ''' fails closes its form and fails the test.</summary>
     Public Sub WhenShown(Of T As Form)(ByVal Handle As Action(Of T))
         Answers.Add(Function(f)
                         If Not TypeOf f Is T Then Return False
-                        Handle(DirectCast(f, T))
+                        Try
+                            Handle(DirectCast(f, T))
+                        Catch ex As Exception
+                            If AnswerFailure Is Nothing Then AnswerFailure = ex
+                            f.Close()
+                        End Try
                         Return True
                     End Function)
     End Sub
@@ -74,12 +88,11 @@ Friend Module Ui
             If Not f.Visible OrElse Not f.Modal Then Continue For
             Dim Field As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If Field IsNot Nothing Then
-                If f.Tag Is Nothing Then
-                    f.Tag = "answered"
-                    Messages.Add(CStr(Field.GetValue(f)))
-                    Dim Choice As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = MessageAnswer)
-                    If Choice IsNot Nothing Then Choice.PerformClick() Else f.Close()
-                End If
+                ' Clicked again while it stays open; its text is kept once.
+                If f.Tag Is Nothing Then Messages.Add(CStr(Field.GetValue(f)))
+                f.Tag = "answered"
+                Dim Choice As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = MessageAnswer)
+                If Choice IsNot Nothing Then Choice.PerformClick() Else f.Close()
                 Return
             End If
             Dim Match As Func(Of Form, Boolean) = Answers.FirstOrDefault(Function(a) a(f))
