@@ -58,6 +58,8 @@ Friend Module Ui
     Private Sub RunQueue()
         Directory.CreateDirectory(Pictures)
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Folder, "config"))
+        ' Mono's file dialogs open in the folder kept from the last one (~/.mono/mwf_config, maybe gone): here, this one.
+        GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", Folder})
         ' What a handler throws inside a dialog's loop fails the test, where Mono would show its own dialog.
         AddHandler Application.ThreadException, Sub(s, e) If AnswerFailure Is Nothing Then AnswerFailure = e.Exception
         Dim Timer As New System.Windows.Forms.Timer With {.Interval = 50}
