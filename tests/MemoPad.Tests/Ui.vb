@@ -90,11 +90,12 @@ Friend Module Ui
             If Not f.Visible OrElse Not f.Modal Then Continue For
             Dim Field As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If Field IsNot Nothing Then
-                ' Clicked again while it stays open; its text is kept once.
-                If f.Tag Is Nothing Then Messages.Add(CStr(Field.GetValue(f)))
-                f.Tag = "answered"
-                Dim Choice As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = MessageAnswer)
-                If Choice IsNot Nothing Then Choice.PerformClick() Else f.Close()
+                If f.Tag Is Nothing Then
+                    f.Tag = "answered"
+                    Messages.Add(CStr(Field.GetValue(f)))
+                    Dim Choice As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = MessageAnswer)
+                    If Choice IsNot Nothing Then Choice.PerformClick() Else f.Close()
+                End If
                 Return
             End If
             Dim Match As Func(Of Form, Boolean) = Answers.FirstOrDefault(Function(a) a(f))
