@@ -302,10 +302,10 @@ Partial Public Class Form1
 
         ' A missing ToolbarLocation value reads as "Above"; any stored value other than
         ' "Above" or "Below" leaves the location unchanged. If the key itself is absent,
-        ' GetValue returns Nothing and ToString throws to the caller.
-        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\MemoPad\", "ToolbarLocation", "Above").ToString = "Above" Then
+        ' GetValue returns Nothing, which CStr reads as "", so the location stays as it is.
+        If CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\MemoPad\", "ToolbarLocation", "Above")) = "Above" Then
             RibbonControl1.ToolbarLocation = RibbonQuickAccessToolbarLocation.Above
-        ElseIf My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\MemoPad\", "ToolbarLocation", "Below").ToString = "Below" Then
+        ElseIf CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\MemoPad\", "ToolbarLocation", "Below")) = "Below" Then
             RibbonControl1.ToolbarLocation = RibbonQuickAccessToolbarLocation.Below
         End If
     End Sub
@@ -359,21 +359,21 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
             If RichEditControl.Modified Then
-                ' Only Yes gives True; No and Cancel both give False, so Cancel also takes the
-                ' branch that discards the changes and creates a new document.
-                Dim r As Boolean = XtraMessageBox.Show("The current document, '" & System.IO.Path.GetFileName(RichEditControl.Options.DocumentSaveOptions.CurrentFileName) & "' has been changed. Would you like to save changes?", "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes
+                ' Yes saves and No discards the changes before a new document is created; Cancel
+                ' keeps the document and only restores the title.
+                Dim r As Windows.Forms.DialogResult = XtraMessageBox.Show("The current document, '" & System.IO.Path.GetFileName(RichEditControl.Options.DocumentSaveOptions.CurrentFileName) & "' has been changed. Would you like to save changes?", "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information)
 
-                If r = True Then
-                    RichEditControl.SaveDocument()
+                If r = Windows.Forms.DialogResult.Yes Then
+                    If RichEditControl.SaveDocument() Then RichEditControl.CreateNewDocument()
                     Me.Text = "MemoPad 12.0 - Untitled.rtf"
                     RichEditControl.Document.Sections.Item(0).Page.PaperKind = Drawing.Printing.PaperKind.A4
                 Else
-                    If r = False Then
+                    If r = Windows.Forms.DialogResult.No Then
                         RichEditControl.CreateNewDocument()
                         Me.Text = "MemoPad 12.0 - Untitled.rtf"
                         RichEditControl.Document.Sections.Item(0).Page.PaperKind = Drawing.Printing.PaperKind.A4
                     Else
-                        If r = True Then
+                        If r = Windows.Forms.DialogResult.Cancel Then
                             Me.Text = "MemoPad 12.0 - " & System.IO.Path.GetFileName(RichEditControl.Options.DocumentSaveOptions.CurrentFileName)
                         End If
                     End If

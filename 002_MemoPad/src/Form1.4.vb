@@ -80,11 +80,12 @@ Partial Public Class Form1
 
         Try
 
-            RichEditControl.SaveDocument()
             ' Clearing Modified stops the close and open prompts from asking again about content
-            ' that was just saved.
-            RichEditControl.Modified = False
-            SavedDoc = True
+            ' that was just saved; a cancelled Save As leaves the document unsaved.
+            If RichEditControl.SaveDocument() Then
+                RichEditControl.Modified = False
+                SavedDoc = True
+            End If
 
         Catch ex As Exception
 
@@ -121,15 +122,16 @@ Partial Public Class Form1
 
             If RichEditControl.Modified = True Then
 
-                ' Loading failed. Yes saves the current document first, and any other answer
-                ' discards it; either way a new A4 document titled Untitled.rtf follows.
-                If XtraMessageBox.Show("The current document, '" + Path.GetFileName(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName) + "' has been changed. Would you like to save changes?", "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information) = System.Windows.Forms.DialogResult.Yes Then
-                    RichEditControl.SaveDocument()
+                ' Loading failed. Yes saves the current document first and No discards it; either
+                ' way a new A4 document titled Untitled.rtf follows. Cancel keeps the document.
+                Dim answer As DialogResult = XtraMessageBox.Show("The current document, '" + Path.GetFileName(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName) + "' has been changed. Would you like to save changes?", "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information)
+                If answer = System.Windows.Forms.DialogResult.Yes Then
+                    If RichEditControl.SaveDocument() Then RichEditControl.CreateNewDocument()
                     Me.Text = "MemoPad 12.0 - Untitled.rtf"
                     ' A new document has one section, so section 0 sets the paper size for the
                     ' whole document.
                     RichEditControl.Document.Sections.Item(0).Page.PaperKind = System.Drawing.Printing.PaperKind.A4
-                Else
+                ElseIf answer = System.Windows.Forms.DialogResult.No Then
                     RichEditControl.CreateNewDocument()
                     Me.Text = "MemoPad 12.0 - Untitled.rtf"
                     RichEditControl.Document.Sections.Item(0).Page.PaperKind = System.Drawing.Printing.PaperKind.A4
@@ -172,11 +174,12 @@ Partial Public Class Form1
 
             If RichEditControl.Modified = True Then
 
-                If XtraMessageBox.Show("The current document, '" + Path.GetFileName(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName) + "' has been changed. Would you like to save changes?", "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information) = System.Windows.Forms.DialogResult.Yes Then
-                    RichEditControl.SaveDocument()
+                Dim answer As DialogResult = XtraMessageBox.Show("The current document, '" + Path.GetFileName(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName) + "' has been changed. Would you like to save changes?", "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information)
+                If answer = System.Windows.Forms.DialogResult.Yes Then
+                    If RichEditControl.SaveDocument() Then RichEditControl.CreateNewDocument()
                     Me.Text = "MemoPad 12.0 - Untitled.rtf"
                     RichEditControl.Document.Sections.Item(0).Page.PaperKind = System.Drawing.Printing.PaperKind.A4
-                Else
+                ElseIf answer = System.Windows.Forms.DialogResult.No Then
                     RichEditControl.CreateNewDocument()
                     Me.Text = "MemoPad 12.0 - Untitled.rtf"
                     RichEditControl.Document.Sections.Item(0).Page.PaperKind = System.Drawing.Printing.PaperKind.A4
@@ -209,6 +212,7 @@ Partial Public Class Form1
             ' When the active view is not page-based, this cast throws and the empty Catch leaves
             ' the page captions at their last values.
             Dim view As DevExpress.XtraRichEdit.PageBasedRichEditView = DirectCast(RichEditControl.ActiveView, DevExpress.XtraRichEdit.PageBasedRichEditView)
+            RemoveHandler view.PageCountChanged, AddressOf view_PageCountChanged
             AddHandler view.PageCountChanged, New EventHandler(AddressOf view_PageCountChanged)
 
             ' Get the current page index.
@@ -226,13 +230,12 @@ Partial Public Class Form1
         Try
             ' a variable that contains the number of words in all the text in the entire document given.
             Dim sDoc As Integer
-            ' splits the entire given document text into words separated by a space.
-            Dim arrayGetWords() As String = Split(Trim(RichEditControl.Document.Text), " ")
-            ' Split always returns at least one element, so an empty document still gives 1 here.
-            ' For example, "one two three" has an upper bound of 2 and counts as 3 words.
+            ' splits the entire given document text into words separated by spaces, tabs or line
+            ' breaks; runs of separators give no empty words.
+            Dim arrayGetWords() As String = RichEditControl.Document.Text.Split(New Char() {" "c, ControlChars.Tab, ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+            ' For example, "one two three" has an upper bound of 2 and counts as 3 words; an empty
+            ' document gives no words.
             sDoc = UBound(arrayGetWords) + 1
-            ' A count of 1 is either one word or an empty document, so the empty text is checked
-            ' to show 0 instead.
             If sDoc = 1 Then
                 If RichEditControl.Text = vbNullString Then
                     BarButtonItem78.Caption = "Words: 0"
@@ -322,8 +325,8 @@ Partial Public Class Form1
                 Try
                     EnableAll()
                     ' The title is set from the saved file and then reset to Untitled once the new
-                    ' document replaces it.
-                    RichEditControl.SaveDocument()
+                    ' document replaces it. A cancelled Save As keeps the document.
+                    If Not RichEditControl.SaveDocument() Then Exit Select
                     Me.Text = "MemoPad 12.0 - " + Path.GetFileName(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName)
                     RichEditControl.CreateNewDocument()
                     Me.Text = "MemoPad 12.0 - Untitled"
@@ -362,8 +365,8 @@ Partial Public Class Form1
                 Try
 
                     ' The current document is saved before another one is loaded. If saving
-                    ' throws, loading is skipped.
-                    RichEditControl.SaveDocument()
+                    ' throws or is cancelled, loading is skipped.
+                    If Not RichEditControl.SaveDocument() Then Exit Select
                     SavedDoc = True
                     RichEditControl.Modified = False
                     Me.Text = "MemoPad 12.0 - " + Path.GetFileName(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName)

@@ -23,7 +23,8 @@ Partial Public Class Form1
             Select Case e.CustomButton.Name
                 Case "Save"
                     Try
-                        RichEditControl.SaveDocument()
+                        ' A cancelled Save As keeps MemoPad open with the document unsaved.
+                        If Not RichEditControl.SaveDocument() Then Exit Select
                         ' The title keeps only the file name. For example, C:\docs\report.rtf
                         ' gives "MemoPad 12.0 - report.rtf".
                         Me.Text = "MemoPad " & "12.0" & " - " & Path.GetFileName(RichEditControl.Options.DocumentSaveOptions.CurrentFileName)
@@ -280,10 +281,10 @@ Partial Public Class Form1
                 ' instead.
                 If RichEditControl.Modified = True Then
                     Dim answer As Windows.Forms.DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("The current document, '" & Path.GetFileName(RichEditControl.Options.DocumentSaveOptions.CurrentFileName) & "' has been changed. Would you like to save changes?", "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information)
-                    ' Yes saves the current document. No discards it by creating a new one. Both
+                    ' Yes saves the current document and No discards it; both then create a new one,
                     ' set the title to Untitled.rtf and make the first section A4.
                     If answer = Windows.Forms.DialogResult.Yes Then
-                        RichEditControl.SaveDocument()
+                        If RichEditControl.SaveDocument() Then RichEditControl.CreateNewDocument()
                         Me.Text = "MemoPad " & "12.0" & " - " & "Untitled.rtf"
                         RichEditControl.Document.Sections(0).Page.PaperKind = PaperKind.A4
                     ElseIf answer = Windows.Forms.DialogResult.No Then
@@ -320,7 +321,7 @@ Partial Public Class Form1
                 If RichEditControl.Modified = True Then
                     Dim answer As Windows.Forms.DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("The current document, '" & Path.GetFileName(RichEditControl.Options.DocumentSaveOptions.CurrentFileName) & "' has been changed. Would you like to save changes?", "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information)
                     If answer = Windows.Forms.DialogResult.Yes Then
-                        RichEditControl.SaveDocument()
+                        If RichEditControl.SaveDocument() Then RichEditControl.CreateNewDocument()
                         Me.Text = "MemoPad " & "12.0" & " - " & "Untitled.rtf"
                         RichEditControl.Document.Sections(0).Page.PaperKind = PaperKind.A4
                     ElseIf answer = Windows.Forms.DialogResult.No Then
@@ -357,7 +358,7 @@ Partial Public Class Form1
                 If RichEditControl.Modified = True Then
                     Dim answer As Windows.Forms.DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("The current document, '" & Path.GetFileName(RichEditControl.Options.DocumentSaveOptions.CurrentFileName) & "' has been changed. Would you like to save changes?", "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information)
                     If answer = Windows.Forms.DialogResult.Yes Then
-                        RichEditControl.SaveDocument()
+                        If RichEditControl.SaveDocument() Then RichEditControl.CreateNewDocument()
                         Me.Text = "MemoPad " & "12.0" & " - " & "Untitled.rtf"
                         RichEditControl.Document.Sections(0).Page.PaperKind = PaperKind.A4
                     ElseIf answer = Windows.Forms.DialogResult.No Then
@@ -399,12 +400,12 @@ Partial Public Class Form1
 #Region "Print"
 
     ''' <summary>
-    ''' This replaces the document without a save prompt, so unsaved changes are lost. Errors are
+    ''' This replaces the document, asking first to save unsaved changes, as New does. Errors are
     ''' swallowed.
     ''' </summary>
     Private Sub BarButtonItem1_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
         Try
-            RichEditControl.CreateNewDocument()
+            CreateNewDoc()
         Catch ex As Exception
 
         End Try
@@ -422,14 +423,14 @@ Partial Public Class Form1
 #End Region
 #Region "SaveAs"
     ''' <summary>
-    ''' Errors from Save As are swallowed, and no message is shown.
+    ''' Errors from Save As are shown in a message.
     ''' </summary>
     Private Sub BarButtonItem28_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem28.ItemClick
         Try
 
             RichEditControl.SaveDocumentAs()
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbExclamation, "MemoPad")
         End Try
     End Sub
 #End Region
@@ -455,7 +456,7 @@ Partial Public Class Form1
             If RichEditControl.Modified = True Then
                 Dim answer As Windows.Forms.DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("The current document, '" & Path.GetFileName(RichEditControl.Options.DocumentSaveOptions.CurrentFileName) & "' has been changed. Would you like to save changes?", "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information)
                 If answer = Windows.Forms.DialogResult.Yes Then
-                    RichEditControl.SaveDocument()
+                    If RichEditControl.SaveDocument() Then RichEditControl.CreateNewDocument()
                     Me.Text = "MemoPad " & "12.0" & " - " & "Untitled.rtf"
                     RichEditControl.Document.Sections(0).Page.PaperKind = PaperKind.A4
                 ElseIf answer = Windows.Forms.DialogResult.No Then

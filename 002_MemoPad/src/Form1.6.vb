@@ -15,7 +15,7 @@ Partial Public Class Form1
         Try
             Me.RichEditControl.SaveDocument()
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbExclamation, "MemoPad")
         End Try
     End Sub
 
@@ -542,6 +542,8 @@ Partial Public Class Form1
             ' Trackbar and caption are set to 100 before ZoomFactor changes. 1.0 is 100%.
             UpdateZoomTrackbarCore(1.0F)
             UpdateZoomCaption(1.0F)
+            UnsubcribeZoomChangedEvent()
+            UnsubscribeZoomTrackbarEvents()
             SubscribeZoomChangedEvent()
             SubscribeZoomTrackbarEvents()
 

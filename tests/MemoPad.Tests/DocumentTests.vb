@@ -57,6 +57,8 @@ Public Class DocumentTests
         Dim Owner As FileDialog = TryCast(d.GetType().GetField("owner", Hidden)?.GetValue(d), FileDialog)
         If Owner Is Nothing Then
             DirectCast(d.Controls.Find(Choice, True).Single(), Button).PerformClick()
+        ElseIf Choice = "Cancel" Then
+            GetType(FileDialog).GetMethod("OnClickCancelButton", Hidden).Invoke(Owner, {Nothing, EventArgs.Empty})
         Else
             DirectCast(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(Owner), ComboBox).Text = Choice
             GetType(FileDialog).GetMethod("OnClickOpenSaveButton", Hidden).Invoke(Owner, {Nothing, EventArgs.Empty})
@@ -104,6 +106,37 @@ Public Class DocumentTests
                    AllAnswered()
                    Assert.Equal("", F.RichEditControl.Document.Text)
                    Assert.False(F.RichEditControl.Modified)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ACancelledSaveOrPromptKeepsTheDocumentAndAFailedSaveSaysSo()
+        OnNewDocument(Sub()
+                   TypeText("keep")
+                   ' Save on an untitled document, its Save As dialog cancelled.
+                   Answer("Cancel")
+                   F.BarButtonItem5.PerformClick()
+                   AllAnswered()
+                   Assert.True(F.RichEditControl.Modified)
+                   ' New, answered Save, and the Save As dialog cancelled.
+                   Answer("Save", "Cancel")
+                   F.BarButtonItem4.PerformClick()
+                   AllAnswered()
+                   Assert.Equal("keep", F.RichEditControl.Document.Text)
+                   ' Blank Page asks like New.
+                   Answer("Cancel")
+                   F.BarButtonItem1.PerformClick()
+                   AllAnswered()
+                   Assert.Equal("keep", F.RichEditControl.Document.Text)
+                   ' A save that fails (its folder is gone) is reported.
+                   Dim Gone As String = Path.Combine(Folder, "gone")
+                   Directory.CreateDirectory(Gone)
+                   File.WriteAllText(Path.Combine(Gone, "doc.txt"), "old")
+                   F.RichEditControl.LoadDocument(Path.Combine(Gone, "doc.txt"))
+                   Directory.Delete(Gone, True)
+                   Dim Count As Integer = Messages.Count
+                   F.BarButtonItem22.PerformClick()
+                   Assert.Equal(Count + 1, Messages.Count)
                End Sub)
     End Sub
 

@@ -336,23 +336,25 @@ Namespace DevExpress.XtraRichEdit
             End Using
         End Sub
 
-        Public Sub SaveDocument()
+        ''' <summary>Writes the document to its file (asks for one when it has none); False when the user cancels.</summary>
+        Public Function SaveDocument() As Boolean
             Dim o = Options.DocumentSaveOptions
-            If o.CurrentFileName = "" Then SaveDocumentAs() : Return
+            If o.CurrentFileName = "" Then Return SaveDocumentAs()
             IO.File.WriteAllBytes(o.CurrentFileName, System.Text.Encoding.Default.GetBytes(If(o.CurrentFormat = DocumentFormat.PlainText, Box.Text, RtfText)))
             Modified = False
-        End Sub
+            Return True
+        End Function
 
-        Public Sub SaveDocumentAs()
+        Public Function SaveDocumentAs() As Boolean
             Dim o = Options.DocumentSaveOptions
             Using d As New SaveFileDialog With {.Filter = FileFilter, .FileName = IO.Path.GetFileName(o.CurrentFileName),
                 .FilterIndex = If(o.CurrentFormat = DocumentFormat.PlainText, 2, 1)}
-                If d.ShowDialog(FindForm()) <> DialogResult.OK Then Return
+                If d.ShowDialog(FindForm()) <> DialogResult.OK Then Return False
                 o.CurrentFileName = d.FileName
                 o.CurrentFormat = If(IO.Path.GetExtension(d.FileName).ToLower() = ".txt", DocumentFormat.PlainText, DocumentFormat.Rtf)
             End Using
-            SaveDocument()
-        End Sub
+            Return SaveDocument()
+        End Function
 
         Private fPrintFrom As Integer
 
