@@ -73,11 +73,11 @@ Partial Public Class Form1
             ' VB treats an empty selection's text as equal to Nothing. With no selection, the
             ' whole document text becomes the search query.
             If RichEditControl.Document.GetText(Me.RichEditControl.Document.Selection) = Nothing Then
-                WebAddress.Open("http://www.facebook.com/search.php?q=" & RichEditControl.Document.Text)
+                WebAddress.Open("http://www.facebook.com/search.php?q=" & Uri.EscapeDataString(RichEditControl.Document.Text))
             Else
                 selectedText = RichEditControl.Document.GetText(Me.RichEditControl.Document.Selection)
 
-                WebAddress.Open("http://www.facebook.com/search.php?q=" & selectedText.ToString)
+                WebAddress.Open("http://www.facebook.com/search.php?q=" & Uri.EscapeDataString(selectedText.ToString))
             End If
         Catch ex As Exception
 
@@ -89,11 +89,11 @@ Partial Public Class Form1
 
 
             If RichEditControl.Document.GetText(Me.RichEditControl.Document.Selection) = Nothing Then
-                WebAddress.Open("http://www.google.co.uk/#hl=en&q=" & RichEditControl.Document.Text)
+                WebAddress.Open("http://www.google.co.uk/#hl=en&q=" & Uri.EscapeDataString(RichEditControl.Document.Text))
             Else
                 Dim selectedText As String = RichEditControl.Document.GetText(Me.RichEditControl.Document.Selection)
 
-                WebAddress.Open("http://www.google.co.uk/#hl=en&q=" & selectedText)
+                WebAddress.Open("http://www.google.co.uk/#hl=en&q=" & Uri.EscapeDataString(selectedText))
             End If
 
         Catch ex As Exception
@@ -106,11 +106,11 @@ Partial Public Class Form1
 
 
             If RichEditControl.Document.GetText(Me.RichEditControl.Document.Selection) = Nothing Then
-                WebAddress.Open("http://www.ebay.co.uk/sch/i.html?_from=R40&_trksid=p5197.m570.l1313&_nkw=" & RichEditControl.Document.Text)
+                WebAddress.Open("http://www.ebay.co.uk/sch/i.html?_from=R40&_trksid=p5197.m570.l1313&_nkw=" & Uri.EscapeDataString(RichEditControl.Document.Text))
             Else
                 Dim selectedText As String = RichEditControl.Document.GetText(Me.RichEditControl.Document.Selection)
 
-                WebAddress.Open("http://www.ebay.co.uk/sch/i.html?_from=R40&_trksid=p5197.m570.l1313&_nkw=" & selectedText & "&_sacat=See-All-Categories")
+                WebAddress.Open("http://www.ebay.co.uk/sch/i.html?_from=R40&_trksid=p5197.m570.l1313&_nkw=" & Uri.EscapeDataString(selectedText) & "&_sacat=See-All-Categories")
             End If
 
         Catch ex As Exception
@@ -123,11 +123,11 @@ Partial Public Class Form1
 
 
             If RichEditControl.Document.GetText(Me.RichEditControl.Document.Selection) = Nothing Then
-                WebAddress.Open("http://uk.search.yahoo.com/search;_ylt=AsoTh?p=" & RichEditControl.Document.Text)
+                WebAddress.Open("http://uk.search.yahoo.com/search;_ylt=AsoTh?p=" & Uri.EscapeDataString(RichEditControl.Document.Text))
             Else
                 Dim selectedText As String = RichEditControl.Document.GetText(Me.RichEditControl.Document.Selection)
 
-                WebAddress.Open("http://uk.search.yahoo.com/search;_ylt=AsoTh?p=" & selectedText)
+                WebAddress.Open("http://uk.search.yahoo.com/search;_ylt=AsoTh?p=" & Uri.EscapeDataString(selectedText))
             End If
 
         Catch ex As Exception
@@ -140,11 +140,11 @@ Partial Public Class Form1
 
 
             If RichEditControl.Document.GetText(Me.RichEditControl.Document.Selection) = Nothing Then
-                WebAddress.Open("http://www.bing.com/search?q=" & RichEditControl.Document.Text)
+                WebAddress.Open("http://www.bing.com/search?q=" & Uri.EscapeDataString(RichEditControl.Document.Text))
             Else
                 Dim selectedText As String = RichEditControl.Document.GetText(Me.RichEditControl.Document.Selection)
 
-                WebAddress.Open("http://www.bing.com/search?q=" & selectedText)
+                WebAddress.Open("http://www.bing.com/search?q=" & Uri.EscapeDataString(selectedText))
             End If
 
         Catch ex As Exception
@@ -157,11 +157,11 @@ Partial Public Class Form1
 
 
             If RichEditControl.Document.GetText(Me.RichEditControl.Document.Selection) = Nothing Then
-                WebAddress.Open("http://translate.google.com/#auto|fr|" & RichEditControl.Document.Text)
+                WebAddress.Open("http://translate.google.com/#auto|fr|" & Uri.EscapeDataString(RichEditControl.Document.Text))
             Else
                 Dim selectedText As String = RichEditControl.Document.GetText(Me.RichEditControl.Document.Selection)
 
-                WebAddress.Open("http://translate.google.com/#auto|fr|" & selectedText)
+                WebAddress.Open("http://translate.google.com/#auto|fr|" & Uri.EscapeDataString(selectedText))
             End If
 
         Catch ex As Exception

@@ -9,7 +9,7 @@ Public Class ToolsTests
                    Dim Expected As String() = {"http://www.facebook.com/search.php?q=pad", "http://www.google.co.uk/#hl=en&q=pad",
                        "http://www.ebay.co.uk/sch/i.html?_from=R40&_trksid=p5197.m570.l1313&_nkw=pad&_sacat=See-All-Categories",
                        "http://uk.search.yahoo.com/search;_ylt=AsoTh?p=pad", "http://www.bing.com/search?q=pad",
-                       "http://translate.google.com/#auto|fr|pad", "http://www.google.co.uk/#hl=en&q=memo pad"}
+                       "http://translate.google.com/#auto|fr|pad", "http://www.google.co.uk/#hl=en&q=memo%20pad"}
                    Dim Opened As List(Of String) = Started(Expected, Sub()
                                                                         InsertTests.Write("memo ", "pad")
                                                                         For Each Item In {F.BarButtonItem13, F.BarButtonItem14, F.BarButtonItem15, F.BarButtonItem18, F.BarButtonItem19, F.BarButtonItem16}
