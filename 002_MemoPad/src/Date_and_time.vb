@@ -34,13 +34,16 @@ Public Class Date_and_time
             ListBoxControl1.Items.Add(System.DateTime.Now.ToLongTimeString)
             ListBoxControl1.Items.Add(System.DateTime.Now.ToShortTimeString)
 
-            ' This compares strings, not times, so the result depends on the characters the
-            ' current culture puts in the long time string.
-            If System.DateTime.Now.ToLongTimeString < "12.00.00" Then
+            ' The hour decides AM or PM. A long time that already shows AM or PM (a "t" in the
+            ' culture's pattern) gets no second marker.
+            If System.Globalization.DateTimeFormatInfo.CurrentInfo.LongTimePattern.Contains("t") Then
+            ElseIf System.DateTime.Now.Hour < 12 Then
                 ListBoxControl1.Items.Add(System.DateTime.Now.ToLongTimeString & " AM")
             Else
                 ListBoxControl1.Items.Add(System.DateTime.Now.ToLongTimeString & " PM")
             End If
+            StripYear.Dispose()
+            StripMinutes.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "ERROR!")

@@ -7,15 +7,24 @@ Public Class InsertTests
         Ui.Run(Sub()
                    StartMemoPad()
                    Write("A", "", "B")
-                   Dim Before As Integer = Messages.Count, StayedOpen As Boolean, Chosen As String = Nothing
+                   Dim Before As Integer = Messages.Count, StayedOpen As Boolean, Chosen As String = Nothing, Times As String() = Nothing
                    Later(Of Date_and_time)(Sub(d)
+                                               Times = d.ListBoxControl1.Items.Cast(Of String)().Where(Function(i) i.Contains(":")).ToArray()
                                                d.SimpleButton3.PerformClick()
                                                StayedOpen = d.Visible
                                                d.ListBoxControl1.SelectedIndex = 0
                                                Chosen = CStr(d.ListBoxControl1.SelectedItem)
                                                d.SimpleButton3.PerformClick()
                                            End Sub)
-                   Forms.Form1.BarButtonItem21.PerformClick()
+                   ' On a 12-hour clock, each time shows the marker of the hour, once.
+                   Dim Culture = System.Threading.Thread.CurrentThread.CurrentCulture
+                   System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("en-US")
+                   Try
+                       Forms.Form1.BarButtonItem21.PerformClick()
+                   Finally
+                       System.Threading.Thread.CurrentThread.CurrentCulture = Culture
+                   End Try
+                   Assert.All(Times, Sub(t) Assert.Matches("^[\d:]+ " & If(Date.Now.Hour < 12, "AM", "PM") & "$", t))
                    Assert.Equal(Before + 1, Messages.Count)
                    Assert.True(StayedOpen)
                    Assert.Equal("A" & Chosen & "B", Forms.Form1.RichEditControl.Text)
