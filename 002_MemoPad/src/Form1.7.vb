@@ -32,7 +32,7 @@ Partial Public Class Form1
         ' create bitmap in size we define
         Using font As Font = New Font(fontName, CSng(fontSize))
             ' create font 
-            Dim myFont As Object ' create variable to receive font with styles 
+            Dim myFont As Object = font ' create variable to receive font with styles, regular unless a style below matches
             Dim g As Graphics = Graphics.FromImage(img) ' graphics from bitmap
             g.FillRectangle(Brushes.White, r)
             ' fill bitmap with white background 
@@ -80,6 +80,8 @@ Partial Public Class Form1
                 Else
                     g.DrawString("AaBbCcDdEe", myFont, newbrush, CType(r, RectangleF), sf) 'draw small and capitals
                 End If
+                myFont.Dispose()
+                newbrush.Dispose()
                 g.Dispose()
                 ' dispose graphics 
             End Using
@@ -99,49 +101,52 @@ Partial Public Class Form1
         ' Changes collected on ch take effect together when EndUpdateCharacters is called, so
         ' every Begin must be matched by that End.
         Dim ch As CharacterProperties = RichEditControl.Document.BeginUpdateCharacters(TargetRange)
-        ch.FontName = fontName.ToString() ' assign font names collected to main sub 
-        TargetFontSize = 0
-        ' Description must be numeric; for example, "14" gives 14 pt. Text that CInt cannot
-        ' convert throws, and the click handler reports it.
-        TargetFontSize = CInt(item.Description) ' here real font size is received from item.description and saved  to variable 
-        ch.FontSize = TargetFontSize  ' here saved font size valirable is assigned to main sub
-        Dim allparts As Object = Split((CType(item.Tag, String)), ",")
-        ' here rgb colors are captured from item.tag object
-        ch.ForeColor = Color.FromArgb(allparts(0), allparts(1), allparts(2)) '  here received rgb value is assigned to main sub 
+        Try
+            ch.FontName = fontName.ToString() ' assign font names collected to main sub 
+            TargetFontSize = 0
+            ' Description must be numeric; for example, "14" gives 14 pt. Text that CInt cannot
+            ' convert throws, and the click handler reports it.
+            TargetFontSize = CInt(item.Description) ' here real font size is received from item.description and saved  to variable 
+            ch.FontSize = TargetFontSize  ' here saved font size valirable is assigned to main sub
+            Dim allparts As Object = Split((CType(item.Tag, String)), ",")
+            ' here rgb colors are captured from item.tag object
+            ch.ForeColor = Color.FromArgb(allparts(0), allparts(1), allparts(2)) '  here received rgb value is assigned to main sub 
 
-        ' Each flag is set both ways, so attributes from earlier formatting that the preset lacks
-        ' are cleared.
-        If item.Hint.Contains("Bold") = True Then ' here font attributes are controlled and assigned according to item.hint object
-            ch.Bold = True ' and assigned to main sub
-        Else
-            ch.Bold = False
-        End If
-        If item.Hint.Contains("Italic") = True Then
-            ch.Italic = True
-        Else
-            ch.Italic = False
-        End If
-        If item.Hint.Contains("AllCaps") = True Then
-            ch.AllCaps = True
-        Else
-            ch.AllCaps = False
-        End If
-        If item.Hint.Contains("Strikeout") = True Then
-            ch.Strikeout = StrikeoutType.Single
-        Else
-            ch.Strikeout = StrikeoutType.None
-        End If
-        If item.Hint.Contains("Subscript") = True Then
-            ch.Subscript = True
-        Else
-            ch.Subscript = False
-        End If
-        If item.Hint.Contains("Superscript") = True Then
-            ch.Superscript = True
-        Else
-            ch.Superscript = False
-        End If
-        RichEditControl.Document.EndUpdateCharacters(ch)
+            ' Each flag is set both ways, so attributes from earlier formatting that the preset lacks
+            ' are cleared.
+            If item.Hint.Contains("Bold") = True Then ' here font attributes are controlled and assigned according to item.hint object
+                ch.Bold = True ' and assigned to main sub
+            Else
+                ch.Bold = False
+            End If
+            If item.Hint.Contains("Italic") = True Then
+                ch.Italic = True
+            Else
+                ch.Italic = False
+            End If
+            If item.Hint.Contains("AllCaps") = True Then
+                ch.AllCaps = True
+            Else
+                ch.AllCaps = False
+            End If
+            If item.Hint.Contains("Strikeout") = True Then
+                ch.Strikeout = StrikeoutType.Single
+            Else
+                ch.Strikeout = StrikeoutType.None
+            End If
+            If item.Hint.Contains("Subscript") = True Then
+                ch.Subscript = True
+            Else
+                ch.Subscript = False
+            End If
+            If item.Hint.Contains("Superscript") = True Then
+                ch.Superscript = True
+            Else
+                ch.Superscript = False
+            End If
+        Finally
+            RichEditControl.Document.EndUpdateCharacters(ch)
+        End Try
         If Not item Is Nothing Then
         End If
     End Sub
@@ -165,9 +170,9 @@ Partial Public Class Form1
 
             vi.PaintAppearance.ItemDescriptionAppearance.Normal.DrawString(e.Cache, e.Item.Description, vi.DescriptionBounds)
             Dim app As AppearanceObject = TryCast(vi.PaintAppearance.ItemCaptionAppearance.Normal.Clone(), AppearanceObject)
-            ' Tag is expected to be a Font here, unlike the "r,g,b" string read by SetFont. If it
-            ' is not a Font, DirectCast throws and the outer handler shows the message.
-            app.Font = DirectCast(e.Item.Tag, Font) ''here item.tab object comes from real font list fonts... where font style and font are saved as object to Item.tag object 
+            ' A Tag that is a Font draws the caption in it; the "r,g,b" string read by SetFont keeps
+            ' the caption appearance's font.
+            app.Font = If(TryCast(e.Item.Tag, Font), app.Font) ''here item.tab object comes from real font list fonts... where font style and font are saved as object to Item.tag object 
             Try
                 e.Cache.Graphics.DrawString(e.Item.Caption, app.Font, app.GetForeBrush(e.Cache), vi.CaptionBounds) 'extract font styles and draw gallery items
 

@@ -42,6 +42,9 @@ Public Class InsertTests
                    ' The Arial preset is drawn in its colour 192,0,0.
                    Dim Red As Bitmap = Items(4).Image
                    Assert.True(Enumerable.Range(0, 66 * 49).Select(Function(n) Red.GetPixel(n Mod 66, n \ 66)).Any(Function(c) c.R > 150 AndAlso c.G < 60))
+                   ' A preset in capitals with no other style is drawn in the regular font.
+                   Red = F.GetFontImage(66, 49, "Arial", 12, "192,0,0", New DevExpress.XtraBars.Ribbon.GalleryItem With {.Hint = "AllCaps", .Tag = "192,0,0"})
+                   Assert.True(Enumerable.Range(0, 66 * 49).Select(Function(n) Red.GetPixel(n Mod 66, n \ 66)).Any(Function(c) c.R > 150 AndAlso c.G < 60))
                    Write("hello ", "world")
                    F.RibbonControl1.SelectedPage = F.HomeRibbonPage1
                    Pump()
