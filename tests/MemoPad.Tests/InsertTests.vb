@@ -91,21 +91,33 @@ Public Class InsertTests
                    Using Picture As New Bitmap(7, 5)
                        Picture.Save(Png, Imaging.ImageFormat.Png)
                    End Using
-                   Dim Shown As Size
+                   Dim Shown, DroppedFile, DroppedBitmap As Size, Dropped As String = Path.Combine(Pictures, "dropped.png")
+                   Using Picture As New Bitmap(3, 4)
+                       Picture.Save(Dropped, Imaging.ImageFormat.Png)
+                   End Using
                    Using Server As System.Net.HttpListener = Serve(Png.ToArray())
                        Write("", Server.Prefixes.First() & "picture.png")
                        Later(Of DrgPic)(Sub(d)
                                             ' The picture box shows its loading image until the picture has come.
-                                            Dim Until As Date = Date.Now.AddSeconds(10)
-                                            Do
-                                                Pump()
-                                                If d.PictureBox1.Image IsNot Nothing Then Shown = d.PictureBox1.Image.Size
-                                            Loop Until Shown = New Size(7, 5) OrElse Date.Now > Until
+                                            Dim Wait = Function(Expected As Size) As Size
+                                                           Dim Until As Date = Date.Now.AddSeconds(10), Seen As Size
+                                                           Do
+                                                               Pump()
+                                                               If d.PictureBox1.Image IsNot Nothing Then Seen = d.PictureBox1.Image.Size
+                                                           Loop Until Seen = Expected OrElse Date.Now > Until
+                                                           Return Seen
+                                                       End Function
+                                            Shown = Wait(New Size(7, 5))
+                                            ' A picture file, then bitmap data, dropped on the box is shown.
+                                            Ui.Invoke(d.PictureBox1, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.FileDrop, {Dropped}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                                            DroppedFile = Wait(New Size(3, 4))
+                                            Ui.Invoke(d.PictureBox1, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.Bitmap, New Bitmap(2, 6)), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                                            DroppedBitmap = Wait(New Size(2, 6))
                                             d.Close()
                                         End Sub)
                        Forms.Form1.BarButtonItem34.PerformClick()
                    End Using
-                   Assert.Equal(New Size(7, 5), Shown)
+                   Assert.Equal({New Size(7, 5), New Size(3, 4), New Size(2, 6)}, {Shown, DroppedFile, DroppedBitmap})
                    Clean()
                End Sub)
     End Sub
