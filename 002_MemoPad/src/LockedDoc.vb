@@ -55,7 +55,6 @@ Public Class LockedDoc
         Try
             If allowclose = True Then
                 e.Cancel = False
-                Me.Close()
             Else
                 ' BackupDocs is created if missing; the document is saved in both branches.
                 If My.Computer.FileSystem.DirectoryExists(Application.StartupPath & "\BackupDocs") = False Then
