@@ -15,6 +15,7 @@ Public Class MyMusic
                 file = ""
                 '//Assign value of the first (and actually the only) file
                 file = MyFiles(0)
+                Label3.Text = file
 
                 BackstageControl.Panel1.Visible = True
                 BackstageControl.Panel1.BringToFront()
@@ -22,6 +23,7 @@ Public Class MyMusic
                 BackstageControl.Panel3.BringToFront()
                 BackstageControl.Button1.Image = My.Resources.Pause_32_32_32
 
+                Me.Hide()
             End If
         Catch ex As Exception
             MsgBox("That is not a music file type, it might be unsupported or corrupt!", MsgBoxStyle.Information, "Info")
@@ -94,6 +96,7 @@ Public Class MyMusic
                 file = ""
                 '//Assign value of the first (and actually the only) file
                 file = MyFiles(0)
+                Label3.Text = file
 
                 BackstageControl.Panel1.Visible = True
                 BackstageControl.Panel1.BringToFront()
@@ -101,6 +104,7 @@ Public Class MyMusic
                 BackstageControl.Panel3.BringToFront()
                 BackstageControl.Button1.Image = My.Resources.Pause_32_32_32
 
+                Me.Hide()
             End If
         Catch ex As Exception
             ' This message appears for every exception, not only a bad file type.
@@ -119,6 +123,7 @@ Public Class MyMusic
                 file = ""
                 '//Assign value of the first (and actually the only) file
                 file = MyFiles(0)
+                Label3.Text = file
 
                 BackstageControl.Panel1.Visible = True
                 BackstageControl.Panel1.BringToFront()
@@ -126,6 +131,7 @@ Public Class MyMusic
                 BackstageControl.Panel3.BringToFront()
                 BackstageControl.Button1.Image = My.Resources.Pause_32_32_32
 
+                Me.Hide()
             End If
         Catch ex As Exception
             MsgBox("That is not a music file type, it might be unsupported or corrupt!", MsgBoxStyle.Information, "Info")
@@ -136,7 +142,7 @@ Public Class MyMusic
 
     End Sub
 
-    Private Sub Panel2_DragLeave(sender As Object, e As System.EventArgs) Handles Panel2.DragLeave
+    Private Sub Panel2_DragLeave(sender As Object, e As System.EventArgs) Handles Panel2.DragLeave, MyBase.DragLeave
         Try
             Me.Cursor = Cursors.Default
         Catch ex As Exception
@@ -144,9 +150,10 @@ Public Class MyMusic
         End Try
     End Sub
 
-    Private Sub Panel2_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles Panel2.DragEnter
+    Private Sub Panel2_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles Panel2.DragEnter, MyBase.DragEnter
         Try
             Me.Cursor = Cursors.UpArrow
+            If e.Data.GetDataPresent(DataFormats.FileDrop) Then e.Effect = DragDropEffects.Copy
         Catch ex As Exception
 
         End Try

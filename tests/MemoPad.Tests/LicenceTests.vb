@@ -269,6 +269,20 @@ Public Class MenuScreenTests
                     Shown.Add(Menu.Button1.Text)
                 Next
                 Assert.Equal({"Pause", "Play", "Pause", "Play"}, Shown)
+                ' A file dragged onto the target, or the form, is taken as the chosen one.
+                Dim Dropped = Path.Combine(Folder, "Dropped.wav")
+                File.Copy(Wav, Dropped, True)
+                ClickMenu(Menu.btnMusic)
+                Dim Drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, {Dropped}), 0, 0, 0, DragDropEffects.Copy Or DragDropEffects.Move, DragDropEffects.None)
+                Ui.Invoke(Music, "OnDragEnter", Drop)
+                Assert.Equal(DragDropEffects.Copy, Drop.Effect)
+                Drop.Effect = DragDropEffects.None
+                Ui.Invoke(Music.Panel2, "OnDragEnter", Drop)
+                Assert.Equal(DragDropEffects.Copy, Drop.Effect)
+                Ui.Invoke(Music.Panel2, "OnDragDrop", Drop)
+                Pump()
+                Assert.False(Music.Visible)
+                Assert.Equal("Dropped", Menu.Label1.Text)
             Finally
                 Forms.Form1.RibbonControl1.HideApplicationButtonContentControl()
             End Try
