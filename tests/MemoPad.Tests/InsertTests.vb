@@ -7,15 +7,24 @@ Public Class InsertTests
         Ui.Run(Sub()
                    StartMemoPad()
                    Write("A", "", "B")
-                   Dim Before As Integer = Messages.Count, StayedOpen As Boolean, Chosen As String = Nothing
+                   Dim Before As Integer = Messages.Count, StayedOpen As Boolean, Chosen As String = Nothing, Times As String() = Nothing
                    Later(Of Date_and_time)(Sub(d)
+                                               Times = d.ListBoxControl1.Items.Cast(Of String)().Where(Function(i) i.Contains(":")).ToArray()
                                                d.SimpleButton3.PerformClick()
                                                StayedOpen = d.Visible
                                                d.ListBoxControl1.SelectedIndex = 0
                                                Chosen = CStr(d.ListBoxControl1.SelectedItem)
                                                d.SimpleButton3.PerformClick()
                                            End Sub)
-                   Forms.Form1.BarButtonItem21.PerformClick()
+                   ' On a 12-hour clock, each time shows the marker of the hour, once.
+                   Dim Culture = System.Threading.Thread.CurrentThread.CurrentCulture
+                   System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("en-US")
+                   Try
+                       Forms.Form1.BarButtonItem21.PerformClick()
+                   Finally
+                       System.Threading.Thread.CurrentThread.CurrentCulture = Culture
+                   End Try
+                   Assert.All(Times, Sub(t) Assert.Matches("^[\d:]+ " & If(Date.Now.Hour < 12, "AM", "PM") & "$", t))
                    Assert.Equal(Before + 1, Messages.Count)
                    Assert.True(StayedOpen)
                    Assert.Equal("A" & Chosen & "B", Forms.Form1.RichEditControl.Text)
@@ -32,6 +41,9 @@ Public Class InsertTests
                    Assert.All(Items, Sub(i) Assert.Equal(New Size(66, 49), i.Image.Size))
                    ' The Arial preset is drawn in its colour 192,0,0.
                    Dim Red As Bitmap = Items(4).Image
+                   Assert.True(Enumerable.Range(0, 66 * 49).Select(Function(n) Red.GetPixel(n Mod 66, n \ 66)).Any(Function(c) c.R > 150 AndAlso c.G < 60))
+                   ' A preset in capitals with no other style is drawn in the regular font.
+                   Red = F.GetFontImage(66, 49, "Arial", 12, "192,0,0", New DevExpress.XtraBars.Ribbon.GalleryItem With {.Hint = "AllCaps", .Tag = "192,0,0"})
                    Assert.True(Enumerable.Range(0, 66 * 49).Select(Function(n) Red.GetPixel(n Mod 66, n \ 66)).Any(Function(c) c.R > 150 AndAlso c.G < 60))
                    Write("hello ", "world")
                    F.RibbonControl1.SelectedPage = F.HomeRibbonPage1
@@ -79,21 +91,33 @@ Public Class InsertTests
                    Using Picture As New Bitmap(7, 5)
                        Picture.Save(Png, Imaging.ImageFormat.Png)
                    End Using
-                   Dim Shown As Size
+                   Dim Shown, DroppedFile, DroppedBitmap As Size, Dropped As String = Path.Combine(Pictures, "dropped.png")
+                   Using Picture As New Bitmap(3, 4)
+                       Picture.Save(Dropped, Imaging.ImageFormat.Png)
+                   End Using
                    Using Server As System.Net.HttpListener = Serve(Png.ToArray())
                        Write("", Server.Prefixes.First() & "picture.png")
                        Later(Of DrgPic)(Sub(d)
                                             ' The picture box shows its loading image until the picture has come.
-                                            Dim Until As Date = Date.Now.AddSeconds(10)
-                                            Do
-                                                Pump()
-                                                If d.PictureBox1.Image IsNot Nothing Then Shown = d.PictureBox1.Image.Size
-                                            Loop Until Shown = New Size(7, 5) OrElse Date.Now > Until
+                                            Dim Wait = Function(Expected As Size) As Size
+                                                           Dim Until As Date = Date.Now.AddSeconds(10), Seen As Size
+                                                           Do
+                                                               Pump()
+                                                               If d.PictureBox1.Image IsNot Nothing Then Seen = d.PictureBox1.Image.Size
+                                                           Loop Until Seen = Expected OrElse Date.Now > Until
+                                                           Return Seen
+                                                       End Function
+                                            Shown = Wait(New Size(7, 5))
+                                            ' A picture file, then bitmap data, dropped on the box is shown.
+                                            Ui.Invoke(d.PictureBox1, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.FileDrop, {Dropped}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                                            DroppedFile = Wait(New Size(3, 4))
+                                            Ui.Invoke(d.PictureBox1, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.Bitmap, New Bitmap(2, 6)), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                                            DroppedBitmap = Wait(New Size(2, 6))
                                             d.Close()
                                         End Sub)
                        Forms.Form1.BarButtonItem34.PerformClick()
                    End Using
-                   Assert.Equal(New Size(7, 5), Shown)
+                   Assert.Equal({New Size(7, 5), New Size(3, 4), New Size(2, 6)}, {Shown, DroppedFile, DroppedBitmap})
                    Clean()
                End Sub)
     End Sub
