@@ -391,9 +391,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub C1TaskDialog3_ButtonClick(ByVal sender As Object, ByVal e As C1.Win.C1Win7Pack.TaskDialogButtonClickEventArgs) Handles C1TaskDialog3.ButtonClick
-        ' Any button click is routed to the first custom button, which stays disabled until the
-        ' download completes.
-        C1TaskDialog3.ClickButton(C1TaskDialog3.CustomButtons(0))
+        ' Any other button click is routed to the first custom button, which stays disabled until the
+        ' download completes; a click on that button itself is not routed again.
+        If e.CustomButton IsNot C1TaskDialog3.CustomButtons(0) Then C1TaskDialog3.ClickButton(C1TaskDialog3.CustomButtons(0))
     End Sub
 
     Private Sub WebClient1_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WebClient1.DownloadFileCompleted

@@ -49,7 +49,6 @@ Namespace C1.Win.C1Win7Pack
         Private _footerText As String = ""
         Private _form As Form
         Private _main, _footer As Label
-        Private _clicking As Boolean
 
         Public Event ButtonClick As EventHandler(Of TaskDialogButtonClickEventArgs)
         Public Event Initialized As EventHandler
@@ -126,17 +125,11 @@ Namespace C1.Win.C1Win7Pack
             If _form IsNot Nothing Then _form.Close()
         End Sub
 
-        ' Clicks a custom button: ButtonClick is raised (not again from inside its own handler),
-        ' then the dialog closes unless the handler cancelled.
+        ' Clicks a custom button: ButtonClick is raised (also when a ButtonClick handler clicks, as the real
+        ' dialog does), then the dialog closes unless the handler cancelled.
         Public Sub ClickButton(button As TaskDialogButton)
-            If _clicking Then Return
             Dim e As New TaskDialogButtonClickEventArgs(button)
-            _clicking = True
-            Try
-                RaiseEvent ButtonClick(Me, e)
-            Finally
-                _clicking = False
-            End Try
+            RaiseEvent ButtonClick(Me, e)
             If Not e.Cancel Then Close()
         End Sub
     End Class

@@ -59,11 +59,27 @@ Public Class InsertTests
                    StartMemoPad()
                    Dim F As Form1 = Forms.Form1
                    Dim Target As String = Path.Combine(Folder, "download.txt")
+                   ' The dialog's button, clicked once the dialog is up, closes it; the download goes on until
+                   ' its end enables the button.
+                   Dim Clicked As Exception = Nothing
+                   Dim Click As EventHandler = Sub()
+                                                   Try
+                                                       F.C1TaskDialog3.ClickButton(F.C1TaskDialog3.CustomButtons(0))
+                                                   Catch ex As Exception
+                                                       Clicked = ex
+                                                   End Try
+                                               End Sub
+                   AddHandler F.C1TaskDialog3.Initialized, Click
                    Using Server As System.Net.HttpListener = Serve("Downloaded by MemoPad")
                        Write("", Server.Prefixes.First() & "notes.txt")
                        WhenShown(Of Form)(ScreensTests.Choose(Target))
                        F.BarButtonItem24.PerformClick()
+                       RemoveHandler F.C1TaskDialog3.Initialized, Click
+                       Do
+                           Pump()
+                       Loop Until F.C1TaskDialog3.CustomButtons(0).Enabled
                    End Using
+                   Assert.Null(Clicked)
                    Assert.Equal("Downloaded by MemoPad", File.ReadAllText(Target))
                    Dim Links As IEnumerable(Of Object) = GetType(DevExpress.XtraRichEdit.API.Native.Document).GetProperty("Hyperlinks", Hidden).GetValue(F.RichEditControl.Document)
                    Assert.Equal(Target, Links.Single().NavigateUri)
