@@ -2,21 +2,21 @@ Imports MySql.Data.MySqlClient
 Public Class DownloadUpdate
     Public DownloadUrl As String = "N/A"
     Public AllowClose As Boolean
+    Private PointsGiven As Boolean
 
     Private Sub DownloadUpdate_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             If Not ProgressBarControl1.Text = "100" Then
-                AllowClose = True
+                AllowClose = Not WebClient1.IsBusy
                 If AllowClose = True Then
                     e.Cancel = False
-                    Me.Close()
                 Else
                     MsgBox("You cannot cancel updating MemoPad, please wait until it completes...", MsgBoxStyle.Information, "Info")
                 End If
             Else
                 AllowClose = False
             End If
-            If AllowClose = True And WebClient1.IsBusy Then
+            If AllowClose = False And WebClient1.IsBusy Then
                 e.Cancel = True
             End If
         Catch ex As Exception
@@ -27,7 +27,8 @@ Public Class DownloadUpdate
         Try
             ProgressBarControl1.Text = e.ProgressPercentage.ToString()
             Label1.Text = "Downloading... " & e.ProgressPercentage & "% " & "(" & e.BytesReceived & "/" & e.TotalBytesToReceive & ")"
-            If Not My.Settings.KUsername & My.Settings.KPassword = vbNullString Then
+            If Not PointsGiven And Not My.Settings.KUsername & My.Settings.KPassword = vbNullString Then
+                PointsGiven = True
                 Label1.Text = "Giving " & My.Settings.KUsername & " 30 Points..."
                 SplashScreenManager1.ShowWaitForm()
                 Dim MysqlConn As MySqlConnection
@@ -38,7 +39,7 @@ Public Class DownloadUpdate
                 Dim UserExists As String
                 MysqlConn.Open()
                 Dim sqlDa As New MySqlDataAdapter
-                UserExists = "Update Users set Points = '30' where Username = @Username"
+                UserExists = "Update Users set Points = Points + 30 where Username = @Username"
                 sqlCmd = New MySqlCommand
                 sqlCmd.Connection = MysqlConn
                 sqlCmd.CommandText = UserExists
@@ -50,14 +51,19 @@ Public Class DownloadUpdate
                 Else
                     SplashScreenManager1.CloseWaitForm()
                 End If
+                ExistsQ.Close()
+                MysqlConn.Close()
             End If
         Catch ex As Exception
+            SplashScreenManager1.CloseWaitForm()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error!")
         End Try
     End Sub
 
     Private Sub DownloadUpdate_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
-            If DownloadUrl = "" Then
+            PointsGiven = False
+            If DownloadUrl = "" Or DownloadUrl = "N/A" Then
                 MsgBox("No update download source could be found, aborting operation!", MsgBoxStyle.Exclamation, "Error!")
                 Me.Close()
             Else
@@ -74,13 +80,20 @@ Public Class DownloadUpdate
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error!")
+            Me.Close()
         End Try
         
     End Sub
 
     Private Sub WebClient1_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WebClient1.DownloadFileCompleted
         Try
-            If MsgBox("A restart is required to complete the update, all of your current work will be erased. Would you like to restart MemoPad now?", MsgBoxStyle.YesNo, "Restart now?") = MsgBoxResult.Yes Then
+            If e.Error IsNot Nothing Then
+                ' What a failed or cancelled download left is no update: the next start must not apply it.
+                IO.File.Delete(Application.StartupPath & "\MemoPadUpdate.exe")
+                MsgBox(e.Error.Message, MsgBoxStyle.Exclamation, "Error!")
+                Me.Close()
+            ElseIf MsgBox("A restart is required to complete the update, all of your current work will be erased. Would you like to restart MemoPad now?", MsgBoxStyle.YesNo, "Restart now?") = MsgBoxResult.Yes Then
                 Application.Restart()
                 Me.Close()
             Else

@@ -307,7 +307,8 @@ Public Class MenuScreenTests
     End Sub
 
     ' Job 33: Update downloads UpdateDownloadLink (a local server) to MemoPadUpdate.exe beside the
-    ' program (the next start puts it in place of MemoPad.exe: DocumentTests' start test).
+    ' program (the next start puts it in place of MemoPad.exe: DocumentTests' start test). While it
+    ' downloads, closing is refused with a message; a signed-in user is given 30 points, once.
     <Fact>
     Public Sub UpdateIsDownloadedBesideMemoPad()
         Ui.Run(Sub()
@@ -316,31 +317,36 @@ Public Class MenuScreenTests
             Dim Here = Application.StartupPath
             Dim Program = Path.Combine(Here, "MemoPad.exe"), Update = Path.Combine(Here, "MemoPadUpdate.exe"), Old = Path.Combine(Here, "MemoPad_Old.exe")
             Assert.False(File.Exists(Program) OrElse File.Exists(Update) OrElse File.Exists(Old), "the test host's folder holds a MemoPad file")
-            Dim Body = Text.Encoding.ASCII.GetBytes("MemoPad 12.1")
-            Dim Probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-            Probe.Start()
-            Dim Address = "http://127.0.0.1:" & CType(Probe.LocalEndpoint, Net.IPEndPoint).Port & "/"
-            Probe.Stop()
-            Dim Server As New Net.HttpListener
-            Server.Prefixes.Add(Address)
-            Server.Start()
-            Dim Serving = Task.Run(Sub()
-                Dim c = Server.GetContext()
-                c.Response.ContentLength64 = Body.Length
-                c.Response.OutputStream.Write(Body, 0, Body.Length)
-                c.Response.Close()
+            Dim Body = Text.Encoding.ASCII.GetBytes("MemoPad 12.1" & New String("."c, 200000))
+            Dim Closed As New Threading.ManualResetEventSlim
+            Dim Server = Serve("Content-Length: " & Body.Length, Sub(Output)
+                Output.Write(Body, 0, 100000)
+                Closed.Wait(10000)
+                Output.Write(Body, 100000, Body.Length - 100000)
             End Sub)
             Try
-                Settings.UpdateDownloadLink = Address & "MemoPad.exe"
+                Users("INSERT INTO Users VALUES ('update.test', 5) ON DUPLICATE KEY UPDATE Points = 5")
+                Settings.KUsername = "update.test"
+                Settings.KPassword = "secret"
+                Settings.UpdateDownloadLink = "http://127.0.0.1:" & CType(Server.LocalEndpoint, Net.IPEndPoint).Port & "/MemoPad.exe"
                 MessageAnswer = "No"
+                Answer(Of DownloadUpdate)(Sub(d)
+                    d.Close()
+                    Closed.Set()
+                End Sub)
                 ClickMenu(Forms.BackstageControl.btnUpdate)
-                Assert.True(Serving.Wait(1000))
+                Done()
                 Assert.Equal(Body, File.ReadAllBytes(Update))
-                Assert.Contains("A restart is required to complete the update, all of your current work will be erased. Would you like to restart MemoPad now?", Messages)
+                Assert.Equal({"You cannot cancel updating MemoPad, please wait until it completes...",
+                              "A restart is required to complete the update, all of your current work will be erased. Would you like to restart MemoPad now?"}, Messages)
+                Assert.Equal("35", Users("SELECT Points FROM Users WHERE Username = 'update.test'"))
+                Assert.Empty(Application.OpenForms.OfType(Of WaitForm1)())
             Finally
                 MessageAnswer = "OK"
-                Server.Close()
+                Server.Stop()
                 Settings.UpdateDownloadLink = ""
+                Settings.KUsername = ""
+                Settings.KPassword = ""
                 For Each f In {Program, Update, Old}
                     File.Delete(f)
                 Next
@@ -348,7 +354,45 @@ Public Class MenuScreenTests
         End Sub)
     End Sub
 
-    ' Job 33: with no UpdateDownloadLink, Update says so, fetches nothing and closes.
+    ' Job 33: a download that breaks off says so and leaves no MemoPadUpdate.exe for the next start to put
+    ' in place of MemoPad.exe; the points server out of reach (before that) says so and leaves no wait form up.
+    <Fact>
+    Public Sub UpdateThatBreaksOffSaysSoAndLeavesNothingToApply()
+        Ui.Run(Sub()
+            StartMemoPad()
+            Messages.Clear()
+            Dim Update = Path.Combine(Application.StartupPath, "MemoPadUpdate.exe")
+            ' One chunk of 1000 bytes, then the connection closes once the points failure has been answered.
+            Dim Server = Serve("Transfer-Encoding: chunked", Sub(Output)
+                Dim Chunk = Text.Encoding.ASCII.GetBytes("3e8" & vbCrLf & New String("."c, 1000) & vbCrLf)
+                Output.Write(Chunk, 0, Chunk.Length)
+                Threading.SpinWait.SpinUntil(Function() Messages.Count > 0, 10000)
+            End Sub)
+            Try
+                Settings.KUsername = "update.test"
+                Settings.KPassword = "secret"
+                Settings.LicenseServer = "127.0.0.2"
+                Settings.UpdateDownloadLink = "http://127.0.0.1:" & CType(Server.LocalEndpoint, Net.IPEndPoint).Port & "/MemoPad.exe"
+                MessageAnswer = "No"
+                ClickMenu(Forms.BackstageControl.btnUpdate)
+                Assert.Equal(2, Messages.Count)
+                Assert.DoesNotContain("A restart is required to complete the update, all of your current work will be erased. Would you like to restart MemoPad now?", Messages)
+                Assert.False(File.Exists(Update))
+                Assert.Empty(Application.OpenForms.OfType(Of WaitForm1)())
+            Finally
+                MessageAnswer = "OK"
+                Server.Stop()
+                Settings.UpdateDownloadLink = ""
+                Settings.LicenseServer = "127.0.0.1"
+                Settings.KUsername = ""
+                Settings.KPassword = ""
+                File.Delete(Update)
+            End Try
+        End Sub)
+    End Sub
+
+    ' Job 33: with no UpdateDownloadLink, Update says so, fetches nothing and closes; so with a link that
+    ' is no address.
     <Fact>
     Public Sub UpdateWithoutALinkSaysSo()
         Ui.Run(Sub()
@@ -359,8 +403,50 @@ Public Class MenuScreenTests
             ClickMenu(Forms.BackstageControl.btnUpdate)
             Assert.Equal({"No update download source could be found, aborting operation!"}, Messages)
             Assert.False(File.Exists(Path.Combine(Application.StartupPath, "MemoPadUpdate.exe")))
+            Try
+                Settings.UpdateDownloadLink = "MemoPad.exe"
+                ClickMenu(Forms.BackstageControl.btnUpdate)
+                Assert.Equal(2, Messages.Count)
+                Assert.False(File.Exists(Path.Combine(Application.StartupPath, "MemoPadUpdate.exe")))
+            Finally
+                Settings.UpdateDownloadLink = ""
+            End Try
         End Sub)
     End Sub
+
+    ''' <summary>Answers one request on a free port of 127.0.0.1 with 200, the header given and what Send writes,
+    ''' then closes the connection.</summary>
+    Private Shared Function Serve(ByVal Header As String, ByVal Send As Action(Of Stream)) As Net.Sockets.TcpListener
+        Dim Server As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Server.Start()
+        Task.Run(Sub()
+            Try
+                Using Client = Server.AcceptTcpClient(), Output = Client.GetStream()
+                    Dim Request As String = "", Buffer(4095) As Byte, Read As Integer
+                    Do
+                        Read = Output.Read(Buffer, 0, Buffer.Length)
+                        Request &= Text.Encoding.ASCII.GetString(Buffer, 0, Read)
+                    Loop Until Read = 0 OrElse Request.Contains(vbCrLf & vbCrLf)
+                    Dim Head = Text.Encoding.ASCII.GetBytes("HTTP/1.1 200 OK" & vbCrLf & Header & vbCrLf & vbCrLf)
+                    Output.Write(Head, 0, Head.Length)
+                    Send(Output)
+                End Using
+            Catch ex As Exception
+            End Try
+        End Sub)
+        Return Server
+    End Function
+
+    ''' <summary>Runs SQL on the Users table of the licence-server stand-in as its owner (MemoPad's account may
+    ''' not insert); gives what it prints.</summary>
+    Private Shared Function Users(ByVal Sql As String) As String
+        Dim Socket = Path.Combine(If(Environment.GetEnvironmentVariable("LICENCE_SERVER_DIR"), "/tmp/memopad-licence-server"), "mariadb.sock")
+        Dim Client = Process.Start(New ProcessStartInfo("mariadb", "--no-defaults --user=" & Environment.UserName & " --socket=" & Socket &
+                                                        " -N -D ""<db-name>"" -e """ & Sql & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim Printed = Client.StandardOutput.ReadToEnd().Trim()
+        Client.WaitForExit()
+        Return Printed
+    End Function
 
     ' Job 34: Feedback (status bar) and Translate (application menu) open their web pages with no
     ' internet and stay usable.
