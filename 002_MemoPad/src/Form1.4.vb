@@ -401,7 +401,7 @@ Partial Public Class Form1
 
             ' This is in its own Try so that a selection without a hyperlink does not stop the new
             ' link from being created below.
-            RichEditControl.Document.RemoveHyperlink(RichEditControl.Document.Selection)
+            If e.Error Is Nothing Then RichEditControl.Document.RemoveHyperlink(RichEditControl.Document.Selection)
 
         Catch ex As Exception
 
@@ -410,8 +410,12 @@ Partial Public Class Form1
         Try
 
             ' After the download, the selection links to the local file chosen in SaveFileDialog1
-            ' rather than to the web address.
-            RichEditControl.Document.CreateHyperlink(RichEditControl.Document.Selection).NavigateUri = SaveFileDialog1.FileName
+            ' rather than to the web address; a failed download is reported instead.
+            If e.Error Is Nothing Then
+                RichEditControl.Document.CreateHyperlink(RichEditControl.Document.Selection).NavigateUri = SaveFileDialog1.FileName
+            Else
+                MsgBox(e.Error.Message, MsgBoxStyle.Exclamation, "ERROR")
+            End If
 
             C1TaskDialog3.CustomButtons(0).Enabled = True
             ' The progress value and footer are reset so that the next download starts from a
