@@ -446,11 +446,12 @@ Partial Public Class Form1
             C1TaskDialog3.ProgressBar.Value = 0
             ' The selected text is used as the download address, so it must parse as an absolute
             ' URI. Otherwise the Uri constructor throws and the message box is shown instead of
-            ' starting the download.
+            ' starting the download, and the dialog closes.
             WebClient1.DownloadFileAsync(New Uri(RichEditControl.Document.GetText(RichEditControl.Document.Selection)), SaveFileDialog1.FileName)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "ERROR")
+            C1TaskDialog3.Close()
         End Try
     End Sub
 

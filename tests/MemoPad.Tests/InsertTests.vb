@@ -83,6 +83,12 @@ Public Class InsertTests
                    Assert.Equal("Downloaded by MemoPad", File.ReadAllText(Target))
                    Dim Links As IEnumerable(Of Object) = GetType(DevExpress.XtraRichEdit.API.Native.Document).GetProperty("Hyperlinks", Hidden).GetValue(F.RichEditControl.Document)
                    Assert.Equal(Target, Links.Single().NavigateUri)
+                   ' A selection that is no address is refused with a message, and the dialog closes again.
+                   Messages.Clear()
+                   Write("", "notes")
+                   WhenShown(Of Form)(ScreensTests.Choose(Path.Combine(Folder, "download2.txt")))
+                   F.BarButtonItem24.PerformClick()
+                   Assert.Equal(1, Messages.Count)
                    Clean()
                End Sub)
     End Sub
