@@ -394,9 +394,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub C1TaskDialog3_ButtonClick(ByVal sender As Object, ByVal e As C1.Win.C1Win7Pack.TaskDialogButtonClickEventArgs) Handles C1TaskDialog3.ButtonClick
-        ' Any button click is routed to the first custom button, which stays disabled until the
-        ' download completes.
-        C1TaskDialog3.ClickButton(C1TaskDialog3.CustomButtons(0))
+        ' Any other button click is routed to the first custom button, which stays disabled until the
+        ' download completes; a click on that button itself is not routed again.
+        If e.CustomButton IsNot C1TaskDialog3.CustomButtons(0) Then C1TaskDialog3.ClickButton(C1TaskDialog3.CustomButtons(0))
     End Sub
 
     Private Sub WebClient1_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WebClient1.DownloadFileCompleted
@@ -404,7 +404,7 @@ Partial Public Class Form1
 
             ' This is in its own Try so that a selection without a hyperlink does not stop the new
             ' link from being created below.
-            RichEditControl.Document.RemoveHyperlink(RichEditControl.Document.Selection)
+            If e.Error Is Nothing Then RichEditControl.Document.RemoveHyperlink(RichEditControl.Document.Selection)
 
         Catch ex As Exception
 
@@ -413,8 +413,12 @@ Partial Public Class Form1
         Try
 
             ' After the download, the selection links to the local file chosen in SaveFileDialog1
-            ' rather than to the web address.
-            RichEditControl.Document.CreateHyperlink(RichEditControl.Document.Selection).NavigateUri = SaveFileDialog1.FileName
+            ' rather than to the web address; a failed download is reported instead.
+            If e.Error Is Nothing Then
+                RichEditControl.Document.CreateHyperlink(RichEditControl.Document.Selection).NavigateUri = SaveFileDialog1.FileName
+            Else
+                MsgBox(e.Error.Message, MsgBoxStyle.Exclamation, "ERROR")
+            End If
 
             C1TaskDialog3.CustomButtons(0).Enabled = True
             ' The progress value and footer are reset so that the next download starts from a
@@ -445,11 +449,12 @@ Partial Public Class Form1
             C1TaskDialog3.ProgressBar.Value = 0
             ' The selected text is used as the download address, so it must parse as an absolute
             ' URI. Otherwise the Uri constructor throws and the message box is shown instead of
-            ' starting the download.
+            ' starting the download, and the dialog closes.
             WebClient1.DownloadFileAsync(New Uri(RichEditControl.Document.GetText(RichEditControl.Document.Selection)), SaveFileDialog1.FileName)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "ERROR")
+            C1TaskDialog3.Close()
         End Try
     End Sub
 
