@@ -39,7 +39,7 @@ Public Class DownloadUpdate
                 Dim UserExists As String
                 MysqlConn.Open()
                 Dim sqlDa As New MySqlDataAdapter
-                UserExists = "Update Users set Points = Points + 30 where Username = @Username"
+                UserExists = "Update Users set Points = '30' where Username = @Username"
                 sqlCmd = New MySqlCommand
                 sqlCmd.Connection = MysqlConn
                 sqlCmd.CommandText = UserExists

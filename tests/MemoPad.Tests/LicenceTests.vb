@@ -322,7 +322,7 @@ Public Class MenuScreenTests
 
     ' Job 33: Update downloads UpdateDownloadLink (a local server) to MemoPadUpdate.exe beside the
     ' program (the next start puts it in place of MemoPad.exe: DocumentTests' start test). While it
-    ' downloads, closing is refused with a message; a signed-in user is given 30 points, once.
+    ' downloads, closing is refused with a message; a signed-in user's points are set to 30, once.
     <Fact>
     Public Sub UpdateIsDownloadedBesideMemoPad()
         Ui.Run(Sub()
@@ -353,7 +353,7 @@ Public Class MenuScreenTests
                 Assert.Equal(Body, File.ReadAllBytes(Update))
                 Assert.Equal({"You cannot cancel updating MemoPad, please wait until it completes...",
                               "A restart is required to complete the update, all of your current work will be erased. Would you like to restart MemoPad now?"}, Messages)
-                Assert.Equal("35", Users("SELECT Points FROM Users WHERE Username = 'update.test'"))
+                Assert.Equal("30", Users("SELECT Points FROM Users WHERE Username = 'update.test'"))
                 Assert.Empty(Application.OpenForms.OfType(Of WaitForm1)())
             Finally
                 MessageAnswer = "OK"
