@@ -125,7 +125,7 @@ Public Class Export
                 ps.ExportToImage(SaveFileDialog1.FileName, format)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "ERROR!")
         End Try
     End Sub
 

@@ -64,6 +64,17 @@ Public Class ScreensTests
                                If Kinds(i) = "html" Then Assert.Contains("<p>Alpha paragraph</p>", Content)
                        End Select
                    Next
+                   ' A file another program holds is not written: the export says so.
+                   Dim Held As String = Path.Combine(Folder, "held.txt")
+                   Using Holder As New FileStream(Held, FileMode.Create, FileAccess.ReadWrite, FileShare.None)
+                       Dim Count As Integer = Messages.Count
+                       WhenShown(Of Form)(Choose(Held))
+                       Click(Screen.TileItem1)
+                       Pump()
+                       ' Asked whether to overwrite it, then told why that failed.
+                       Assert.Equal(Count + 2, Messages.Count)
+                       Assert.Contains("held.txt", Messages.Last())
+                   End Using
                    Screen.Close()
                    Editor.Text = ""
                    Editor.Modified = False
