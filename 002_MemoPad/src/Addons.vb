@@ -9,22 +9,22 @@ addonarea:  If My.Computer.FileSystem.DirectoryExists(Application.StartupPath + 
 
             Dim st As String
             st = ListBoxControl1.ItemCount.ToString
-            ' The list is cleared and rebuilt from disk on every pass, so the labels reflect the
-            ' full list after each file.
+            ' The list is cleared and rebuilt from disk on every pass, and the labels then show
+            ' whether it holds any program, also when the folder is empty.
             For Each sFile As IO.FileInfo In fileInfo
                 Call GetItems()
                 Call ReplaceInListbox(Application.StartupPath + "\Addons\", "", ListBoxControl1)
                 Call ReplaceInListbox(".exe", "", ListBoxControl1)
 
                 ListBoxControl1.FindString(".exe")
-                If ListBoxControl1.ItemCount = 0 Then
-                    LabelControl2.Visible = True
-                    LabelControl1.Visible = False
-                Else
-                    LabelControl2.Visible = False
-                    LabelControl1.Visible = True
-                End If
             Next
+            If ListBoxControl1.ItemCount = 0 Then
+                LabelControl2.Visible = True
+                LabelControl1.Visible = False
+            Else
+                LabelControl2.Visible = False
+                LabelControl1.Visible = True
+            End If
         Else
             My.Computer.FileSystem.CreateDirectory(Application.StartupPath + "\Addons\")
             GoTo addonarea

@@ -112,6 +112,14 @@ Public Class ScreensTests
         Dim Files = {"Hello.exe", "Hello.txt", "notes.md"}.Select(Function(n) Path.Combine(Folder, n)).ToArray()
         Directory.CreateDirectory(Folder)
         Try
+            ' None installed yet: the screen says so.
+            Ui.Run(Sub()
+                       StartMemoPad()
+                       Forms.Addons.Show()
+                       Pump()
+                       Assert.True(Forms.Addons.LabelControl2.Visible)
+                       Forms.Addons.Close()
+                   End Sub)
             ' A tiny script stands in for an add-on program: it only leaves a marker file.
             File.WriteAllText(Files(0), "#!/bin/sh" & vbLf & "echo started > '" & Marker & "'" & vbLf)
             Process.Start("chmod", "+x """ & Files(0) & """").WaitForExit()
