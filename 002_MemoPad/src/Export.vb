@@ -124,6 +124,7 @@ Public Class Export
                 End Select
                 ps.ExportToImage(SaveFileDialog1.FileName, format)
             End If
+            ps.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "ERROR!")
         End Try
