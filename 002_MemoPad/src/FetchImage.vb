@@ -158,14 +158,15 @@ Public Class FetchImage
 
     ''' <summary>
     ''' This draws a one-pixel border in the same green as the Default tile's border. The outline is
-    ''' drawn one pixel past its width and height, so both are reduced by 1. For example, a full
-    ''' 287x23 repaint draws at (0,0,286,22), which covers pixels 0–286 by 0–22 inside the panel.
+    ''' drawn one pixel past its width and height, so both are reduced by 1. For example, the
+    ''' 287x23 panel draws at (0,0,286,22), which covers pixels 0–286 by 0–22 inside the panel.
     ''' </summary>
     Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         Try
             Dim clr As Color = Color.FromArgb(127, 203, 52)
             Dim p As New Pen(clr)
-            e.Graphics.DrawRectangle(p, e.ClipRectangle.Left, e.ClipRectangle.Top, e.ClipRectangle.Width - 1, e.ClipRectangle.Height - 1)
+            e.Graphics.DrawRectangle(p, 0, 0, Panel1.Width - 1, Panel1.Height - 1)
+            p.Dispose()
         Catch ex As Exception
         End Try
     End Sub
