@@ -141,18 +141,19 @@ Public Class FetchImage
 
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         Try
+            ' The image is loaded before the path is saved. If loading throws, nothing is saved,
+            ' the background stays as it was, the error is shown and the dialog stays open.
+            ImagePic.GetImagesContent(OpenFileDialog1.FileName)
+            BackstageControl.pnlMain.BackgroundImage = ImagePic.img
             ' The full path is saved, so the custom background depends on the file staying at that
             ' path.
             My.Settings.MetroLocation = OpenFileDialog1.FileName
             My.Settings.Save()
             My.Settings.Reload()
-            ' The path is saved before the image is loaded. If loading throws, the new path stays
-            ' saved, the background stays as it was, and the dialog stays open.
-            ImagePic.GetImagesContent(OpenFileDialog1.FileName)
-            BackstageControl.pnlMain.BackgroundImage = ImagePic.img
             MsgBox("Successfully set your metro background, to set it to default just select 'Default'.", MsgBoxStyle.Information, "Info")
             Close()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "ERROR!")
         End Try
     End Sub
 
