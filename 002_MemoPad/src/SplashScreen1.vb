@@ -222,10 +222,10 @@ Public Class SplashScreen1
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
-            ' A missing value reads as "Above". The second read is reached only when the stored
-            ' value is not "Above", and any value other than "Above" or "Below" leaves the
+            ' A missing value or key reads as "Above". The second read is reached only when the
+            ' stored value is not "Above", and any value other than "Above" or "Below" leaves the
             ' location unchanged.
-            If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\MemoPad\", "ToolbarLocation", "Above").ToString = "Above" Then
+            If If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\MemoPad\", "ToolbarLocation", "Above"), "Above").ToString = "Above" Then
                 Form1.RibbonControl1.ToolbarLocation = DevExpress.XtraBars.Ribbon.RibbonQuickAccessToolbarLocation.Above
             ElseIf My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\MemoPad\", "ToolbarLocation", "Below").ToString = "Below" Then
                 Form1.RibbonControl1.ToolbarLocation = DevExpress.XtraBars.Ribbon.RibbonQuickAccessToolbarLocation.Below
