@@ -4,6 +4,10 @@ Public Class Themes
     ''' </summary>
     Public theme As String
     ''' <summary>
+    ''' The look of Form1 when the wizard opened, so Cancel can put it back with the setting.
+    ''' </summary>
+    Private skin As String, style As DevExpress.XtraBars.Ribbon.RibbonControlStyle, appicon As Bitmap
+    ''' <summary>
     ''' Set just before LoginPurchase opens. Only the four seasonal buttons write it, and none of
     ''' them changes My.Settings.Theme.
     ''' </summary>
@@ -98,6 +102,9 @@ Public Class Themes
         My.Settings.Theme = theme
         My.Settings.Save()
         My.Settings.Reload()
+        Form1.DefaultLookAndFeel1.LookAndFeel.SkinName = skin
+        Form1.RibbonControl1.RibbonStyle = style
+        Form1.RibbonControl1.ApplicationIcon = appicon
         Me.Close()
     End Sub
 
@@ -107,6 +114,9 @@ Public Class Themes
 
     Private Sub Themes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         theme = My.Settings.Theme
+        skin = Form1.DefaultLookAndFeel1.LookAndFeel.SkinName
+        style = Form1.RibbonControl1.RibbonStyle
+        appicon = Form1.RibbonControl1.ApplicationIcon
         ' Always open on the welcome page, whatever page the designer left selected.
         Me.WizardControl1.SelectedPage = Me.WelcomeWizardPage1
     End Sub
