@@ -52,7 +52,11 @@ Public Class INIControl
 
     Public Shared Sub WriteINI(ByVal Section As String, ByVal Key As String, ByVal KeyValue As String)
         Try
-
+            If SelectedINI = "" Then
+                Exit Sub
+            End If
+            Dim Directory As String = System.IO.Path.GetDirectoryName(SelectedINI)
+            If Not System.IO.Directory.Exists(Directory) Then Exit Sub
 
             If Not File.Exists(SelectedINI) Then
             End If
@@ -65,11 +69,6 @@ Public Class INIControl
             FileOpen(Ext, SelectedINI, OpenMode.Binary, OpenAccess.ReadWrite, OpenShare.LockReadWrite)
             FileClose(Ext)
 
-            If SelectedINI = "" Then
-                Exit Sub
-            End If
-            Dim Directory As String = System.IO.Path.GetDirectoryName(SelectedINI)
-            If Not System.IO.Directory.Exists(Directory) Then Exit Sub
             WritePrivateProfileString(Section, Key, KeyValue, SelectedINI)
         Catch ex As Exception
             MsgBox(ex.Message)
