@@ -117,7 +117,7 @@ Public Class INIControl
                 Exit Sub
             End If
 
-            Dim Directory As String = System.IO.Path.GetDirectoryName(SelectedINI)
+            Dim Directory As String = System.IO.Path.GetDirectoryName(System.IO.Path.GetFullPath(BackupLocation))
             If Not System.IO.Directory.Exists(Directory) Then
                 If ShowErrors Then
                     MsgBox("Create INI Backup Error : Couldnt Find Folder '" & BackupLocation & "' Maybe Wrong Selected? WARRNING : INI File name must be contained .", MsgBoxStyle.Critical, "")
