@@ -141,31 +141,33 @@ Public Class FetchImage
 
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         Try
+            ' The image is loaded before the path is saved. If loading throws, nothing is saved,
+            ' the background stays as it was, the error is shown and the dialog stays open.
+            ImagePic.GetImagesContent(OpenFileDialog1.FileName)
+            BackstageControl.pnlMain.BackgroundImage = ImagePic.img
             ' The full path is saved, so the custom background depends on the file staying at that
             ' path.
             My.Settings.MetroLocation = OpenFileDialog1.FileName
             My.Settings.Save()
             My.Settings.Reload()
-            ' The path is saved before the image is loaded. If loading throws, the new path stays
-            ' saved, the background stays as it was, and the dialog stays open.
-            ImagePic.GetImagesContent(OpenFileDialog1.FileName)
-            BackstageControl.pnlMain.BackgroundImage = ImagePic.img
             MsgBox("Successfully set your metro background, to set it to default just select 'Default'.", MsgBoxStyle.Information, "Info")
             Close()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "ERROR!")
         End Try
     End Sub
 
     ''' <summary>
     ''' This draws a one-pixel border in the same green as the Default tile's border. The outline is
-    ''' drawn one pixel past its width and height, so both are reduced by 1. For example, a full
-    ''' 287x23 repaint draws at (0,0,286,22), which covers pixels 0–286 by 0–22 inside the panel.
+    ''' drawn one pixel past its width and height, so both are reduced by 1. For example, the
+    ''' 287x23 panel draws at (0,0,286,22), which covers pixels 0–286 by 0–22 inside the panel.
     ''' </summary>
     Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         Try
             Dim clr As Color = Color.FromArgb(127, 203, 52)
             Dim p As New Pen(clr)
-            e.Graphics.DrawRectangle(p, e.ClipRectangle.Left, e.ClipRectangle.Top, e.ClipRectangle.Width - 1, e.ClipRectangle.Height - 1)
+            e.Graphics.DrawRectangle(p, 0, 0, Panel1.Width - 1, Panel1.Height - 1)
+            p.Dispose()
         Catch ex As Exception
         End Try
     End Sub
