@@ -32,6 +32,17 @@ Public Class ScreensTests
                    Dim Tiles = {Screen.tiLoanCalc, Screen.tiUserManagement, Screen.tiResearch, Screen.TileItem5, Screen.TileItem2,
                                 Screen.tiStats, Screen.tiBanks, Screen.TileItem1, Screen.TileItem4}
                    Dim Kinds = {"pdf", "html", "mht", "rtf", "xls", "xlsx", "csv", "txt", "png"}
+                   ' A file another program holds is not written: the export says so.
+                   Dim Held As String = Path.Combine(Folder, "held.txt")
+                   Using Holder As New FileStream(Held, FileMode.Create, FileAccess.ReadWrite, FileShare.None)
+                       Dim Count As Integer = Messages.Count
+                       WhenShown(Of Form)(Choose(Held))
+                       Click(Screen.TileItem1)
+                       Pump()
+                       ' Asked whether to overwrite it, then told why that failed.
+                       Assert.Equal(Count + 2, Messages.Count)
+                       Assert.Contains("held.txt", Messages.Last())
+                   End Using
                    For i As Integer = 0 To Tiles.Length - 1
                        Dim File As String = Path.Combine(If(Kinds(i) = "png", Pictures, Folder), "export." & Kinds(i))
                        ' The image tile offers seven picture types; PNG is the fourth.
@@ -64,17 +75,6 @@ Public Class ScreensTests
                                If Kinds(i) = "html" Then Assert.Contains("<p>Alpha paragraph</p>", Content)
                        End Select
                    Next
-                   ' A file another program holds is not written: the export says so.
-                   Dim Held As String = Path.Combine(Folder, "held.txt")
-                   Using Holder As New FileStream(Held, FileMode.Create, FileAccess.ReadWrite, FileShare.None)
-                       Dim Count As Integer = Messages.Count
-                       WhenShown(Of Form)(Choose(Held))
-                       Click(Screen.TileItem1)
-                       Pump()
-                       ' Asked whether to overwrite it, then told why that failed.
-                       Assert.Equal(Count + 2, Messages.Count)
-                       Assert.Contains("held.txt", Messages.Last())
-                   End Using
                    Screen.Close()
                    Editor.Text = ""
                    Editor.Modified = False
