@@ -300,12 +300,11 @@ Partial Public Class Form1
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
 
-        ' A missing ToolbarLocation value reads as "Above"; any stored value other than
-        ' "Above" or "Below" leaves the location unchanged. If the key itself is absent,
-        ' GetValue returns Nothing, which CStr reads as "", so the location stays as it is.
-        If CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\MemoPad\", "ToolbarLocation", "Above")) = "Above" Then
+        ' A missing ToolbarLocation value or key reads as "Above"; any stored value other than
+        ' "Above" or "Below" leaves the location unchanged.
+        If If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\MemoPad\", "ToolbarLocation", "Above"), "Above").ToString = "Above" Then
             RibbonControl1.ToolbarLocation = RibbonQuickAccessToolbarLocation.Above
-        ElseIf CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\MemoPad\", "ToolbarLocation", "Below")) = "Below" Then
+        ElseIf My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\MemoPad\", "ToolbarLocation", "Below").ToString = "Below" Then
             RibbonControl1.ToolbarLocation = RibbonQuickAccessToolbarLocation.Below
         End If
     End Sub
