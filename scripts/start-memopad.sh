@@ -3,10 +3,10 @@
 # and a virtual display when there is no DISPLAY.
 set -euo pipefail
 cd "$(dirname "${BASH_SOURCE[0]}")/.."
-dotnet build 002_MemoPad/src/MemoPad.vbproj -v q -nologo >/dev/null
+dotnet build MemoPad/src/MemoPad.vbproj -v q -nologo >/dev/null
 bash stubs/licence-server/start.sh >/dev/null
 export MONO_IOMAP=all
-cd 002_MemoPad/src/bin/Debug
+cd MemoPad/src/bin/Debug
 if [ -z "${DISPLAY:-}" ]; then
   exec xvfb-run -a mono MemoPad.exe "$@"
 fi

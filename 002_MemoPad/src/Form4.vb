@@ -1,4 +1,0 @@
-' Only the Imports in Form1.7.vb names this form, so it stays empty.
-Public Class Form4
-    Inherits System.Windows.Forms.Form
-End Class
