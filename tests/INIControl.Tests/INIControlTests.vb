@@ -1,4 +1,4 @@
-' Jobs 1-3 of the INIControl library (shared/JOBS.md), through its own Shared members.
+' The INIControl library, through its own Shared members.
 <Collection("INI")>
 Public Class INIControlTests
     Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "INIControlTests", Guid.NewGuid().ToString("N"))

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' Jobs 6-13: new, open, save and close with the save prompt; status counts, zoom, AutoCorrect and tags.
+' New, open, save and close with the save prompt; status counts, zoom, AutoCorrect and tags.
 Public Class DocumentTests
     Private Shared ReadOnly Steps As New Queue(Of String)
     Private Shared ReadOnly Answered As New List(Of Form)

@@ -1,4 +1,4 @@
-' Jobs 15-18: date and time, font presets, download of the selected address, picture of the selected address.
+' Date and time, font presets, download of the selected address, picture of the selected address.
 Public Class InsertTests
     Private Const Hidden As System.Reflection.BindingFlags = System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance
 

@@ -1,10 +1,10 @@
-' Jobs 28-34: licence and activation, purchase of runs, linked account, and the application menu's
+' Licence and activation, purchase of runs, linked account, and the application menu's
 ' My Music, ScreenSnap, Update, Feedback and Translate.
 Public Class LicenceTests
     Inherits MenuSteps
     Private Const Name As String = "Jane Example", Serial As String = "QX7310428"
 
-    ' Job 28: the trial dialog's activation (from Manage licence while not activated) asks the licence
+    ' The trial dialog's activation (from Manage licence while not activated) asks the licence
     ' server stand-in, which refuses a made-up name and serial.
     <Fact>
     Public Sub TrialDialogActivationIsRefusedByTheLicenceServer()
@@ -36,7 +36,7 @@ Public Class LicenceTests
         End Sub)
     End Sub
 
-    ' Job 28: the Licence screen (Settings) shows the state and opens the activation wizard, whose Next
+    ' The Licence screen (Settings) shows the state and opens the activation wizard, whose Next
     ' is enabled only while both name and serial are typed; the server refuses them.
     <Fact>
     Public Sub ActivationWizardNeedsNameAndSerialAndIsRefused()
@@ -79,7 +79,7 @@ Public Class LicenceTests
         End Sub)
     End Sub
 
-    ' Job 28: activated, Manage licence's check is refused by the licence server as not genuine, which
+    ' Activated, Manage licence's check is refused by the licence server as not genuine, which
     ' removes the activation; then its check and remove answer not activated; the trial dialog's offline
     ' activation wants both fields, then stores the key in the registry.
     <Fact>
@@ -135,7 +135,7 @@ End Class
 Public Class AccountTests
     Inherits MenuSteps
 
-    ' Job 29: buying runs from the trial dialog asks to log in and the sign-in stand-in refuses; a
+    ' Buying runs from the trial dialog asks to log in and the sign-in stand-in refuses; a
     ' signed-in purchase is left unpaid by the points stand-in. No runs are added.
     <Fact>
     Public Sub PurchaseRunsAsksToLogInAndAddsNoRuns()
@@ -182,7 +182,7 @@ Public Class AccountTests
         End Sub)
     End Sub
 
-    ' Job 30: Link account's sign-in stand-in leaves MemoPad unlinked; Remove clears a linked account.
+    ' Link account's sign-in stand-in leaves MemoPad unlinked; Remove clears a linked account.
     <Fact>
     Public Sub LinkAccountStaysUnlinkedAndRemoveClearsTheAccount()
         Ui.Run(Sub()
@@ -238,7 +238,7 @@ End Class
 Public Class MenuScreenTests
     Inherits MenuSteps
 
-    ' Job 31: a file chosen in My Music shows in the application menu's music panel, which pauses and
+    ' A file chosen in My Music shows in the application menu's music panel, which pauses and
     ' plays it.
     <Fact>
     Public Sub MyMusicPlaysAndPausesTheChosenFile()
@@ -290,7 +290,7 @@ Public Class MenuScreenTests
         End Sub)
     End Sub
 
-    ' Job 32: ScreenSnap waits the chosen seconds (Count), then puts a screen capture into the document.
+    ' ScreenSnap waits the chosen seconds (Count), then puts a screen capture into the document.
     <Fact>
     Public Sub ScreenSnapPutsACaptureIntoTheDocument()
         Ui.Run(Sub()
@@ -320,7 +320,7 @@ Public Class MenuScreenTests
         End Sub)
     End Sub
 
-    ' Job 33: Update downloads UpdateDownloadLink (a local server) to MemoPadUpdate.exe beside the
+    ' Update downloads UpdateDownloadLink (a local server) to MemoPadUpdate.exe beside the
     ' program (the next start puts it in place of MemoPad.exe: DocumentTests' start test). While it
     ' downloads, closing is refused with a message; a signed-in user's points are set to 30, once.
     <Fact>
@@ -368,7 +368,7 @@ Public Class MenuScreenTests
         End Sub)
     End Sub
 
-    ' Job 33: a download that breaks off says so and leaves no MemoPadUpdate.exe for the next start to put
+    ' A download that breaks off says so and leaves no MemoPadUpdate.exe for the next start to put
     ' in place of MemoPad.exe; the points server out of reach (before that) says so and leaves no wait form up.
     <Fact>
     Public Sub UpdateThatBreaksOffSaysSoAndLeavesNothingToApply()
@@ -405,7 +405,7 @@ Public Class MenuScreenTests
         End Sub)
     End Sub
 
-    ' Job 33: with no UpdateDownloadLink, Update says so, fetches nothing and closes; so with a link that
+    ' With no UpdateDownloadLink, Update says so, fetches nothing and closes; so with a link that
     ' is no address.
     <Fact>
     Public Sub UpdateWithoutALinkSaysSo()
@@ -462,7 +462,7 @@ Public Class MenuScreenTests
         Return Printed
     End Function
 
-    ' Job 34: Feedback (status bar) and Translate (application menu) open their web pages with no
+    ' Feedback (status bar) and Translate (application menu) open their web pages with no
     ' internet and stay usable.
     <Fact>
     Public Sub FeedbackAndTranslateOpenAndStayUsable()

@@ -1,4 +1,4 @@
-' Jobs 37 (the application menu and its entries), 35 (error report), 36 (Snack help and Clipart).
+' The application menu and its entries, the error report, Snack help and Clipart.
 Public Class MenuTests
     <Fact>
     Public Sub ApplicationButtonOpensTheMenuWhoseEntriesOpenTheirScreens()

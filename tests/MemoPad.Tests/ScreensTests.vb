@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports DevExpress.XtraEditors
 
-' Jobs 21-24: the application menu's screens Export, Jotter, Add-ons and Metro background.
+' The application menu's screens Export, Jotter, Add-ons and Metro background.
 Public Class ScreensTests
 
     ''' <summary>Clicks a tile as the user does (its button on the shown screen).</summary>

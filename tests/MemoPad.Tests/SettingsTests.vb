@@ -1,6 +1,6 @@
 Imports DevExpress.XtraBars.Ribbon
 
-' Jobs 25-27: themes and the theme picker, the Options tiles, the general settings.
+' Themes and the theme picker, the Options tiles, the general settings.
 Public Class SettingsTests
 
     <Fact>

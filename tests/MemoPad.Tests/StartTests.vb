@@ -1,4 +1,4 @@
-' Jobs 4 (start and trial gate) and 5 (command line). MemoPad reads its arguments with Command(), which
+' Start and trial gate, and the command line. MemoPad reads its arguments with Command(), which
 ' comes from the process's own arguments, so these start MemoPad.exe as its start command does, on a
 ' display of their own with a settings folder of their own, and work it through its windows with xdotool.
 Public Class StartTests

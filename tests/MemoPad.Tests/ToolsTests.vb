@@ -1,4 +1,4 @@
-' Jobs 14, 19, 20: web search of the text, locking the document, the document wizard.
+' Web search of the text, locking the document, the document wizard.
 Public Class ToolsTests
 
     <Fact>
