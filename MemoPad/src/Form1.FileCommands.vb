@@ -8,7 +8,7 @@ Partial Public Class Form1
     Friend WithEvents HeaderFooterToolsDesignRibbonPage1 As DevExpress.XtraRichEdit.UI.HeaderFooterToolsDesignRibbonPage
     Friend WithEvents TableDesignRibbonPage1 As DevExpress.XtraRichEdit.UI.TableDesignRibbonPage
     Friend WithEvents TableLayoutRibbonPage1 As DevExpress.XtraRichEdit.UI.TableLayoutRibbonPage
-    Friend WithEvents s As DevExpress.XtraRichEdit.UI.FloatingPictureToolsRibbonPageCategory
+    Friend WithEvents FloatingPictureToolsRibbonPageCategory1 As DevExpress.XtraRichEdit.UI.FloatingPictureToolsRibbonPageCategory
     Friend WithEvents FloatingPictureToolsFormatPage1 As DevExpress.XtraRichEdit.UI.FloatingPictureToolsFormatPage
     Friend WithEvents C1TaskDialog4 As C1.Win.C1Win7Pack.C1TaskDialog
     Friend WithEvents C1TaskDialog2 As C1.Win.C1Win7Pack.C1TaskDialog
@@ -261,10 +261,10 @@ Partial Public Class Form1
         ' These two are shown and hidden together, following whether a floating object is
         ' selected.
         If RichEditControl.IsFloatingObjectSelected = True Then
-            s.Visible = True
+            FloatingPictureToolsRibbonPageCategory1.Visible = True
             FloatingPictureToolsFormatPage1.Visible = True
         Else
-            s.Visible = False
+            FloatingPictureToolsRibbonPageCategory1.Visible = False
             FloatingPictureToolsFormatPage1.Visible = False
         End If
 
