@@ -17,9 +17,9 @@ Partial Public Class Form1
 
     Public Sub CloseMemoPad()
         If RichEditControl.Modified = True Then
-            If CStr(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName) <> "" Then
+            If Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName <> "" Then
 
-                Me.C1TaskDialog4.MainInstruction = "Do you want to save changes to " & CStr(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName) & "?"
+                Me.C1TaskDialog4.MainInstruction = "Do you want to save changes to " & Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName & "?"
 
             Else
                 Me.C1TaskDialog4.MainInstruction = "Do you want to save changes to Untitled?"
@@ -102,8 +102,8 @@ Partial Public Class Form1
 
                 ' An empty file name means the document was never saved, so the prompt names it
                 ' Untitled.
-                If CStr(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName) <> "" Then
-                    Me.C1TaskDialog2.MainInstruction = "Do you want to save changes to " & CStr(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName) & "?"
+                If Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName <> "" Then
+                    Me.C1TaskDialog2.MainInstruction = "Do you want to save changes to " & Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName & "?"
                 Else
                     Me.C1TaskDialog2.MainInstruction = "Do you want to save changes to Untitled?"
                 End If
@@ -154,8 +154,8 @@ Partial Public Class Form1
 
             If RichEditControl.Modified = True Then
 
-                If CStr(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName) <> "" Then
-                    Me.C1TaskDialog2.MainInstruction = "Do you want to save changes to " & CStr(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName) & "?"
+                If Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName <> "" Then
+                    Me.C1TaskDialog2.MainInstruction = "Do you want to save changes to " & Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName & "?"
                 Else
                     Me.C1TaskDialog2.MainInstruction = "Do you want to save changes to Untitled?"
                 End If
@@ -278,9 +278,9 @@ Partial Public Class Form1
             ' Cancelling keeps the window open while the save prompt is shown, so the form does
             ' not close just because the user asked to close it with unsaved changes.
             e.Cancel = True
-            If CStr(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName) <> "" Then
+            If Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName <> "" Then
 
-                Me.C1TaskDialog4.MainInstruction = "Do you want to save changes to " & CStr(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName) & "?"
+                Me.C1TaskDialog4.MainInstruction = "Do you want to save changes to " & Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName & "?"
 
             Else
                 Me.C1TaskDialog4.MainInstruction = "Do you want to save changes to Untitled?"
@@ -348,7 +348,7 @@ Partial Public Class Form1
                 Try
                     ' Cancel only restores the title and leaves the document and its Modified
                     ' state unchanged.
-                    If CStr(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName) = "" Then
+                    If Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName = "" Then
                         Me.Text = "MemoPad 12.0 - Untitled"
                     Else
                         Me.Text = "MemoPad 12.0 - " + Path.GetFileName(Me.RichEditControl.Options.DocumentSaveOptions.CurrentFileName)
