@@ -229,21 +229,21 @@ Partial Public Class Form1
 
         Try
             ' a variable that contains the number of words in all the text in the entire document given.
-            Dim sDoc As Integer
+            Dim wordCount As Integer
             ' splits the entire given document text into words separated by spaces, tabs or line
             ' breaks; runs of separators give no empty words.
             Dim arrayGetWords() As String = RichEditControl.Document.Text.Split(New Char() {" "c, ControlChars.Tab, ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
             ' For example, "one two three" has an upper bound of 2 and counts as 3 words; an empty
             ' document gives no words.
-            sDoc = UBound(arrayGetWords) + 1
-            If sDoc = 1 Then
+            wordCount = UBound(arrayGetWords) + 1
+            If wordCount = 1 Then
                 If RichEditControl.Text = vbNullString Then
                     BarButtonItem78.Caption = "Words: 0"
                 Else
-                    BarButtonItem78.Caption = "Words: " + CStr(sDoc)
+                    BarButtonItem78.Caption = "Words: " + CStr(wordCount)
                 End If
             Else
-                BarButtonItem78.Caption = "Words: " + CStr(sDoc)
+                BarButtonItem78.Caption = "Words: " + CStr(wordCount)
             End If
         Catch ex As Exception
 
