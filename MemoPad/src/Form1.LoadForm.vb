@@ -117,7 +117,7 @@ Partial Public Class Form1
                             End
                         End If
                     End If
-                ElseIf DocPath = CStr("""BackStage""") Then
+                ElseIf DocPath = """BackStage""" Then
                     Try
                         RibbonControl1.ApplicationButtonDropDownControl = My.Forms.BackstageControl.Panel2
                     Catch ex As Exception
@@ -126,7 +126,7 @@ Partial Public Class Form1
 
                     RibbonControl1.ShowApplicationButtonContentControl()
 
-                ElseIf DocPath = CStr("""NewDoc""") Then
+                ElseIf DocPath = """NewDoc""" Then
                     Try
 
                         RichEditControl.CreateNewDocument()
@@ -135,7 +135,7 @@ Partial Public Class Form1
 
                     End Try
 
-                ElseIf DocPath = CStr("") Then
+                ElseIf DocPath = "" Then
 
                     Try
                         RichEditControl.CreateNewDocument()
@@ -146,7 +146,7 @@ Partial Public Class Form1
                 Else
                     ' Any other argument is taken as a file path, and every quote character is
                     ' removed before loading.
-                    DocPath = Replace(DocPath, CStr(""""), CStr(""))
+                    DocPath = Replace(DocPath, """", "")
                     SetPageProperties()
                     RichEditControl.LoadDocument(DocPath)
                 End If
