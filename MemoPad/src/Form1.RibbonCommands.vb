@@ -311,7 +311,7 @@ Partial Public Class Form1
         ' same value back into the trackbar and start a loop. richEditControl_ZoomChanged is wired
         ' with Handles, so it still runs and keeps the caption current.
         UnsubcribeZoomChangedEvent()
-        RichEditControl.ActiveView.ZoomFactor = Fix(value) / 100.0F
+        RichEditControl.ActiveView.ZoomFactor = value / 100.0F
         SubscribeZoomChangedEvent()
     End Sub
 
@@ -327,12 +327,12 @@ Partial Public Class Form1
     Private Sub UpdateZoomTrackbarCore(ByVal zoomFactor As Single)
         ' Math.Round rounds half to even by default. A factor of 1.254 shows as 125, and 0.125
         ' gives 12.5, which shows as 12.
-        ZoomTrack.EditValue = CInt(Fix(Math.Round(zoomFactor * 100.0F)))
+        ZoomTrack.EditValue = CInt(Math.Round(zoomFactor * 100.0F))
     End Sub
 
 
     Private Sub UpdateZoomCaption(ByVal zoomFactor As Single)
-        ZoomTrack.Caption = String.Format("{0}%", CInt(Fix(Math.Round(zoomFactor * 100.0F))))
+        ZoomTrack.Caption = String.Format("{0}%", CInt(Math.Round(zoomFactor * 100.0F)))
     End Sub
 
     Private Sub richEditControl_ZoomChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RichEditControl.ZoomChanged
