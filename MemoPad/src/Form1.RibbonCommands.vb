@@ -77,7 +77,7 @@ Partial Public Class Form1
             Else
                 selectedText = RichEditControl.Document.GetText(Me.RichEditControl.Document.Selection)
 
-                WebAddress.Open("http://www.facebook.com/search.php?q=" & Uri.EscapeDataString(selectedText.ToString))
+                WebAddress.Open("http://www.facebook.com/search.php?q=" & Uri.EscapeDataString(selectedText))
             End If
         Catch ex As Exception
 
@@ -505,7 +505,7 @@ Partial Public Class Form1
         Try
             ' ErrorOcc is set before ProblemError opens, so the message is in place when the
             ' dialog shows.
-            ErrorOcc = e.Exception.Message.ToString
+            ErrorOcc = e.Exception.Message
             ProblemError.ShowDialog()
         Catch ex As Exception
 
