@@ -383,13 +383,13 @@ Partial Public Class Form1
         ' never treated as a number.
         Dim separatorIndex As Integer = If((name.Length > 2 AndAlso name(0) = "%"c AndAlso name.EndsWith("%")), 1, 0)
         If separatorIndex <> 0 Then
-            Dim index As Integer
+            Dim number As Integer
             ' Substring(1, Length - 2) strips both % signs, so "%12%" parses to 12 and is written
             ' as an English cardinal word. Names that are not numbers fall through to the Select
             ' below.
-            If Integer.TryParse(name.Substring(separatorIndex, name.Length - 2), index) Then
+            If Integer.TryParse(name.Substring(separatorIndex, name.Length - 2), number) Then
                 Dim nc As OrdinalBasedNumberConverter = OrdinalBasedNumberConverter.CreateConverter(NumberingFormat.CardinalText, LanguageId.English)
-                Return nc.ConvertNumber(index)
+                Return nc.ConvertNumber(number)
             End If
         End If
         Select Case name
