@@ -360,19 +360,19 @@ Partial Public Class Form1
             If RichEditControl.Modified Then
                 ' Yes saves and No discards the changes before a new document is created; Cancel
                 ' keeps the document and only restores the title.
-                Dim r As Windows.Forms.DialogResult = XtraMessageBox.Show("The current document, '" & System.IO.Path.GetFileName(RichEditControl.Options.DocumentSaveOptions.CurrentFileName) & "' has been changed. Would you like to save changes?", "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information)
+                Dim answer As Windows.Forms.DialogResult = XtraMessageBox.Show("The current document, '" & System.IO.Path.GetFileName(RichEditControl.Options.DocumentSaveOptions.CurrentFileName) & "' has been changed. Would you like to save changes?", "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information)
 
-                If r = Windows.Forms.DialogResult.Yes Then
+                If answer = Windows.Forms.DialogResult.Yes Then
                     If RichEditControl.SaveDocument() Then RichEditControl.CreateNewDocument()
                     Me.Text = "MemoPad 12.0 - Untitled.rtf"
                     RichEditControl.Document.Sections.Item(0).Page.PaperKind = Drawing.Printing.PaperKind.A4
                 Else
-                    If r = Windows.Forms.DialogResult.No Then
+                    If answer = Windows.Forms.DialogResult.No Then
                         RichEditControl.CreateNewDocument()
                         Me.Text = "MemoPad 12.0 - Untitled.rtf"
                         RichEditControl.Document.Sections.Item(0).Page.PaperKind = Drawing.Printing.PaperKind.A4
                     Else
-                        If r = Windows.Forms.DialogResult.Cancel Then
+                        If answer = Windows.Forms.DialogResult.Cancel Then
                             Me.Text = "MemoPad 12.0 - " & System.IO.Path.GetFileName(RichEditControl.Options.DocumentSaveOptions.CurrentFileName)
                         End If
                     End If
