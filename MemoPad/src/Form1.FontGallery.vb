@@ -240,7 +240,7 @@ Partial Public Class Form1
             End Try
             fCurrentFontItem = value
             If Not fCurrentFontItem Is Nothing Then
-                fCurrentFontItem.Checked = Not False
+                fCurrentFontItem.Checked = True
                 MakeFontVisible(fCurrentFontItem)
             End If
         End Set
