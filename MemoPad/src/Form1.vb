@@ -84,7 +84,7 @@ Partial Public Class Form1
 
             Dim footer As SubDocument = RichEditControl.Document.Sections(0).BeginUpdateFooter(HeaderFooterType.First)
             Dim footerRange As DocumentRange = footer.InsertText(footer.CreatePosition(0), " ")
-            Dim footeField As DevExpress.XtraRichEdit.API.Native.Field = footer.Fields.Add(footerRange.End, " ")
+            Dim footerField As DevExpress.XtraRichEdit.API.Native.Field = footer.Fields.Add(footerRange.End, " ")
             footer.Fields.Update()
             ' End footer editing.
             RichEditControl.Document.Sections(0).EndUpdateFooter(footer)
