@@ -428,7 +428,7 @@ Partial Public Class Form1
                 Case "%"c, "("c, ")"c
                     Return False
                 ' CR and LF end the scan so a placeholder never spans a line break.
-                Case ChrW(13), ChrW(10)
+                Case ControlChars.Cr, ControlChars.Lf
                     Return True
             End Select
 

@@ -197,7 +197,7 @@ Partial Public Class Form1
                     ' Command() returns the whole argument string, so all double quotes are
                     ' stripped to let a quoted path containing spaces load; several arguments are
                     ' still treated as one path.
-                    OpenFile = Replace(OpenFile, Chr(34), "", 1, -1, CompareMethod.Binary)
+                    OpenFile = Replace(OpenFile, ControlChars.Quote, "", 1, -1, CompareMethod.Binary)
                     RichEditControl.LoadDocument(OpenFile)
 
                 Else
