@@ -128,7 +128,7 @@ Public Class DocumentWizzard
             ' Showing the wait form is wrapped on its own so a failure there does not stop the
             ' insertions.
             SplashScreenManager1.ShowWaitForm()
-        Catch exww As Exception
+        Catch ex As Exception
 
         End Try
        
