@@ -2,12 +2,12 @@ Imports DevExpress.XtraRichEdit.API.Native
 
 ''' <summary>
 ''' Four-page wizard (welcome, title, body text style, completion). The heading choice is kept in
-''' style and the body choice in TextS, each as "Style 1", "Style 2", "Style 3" or "Custom". Both
-''' stay Nothing until the user picks.
+''' headingStyle and the body choice in bodyStyle, each as "Style 1", "Style 2", "Style 3" or
+''' "Custom". Both stay Nothing until the user picks.
 ''' </summary>
 Public Class DocumentWizzard
-    Private style As String
-    Dim TextS As String
+    Private headingStyle As String
+    Dim bodyStyle As String
     Dim customfont As System.Drawing.Font
     Dim styless As System.Drawing.Font
     ''' <summary>
@@ -16,7 +16,7 @@ Public Class DocumentWizzard
     ''' </summary>
     Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton1.Click
         Try
-            style = "Style 1"
+            headingStyle = "Style 1"
         Catch ex As Exception
 
         End Try
@@ -24,7 +24,7 @@ Public Class DocumentWizzard
 
     Private Sub SimpleButton4_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton4.Click
         Try
-            style = "Style 2"
+            headingStyle = "Style 2"
         Catch ex As Exception
 
         End Try
@@ -32,9 +32,9 @@ Public Class DocumentWizzard
 
     Private Sub SimpleButton5_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton5.Click
         Try
-            style = "Style 3"
+            headingStyle = "Style 3"
 
-            If style = "Style 3" Then
+            If headingStyle = "Style 3" Then
                 ' Bolds this button at once. The next timer tick also sets the other two heading
                 ' buttons back to regular.
                 SimpleButton5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
@@ -67,29 +67,29 @@ Public Class DocumentWizzard
     ''' Nothing matches no branch and leaves the buttons as they were.
     ''' </summary>
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
-        If style = "Style 3" Then
+        If headingStyle = "Style 3" Then
             SimpleButton5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
             SimpleButton4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular)
             SimpleButton1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular)
-        ElseIf style = "Style 2" Then
+        ElseIf headingStyle = "Style 2" Then
             SimpleButton5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular)
             SimpleButton4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
             SimpleButton1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular)
-        ElseIf style = "Style 1" Then
+        ElseIf headingStyle = "Style 1" Then
             SimpleButton5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular)
             SimpleButton4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular)
             SimpleButton1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
         End If
 
-        If TextS = "Style 3" Then
+        If bodyStyle = "Style 3" Then
             SimpleButton2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
             SimpleButton3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular)
             SimpleButton6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular)
-        ElseIf TextS = "Style 2" Then
+        ElseIf bodyStyle = "Style 2" Then
             SimpleButton2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular)
             SimpleButton3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
             SimpleButton6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular)
-        ElseIf TextS = "Style 1" Then
+        ElseIf bodyStyle = "Style 1" Then
             SimpleButton2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular)
             SimpleButton3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular)
             SimpleButton6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
@@ -103,15 +103,15 @@ Public Class DocumentWizzard
     ''' 2), SimpleButton2 the bottom (Style 3).
     ''' </summary>
     Private Sub SimpleButton6_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton6.Click
-        TextS = "Style 1"
+        bodyStyle = "Style 1"
     End Sub
 
     Private Sub SimpleButton3_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton3.Click
-        TextS = "Style 2"
+        bodyStyle = "Style 2"
     End Sub
 
     Private Sub SimpleButton2_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton2.Click
-        TextS = "Style 3"
+        bodyStyle = "Style 3"
     End Sub
 
     Private Sub WizardControl1_Click(sender As System.Object, e As System.EventArgs) Handles WizardControl1.Click
@@ -133,7 +133,7 @@ Public Class DocumentWizzard
         End Try
        
         Try
-            If style = "Style 1" Then
+            If headingStyle = "Style 1" Then
                 Using documentModel As New DevExpress.XtraRichEdit.Model.DocumentModel
                     ' The typed title is loaded as plain text and written back out as RTF, so
                     ' InsertRtfText receives it as literal content rather than as RTF markup.
@@ -159,7 +159,7 @@ Public Class DocumentWizzard
                     cp.ForeColor = LabelControl3.ForeColor
                     Form1.RichEditControl.Document.EndUpdateCharacters(cp)
                 End Using
-            ElseIf style = "Style 2" Then
+            ElseIf headingStyle = "Style 2" Then
                 Using documentModel As New DevExpress.XtraRichEdit.Model.DocumentModel
                     Dim converter As DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter = New DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter(DevExpress.XtraRichEdit.DocumentFormat.PlainText, System.Text.Encoding.Default)
                     Dim converter2 As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
@@ -175,7 +175,7 @@ Public Class DocumentWizzard
                     cp.ForeColor = LabelControl4.ForeColor
                     Form1.RichEditControl.Document.EndUpdateCharacters(cp)
                 End Using
-            ElseIf style = "Style 3" Then
+            ElseIf headingStyle = "Style 3" Then
 
                 Using documentModel As New DevExpress.XtraRichEdit.Model.DocumentModel
                     Dim converter As DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter = New DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter(DevExpress.XtraRichEdit.DocumentFormat.PlainText, System.Text.Encoding.Default)
@@ -192,7 +192,7 @@ Public Class DocumentWizzard
                     cp.ForeColor = LabelControl5.ForeColor
                     Form1.RichEditControl.Document.EndUpdateCharacters(cp)
                 End Using
-            ElseIf style = "Custom" Then
+            ElseIf headingStyle = "Custom" Then
                 Using documentModel As New DevExpress.XtraRichEdit.Model.DocumentModel
                     Dim converter As DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter = New DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter(DevExpress.XtraRichEdit.DocumentFormat.PlainText, System.Text.Encoding.Default)
                     Dim converter2 As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
@@ -203,8 +203,8 @@ Public Class DocumentWizzard
                     Dim cp As DevExpress.XtraRichEdit.API.Native.CharacterProperties = Form1.RichEditControl.Document.BeginUpdateCharacters(range)
 
                     ' Colour comes from FontDialog1 because a Font carries no colour. customfont
-                    ' is only assigned where style becomes "Custom", so it is set whenever this
-                    ' branch runs.
+                    ' is only assigned where headingStyle becomes "Custom", so it is set whenever
+                    ' this branch runs.
                     cp.Bold = customfont.Bold
                     cp.FontSize = customfont.Size
                     cp.FontName = customfont.Name
@@ -214,7 +214,7 @@ Public Class DocumentWizzard
             End If
 
 
-            If TextS = "Style 1" Then
+            If bodyStyle = "Style 1" Then
                 Using documentModel As New DevExpress.XtraRichEdit.Model.DocumentModel
                     Dim converter As DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter = New DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter(DevExpress.XtraRichEdit.DocumentFormat.PlainText, System.Text.Encoding.Default)
                     Dim converter2 As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
@@ -237,7 +237,7 @@ Public Class DocumentWizzard
                     ' inserted range.
                     Form1.RichEditControl.Font = New System.Drawing.Font(LabelControl8.Font.Name, 12, FontStyle.Regular)
                 End Using
-            ElseIf TextS = "Style 2" Then
+            ElseIf bodyStyle = "Style 2" Then
                 Using documentModel As New DevExpress.XtraRichEdit.Model.DocumentModel
                     Dim converter As DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter = New DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter(DevExpress.XtraRichEdit.DocumentFormat.PlainText, System.Text.Encoding.Default)
                     Dim converter2 As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
@@ -254,7 +254,7 @@ Public Class DocumentWizzard
                     Form1.RichEditControl.Document.EndUpdateCharacters(cp)
                     Form1.RichEditControl.Font = New System.Drawing.Font(LabelControl7.Font.Name, 12, FontStyle.Regular)
                 End Using
-            ElseIf TextS = "Style 3" Then
+            ElseIf bodyStyle = "Style 3" Then
                 Using documentModel As New DevExpress.XtraRichEdit.Model.DocumentModel
                     Dim converter As DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter = New DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter(DevExpress.XtraRichEdit.DocumentFormat.PlainText, System.Text.Encoding.Default)
                     Dim converter2 As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
@@ -271,7 +271,7 @@ Public Class DocumentWizzard
                     Form1.RichEditControl.Document.EndUpdateCharacters(cp)
                     Form1.RichEditControl.Font = New System.Drawing.Font(LabelControl6.Font.Name, 12, FontStyle.Italic)
                 End Using
-            ElseIf TextS = "Custom" Then
+            ElseIf bodyStyle = "Custom" Then
                 Using documentModel As New DevExpress.XtraRichEdit.Model.DocumentModel
                     Dim converter As DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter = New DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter(DevExpress.XtraRichEdit.DocumentFormat.PlainText, System.Text.Encoding.Default)
                     Dim converter2 As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
@@ -342,7 +342,7 @@ Public Class DocumentWizzard
             ' Apply fires while FontDialog1 is still open, so the heading switches to Custom
             ' without waiting for OK.
             customfont = FontDialog1.Font
-            style = "Custom"
+            headingStyle = "Custom"
 
         Catch ex As Exception
 
@@ -352,9 +352,9 @@ Public Class DocumentWizzard
     Private Sub LinkLabel2_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         Try
             styless = FontDialog1.Font
-            ' TextS is set before the dialog opens and its result is not checked, so Cancel still
+            ' bodyStyle is set before the dialog opens and its result is not checked, so Cancel still
             ' selects Custom with FontDialog2's current font and colour.
-            TextS = "Custom"
+            bodyStyle = "Custom"
             FontDialog2.ShowDialog()
         Catch ex As Exception
 
@@ -367,7 +367,7 @@ Public Class DocumentWizzard
             ' current font, which starts as Microsoft Sans Serif 14 pt from the designer.
             FontDialog1.ShowDialog()
             customfont = FontDialog1.Font
-            style = "Custom"
+            headingStyle = "Custom"
         Catch ex As Exception
 
         End Try
@@ -377,7 +377,7 @@ Public Class DocumentWizzard
         Try
             styless = FontDialog1.Font
             ' Only the key changes here. The body font itself is read from FontDialog2 at Finish.
-            TextS = "Custom"
+            bodyStyle = "Custom"
 
         Catch ex As Exception
 
