@@ -138,9 +138,9 @@ Public Class DocumentWizzard
                     ' The typed title is loaded as plain text and written back out as RTF, so
                     ' InsertRtfText receives it as literal content rather than as RTF markup.
                     Dim converter As DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter = New DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter(DevExpress.XtraRichEdit.DocumentFormat.PlainText, System.Text.Encoding.Default)
-                    Dim converter2 As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
+                    Dim rtfConverter As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
                     converter.ConvertToDocumentModel(documentModel, TextBox1.Text)
-                    Dim rtfPastedText As String = TryCast(converter2.ConvertToEditValue(documentModel), String)
+                    Dim rtfPastedText As String = TryCast(rtfConverter.ConvertToEditValue(documentModel), String)
                     ' Inserting at Range.End appends after any existing content. The returned
                     ' range covers only the inserted text, and only that range gets the formatting
                     ' below.
@@ -162,9 +162,9 @@ Public Class DocumentWizzard
             ElseIf headingStyle = "Style 2" Then
                 Using documentModel As New DevExpress.XtraRichEdit.Model.DocumentModel
                     Dim converter As DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter = New DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter(DevExpress.XtraRichEdit.DocumentFormat.PlainText, System.Text.Encoding.Default)
-                    Dim converter2 As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
+                    Dim rtfConverter As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
                     converter.ConvertToDocumentModel(documentModel, TextBox1.Text)
-                    Dim rtfPastedText As String = TryCast(converter2.ConvertToEditValue(documentModel), String)
+                    Dim rtfPastedText As String = TryCast(rtfConverter.ConvertToEditValue(documentModel), String)
                     Dim range As DevExpress.XtraRichEdit.API.Native.DocumentRange = Form1.RichEditControl.Document.InsertRtfText(Form1.RichEditControl.Document.Range.End, rtfPastedText)
 
                     Dim cp As DevExpress.XtraRichEdit.API.Native.CharacterProperties = Form1.RichEditControl.Document.BeginUpdateCharacters(range)
@@ -179,9 +179,9 @@ Public Class DocumentWizzard
 
                 Using documentModel As New DevExpress.XtraRichEdit.Model.DocumentModel
                     Dim converter As DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter = New DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter(DevExpress.XtraRichEdit.DocumentFormat.PlainText, System.Text.Encoding.Default)
-                    Dim converter2 As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
+                    Dim rtfConverter As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
                     converter.ConvertToDocumentModel(documentModel, TextBox1.Text)
-                    Dim rtfPastedText As String = TryCast(converter2.ConvertToEditValue(documentModel), String)
+                    Dim rtfPastedText As String = TryCast(rtfConverter.ConvertToEditValue(documentModel), String)
                     Dim range As DevExpress.XtraRichEdit.API.Native.DocumentRange = Form1.RichEditControl.Document.InsertRtfText(Form1.RichEditControl.Document.Range.End, rtfPastedText)
 
                     Dim cp As DevExpress.XtraRichEdit.API.Native.CharacterProperties = Form1.RichEditControl.Document.BeginUpdateCharacters(range)
@@ -195,9 +195,9 @@ Public Class DocumentWizzard
             ElseIf headingStyle = "Custom" Then
                 Using documentModel As New DevExpress.XtraRichEdit.Model.DocumentModel
                     Dim converter As DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter = New DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter(DevExpress.XtraRichEdit.DocumentFormat.PlainText, System.Text.Encoding.Default)
-                    Dim converter2 As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
+                    Dim rtfConverter As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
                     converter.ConvertToDocumentModel(documentModel, TextBox1.Text)
-                    Dim rtfPastedText As String = TryCast(converter2.ConvertToEditValue(documentModel), String)
+                    Dim rtfPastedText As String = TryCast(rtfConverter.ConvertToEditValue(documentModel), String)
                     Dim range As DevExpress.XtraRichEdit.API.Native.DocumentRange = Form1.RichEditControl.Document.InsertRtfText(Form1.RichEditControl.Document.Range.End, rtfPastedText)
 
                     Dim cp As DevExpress.XtraRichEdit.API.Native.CharacterProperties = Form1.RichEditControl.Document.BeginUpdateCharacters(range)
@@ -217,11 +217,11 @@ Public Class DocumentWizzard
             If bodyStyle = "Style 1" Then
                 Using documentModel As New DevExpress.XtraRichEdit.Model.DocumentModel
                     Dim converter As DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter = New DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter(DevExpress.XtraRichEdit.DocumentFormat.PlainText, System.Text.Encoding.Default)
-                    Dim converter2 As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
+                    Dim rtfConverter As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
                     ' The leading vbNewLine starts the sample on its own paragraph instead of
                     ' running on from the title.
                     converter.ConvertToDocumentModel(documentModel, vbNewLine & "This is your document text style...")
-                    Dim rtfPastedText As String = TryCast(converter2.ConvertToEditValue(documentModel), String)
+                    Dim rtfPastedText As String = TryCast(rtfConverter.ConvertToEditValue(documentModel), String)
                     Dim range As DevExpress.XtraRichEdit.API.Native.DocumentRange = Form1.RichEditControl.Document.InsertRtfText(Form1.RichEditControl.Document.Range.End, rtfPastedText)
 
                     Dim cp As DevExpress.XtraRichEdit.API.Native.CharacterProperties = Form1.RichEditControl.Document.BeginUpdateCharacters(range)
@@ -240,9 +240,9 @@ Public Class DocumentWizzard
             ElseIf bodyStyle = "Style 2" Then
                 Using documentModel As New DevExpress.XtraRichEdit.Model.DocumentModel
                     Dim converter As DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter = New DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter(DevExpress.XtraRichEdit.DocumentFormat.PlainText, System.Text.Encoding.Default)
-                    Dim converter2 As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
+                    Dim rtfConverter As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
                     converter.ConvertToDocumentModel(documentModel, vbNewLine & "This is your document text style...")
-                    Dim rtfPastedText As String = TryCast(converter2.ConvertToEditValue(documentModel), String)
+                    Dim rtfPastedText As String = TryCast(rtfConverter.ConvertToEditValue(documentModel), String)
                     Dim range As DevExpress.XtraRichEdit.API.Native.DocumentRange = Form1.RichEditControl.Document.InsertRtfText(Form1.RichEditControl.Document.Range.End, rtfPastedText)
 
                     Dim cp As DevExpress.XtraRichEdit.API.Native.CharacterProperties = Form1.RichEditControl.Document.BeginUpdateCharacters(range)
@@ -257,9 +257,9 @@ Public Class DocumentWizzard
             ElseIf bodyStyle = "Style 3" Then
                 Using documentModel As New DevExpress.XtraRichEdit.Model.DocumentModel
                     Dim converter As DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter = New DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter(DevExpress.XtraRichEdit.DocumentFormat.PlainText, System.Text.Encoding.Default)
-                    Dim converter2 As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
+                    Dim rtfConverter As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
                     converter.ConvertToDocumentModel(documentModel, vbNewLine & "This is your document text style...")
-                    Dim rtfPastedText As String = TryCast(converter2.ConvertToEditValue(documentModel), String)
+                    Dim rtfPastedText As String = TryCast(rtfConverter.ConvertToEditValue(documentModel), String)
                     Dim range As DevExpress.XtraRichEdit.API.Native.DocumentRange = Form1.RichEditControl.Document.InsertRtfText(Form1.RichEditControl.Document.Range.End, rtfPastedText)
 
                     Dim cp As DevExpress.XtraRichEdit.API.Native.CharacterProperties = Form1.RichEditControl.Document.BeginUpdateCharacters(range)
@@ -274,9 +274,9 @@ Public Class DocumentWizzard
             ElseIf bodyStyle = "Custom" Then
                 Using documentModel As New DevExpress.XtraRichEdit.Model.DocumentModel
                     Dim converter As DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter = New DevExpress.XtraEditors.Controls.Rtf.StringEditValueToDocumentModelConverter(DevExpress.XtraRichEdit.DocumentFormat.PlainText, System.Text.Encoding.Default)
-                    Dim converter2 As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
+                    Dim rtfConverter As DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter = New DevExpress.XtraEditors.Controls.Rtf.DocumentModelToStringConverter(DevExpress.XtraRichEdit.DocumentFormat.Rtf, System.Text.Encoding.Default)
                     converter.ConvertToDocumentModel(documentModel, vbNewLine & "This is your document text style...")
-                    Dim rtfPastedText As String = TryCast(converter2.ConvertToEditValue(documentModel), String)
+                    Dim rtfPastedText As String = TryCast(rtfConverter.ConvertToEditValue(documentModel), String)
                     Dim range As DevExpress.XtraRichEdit.API.Native.DocumentRange = Form1.RichEditControl.Document.InsertRtfText(Form1.RichEditControl.Document.Range.End, rtfPastedText)
 
                     Dim cp As DevExpress.XtraRichEdit.API.Native.CharacterProperties = Form1.RichEditControl.Document.BeginUpdateCharacters(range)
