@@ -189,18 +189,18 @@ Public Class SplashScreen1
 
         End Try
 
-        Dim str As String
+        Dim commandLine As String
 
         ' Command() returns everything after the executable name as one string, so the whole
         ' string is treated as a single path.
-        str = Microsoft.VisualBasic.Command()
+        commandLine = Microsoft.VisualBasic.Command()
 
         Try
-            If Not str = "" Then
+            If Not commandLine = "" Then
                 ' Removes every double quote, so "C:\My Notes\a.rtf" becomes C:\My Notes\a.rtf. An
                 ' empty command line opens a new document instead.
-                str = Replace(str, Chr(34), "")
-                Form1.RichEditControl.LoadDocument(str)
+                commandLine = Replace(commandLine, Chr(34), "")
+                Form1.RichEditControl.LoadDocument(commandLine)
             Else
 
                 Try
