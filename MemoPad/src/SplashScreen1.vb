@@ -199,7 +199,7 @@ Public Class SplashScreen1
             If Not commandLine = "" Then
                 ' Removes every double quote, so "C:\My Notes\a.rtf" becomes C:\My Notes\a.rtf. An
                 ' empty command line opens a new document instead.
-                commandLine = Replace(commandLine, Chr(34), "")
+                commandLine = Replace(commandLine, ControlChars.Quote, "")
                 Form1.RichEditControl.LoadDocument(commandLine)
             Else
 
