@@ -4,53 +4,53 @@ Public Class Export
     ''' Set by SaveFile before the dialog opens and read by the FileOk handler. The values must
     ''' match the strings compared there exactly, case included.
     ''' </summary>
-    Public S As String = "" 'HOLDS THE SELECTED FORMAT TO BE SAVED AS
+    Public SelectedFormat As String = "" 'HOLDS THE SELECTED FORMAT TO BE SAVED AS
     ''' <summary>
     ''' Filter must be one of PDF, HTML, MHT, RTF, XLS, XLSX, CSV, TEXT or IMAGE. Any other value
-    ''' shows no dialog and leaves S unchanged.
+    ''' shows no dialog and leaves SelectedFormat unchanged.
     ''' </summary>
     Public Sub SaveFile(ByVal Filter As String, ByVal SaveFileDialog As SaveFileDialog)
         Try
             If Filter = "PDF" Then
                 SaveFileDialog.Filter = "PDF files (*.pdf)|*.pdf"
-                ' S is set before ShowDialog because FileOk is raised while the dialog is still
-                ' open, and it reads S then.
-                S = Filter
+                ' SelectedFormat is set before ShowDialog because FileOk is raised while the dialog is still
+                ' open, and it reads SelectedFormat then.
+                SelectedFormat = Filter
                 SaveFileDialog.ShowDialog()
             ElseIf Filter = "HTML" Then
                 SaveFileDialog.Filter = "HTML files (*.html)|*.html"
-                S = Filter
+                SelectedFormat = Filter
                 SaveFileDialog.ShowDialog()
             ElseIf Filter = "MHT" Then
                 SaveFileDialog.Filter = "MHT files (*.mht)|*.mht"
-                S = Filter
+                SelectedFormat = Filter
                 SaveFileDialog.ShowDialog()
             ElseIf Filter = "RTF" Then
                 SaveFileDialog.Filter = "RTF files (*.rtf)|*.rtf"
-                S = Filter
+                SelectedFormat = Filter
                 SaveFileDialog.ShowDialog()
             ElseIf Filter = "XLS" Then
                 SaveFileDialog.Filter = "XLS files (*.xls)|*.xls"
-                S = Filter
+                SelectedFormat = Filter
                 SaveFileDialog.ShowDialog()
             ElseIf Filter = "XLSX" Then
                 SaveFileDialog.Filter = "XLSX files (*.xlsx)|*.xlsx"
-                S = Filter
+                SelectedFormat = Filter
                 SaveFileDialog.ShowDialog()
             ElseIf Filter = "CSV" Then
                 SaveFileDialog.Filter = "CSV files (*.csv)|*.csv"
-                S = Filter
+                SelectedFormat = Filter
                 SaveFileDialog.ShowDialog()
             ElseIf Filter = "TEXT" Then
                 SaveFileDialog.Filter = "Text files (*.txt)|*.txt"
-                S = Filter
+                SelectedFormat = Filter
                 SaveFileDialog.ShowDialog()
             ElseIf Filter = "IMAGE" Then
                 ' The order of these seven entries must match the FilterIndex cases in the FileOk
                 ' handler. Choosing "PNG files", the fourth pair, gives FilterIndex 4 and PNG
                 ' output.
                 SaveFileDialog.Filter = "BMP files (*.bmp)|*.bmp|Gif files (*.gif)|*.gif|Jpeg files (*.jpeg)|*.jpeg|PNG files (*.png)|*.png|Tiff files (*.tiff)|*.tiff|EMF files (*.emf)|*.emf|WMF files (*.wmf)|*.wmf"
-                S = Filter
+                SelectedFormat = Filter
                 SaveFileDialog.ShowDialog()
             End If
         Catch ex As Exception
@@ -87,23 +87,23 @@ Public Class Export
             ' Pages must be created before any ExportTo call, since the printing system exports
             ' the pages it holds.
             pl.CreateDocument()
-            If S = "PDF" Then
+            If SelectedFormat = "PDF" Then
                 ps.ExportToPdf(SaveFileDialog1.FileName)
-            ElseIf S = "HTML" Then
+            ElseIf SelectedFormat = "HTML" Then
                 ps.ExportToHtml(SaveFileDialog1.FileName)
-            ElseIf S = "MHT" Then
+            ElseIf SelectedFormat = "MHT" Then
                 ps.ExportToMht(SaveFileDialog1.FileName)
-            ElseIf S = "RTF" Then
+            ElseIf SelectedFormat = "RTF" Then
                 ps.ExportToRtf(SaveFileDialog1.FileName)
-            ElseIf S = "XLS" Then
+            ElseIf SelectedFormat = "XLS" Then
                 ps.ExportToXls(SaveFileDialog1.FileName)
-            ElseIf S = "XLSX" Then
+            ElseIf SelectedFormat = "XLSX" Then
                 ps.ExportToXlsx(SaveFileDialog1.FileName)
-            ElseIf S = "CSV" Then
+            ElseIf SelectedFormat = "CSV" Then
                 ps.ExportToCsv(SaveFileDialog1.FileName)
-            ElseIf S = "TEXT" Then
+            ElseIf SelectedFormat = "TEXT" Then
                 ps.ExportToText(SaveFileDialog1.FileName)
-            ElseIf S = "IMAGE" Then
+            ElseIf SelectedFormat = "IMAGE" Then
                 ' Bmp is kept if FilterIndex falls outside 1 to 7.
                 Dim format As System.Drawing.Imaging.ImageFormat = System.Drawing.Imaging.ImageFormat.Bmp
                 Select Case SaveFileDialog1.FilterIndex
