@@ -26,11 +26,11 @@ Public Class INIControl
         SelectedINI = INI
     End Sub
 
-    Public Shared Function ReadINI(ByVal Section As String, ByVal Key As String, Optional ByVal Standfile As String = "", Optional ByVal BufferSize As Integer = 1024) As String
+    Public Shared Function ReadINI(ByVal Section As String, ByVal Key As String, Optional ByVal DefaultValue As String = "", Optional ByVal BufferSize As Integer = 1024) As String
         Dim BufferValue As String
         Dim Length As Integer
         Try
-            ' No selection or a missing file gives Nothing, not Standfile.
+            ' No selection or a missing file gives Nothing, not DefaultValue.
             If SelectedINI = "" Then
                 Return Nothing
             End If
@@ -42,10 +42,10 @@ Public Class INIControl
         End Try
         ' Pre-filled so the native call has room to write into the string.
         BufferValue = Space(BufferSize)
-        ' Returns the count of characters copied, without the terminator. Standfile comes back
+        ' Returns the count of characters copied, without the terminator. DefaultValue comes back
         ' when the key is missing, and values longer than BufferSize - 1 are cut short. The
         ' default of 1024 gives at most 1023 characters.
-        Length = GetPrivateProfileString(Section, Key, Standfile, BufferValue, BufferSize, SelectedINI)
+        Length = GetPrivateProfileString(Section, Key, DefaultValue, BufferValue, BufferSize, SelectedINI)
         ' Trims the space padding, so only the value itself is returned.
         Return Left(BufferValue, Length)
     End Function
@@ -62,12 +62,12 @@ Public Class INIControl
             End If
 
             'Create the file if not
-            Dim Ext As Short
+            Dim FileNumber As Short
             ' Opening in Binary mode creates an empty file when none exists, and the handle is
             ' closed right away so the Win32 call can open the file itself.
-            Ext = FreeFile()
-            FileOpen(Ext, SelectedINI, OpenMode.Binary, OpenAccess.ReadWrite, OpenShare.LockReadWrite)
-            FileClose(Ext)
+            FileNumber = FreeFile()
+            FileOpen(FileNumber, SelectedINI, OpenMode.Binary, OpenAccess.ReadWrite, OpenShare.LockReadWrite)
+            FileClose(FileNumber)
 
             WritePrivateProfileString(Section, Key, KeyValue, SelectedINI)
         Catch ex As Exception
