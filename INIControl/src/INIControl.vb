@@ -83,10 +83,9 @@ Public Class INIControl
             End If
             Dim Directory As String = System.IO.Path.GetDirectoryName(SelectedINI)
             If Not System.IO.Directory.Exists(Directory) Then Exit Sub
-            Dim CurruptValue As String = Nothing
             ' A null value makes WritePrivateProfileString remove the key instead of writing an
             ' empty value.
-            WritePrivateProfileString(Section, Key, CurruptValue, SelectedINI)
+            WritePrivateProfileString(Section, Key, Nothing, SelectedINI)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
