@@ -7,8 +7,6 @@ addonarea:  If My.Computer.FileSystem.DirectoryExists(Application.StartupPath + 
             Dim dirInfo As New IO.DirectoryInfo(Application.StartupPath + "\Addons\")
             Dim fileInfo As IO.FileInfo() = dirInfo.GetFiles
 
-            Dim st As String
-            st = ListBoxControl1.ItemCount.ToString
             ' The list is cleared and rebuilt from disk on every pass, and the labels then show
             ' whether it holds any program, also when the folder is empty.
             For Each sFile As IO.FileInfo In fileInfo
