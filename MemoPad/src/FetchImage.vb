@@ -164,8 +164,7 @@ Public Class FetchImage
     ''' </summary>
     Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         Try
-            Dim clr As Color = Color.FromArgb(127, 203, 52)
-            Dim p As New Pen(clr)
+            Dim p As New Pen(Color.FromArgb(127, 203, 52))
             e.Graphics.DrawRectangle(p, 0, 0, Panel1.Width - 1, Panel1.Height - 1)
             p.Dispose()
         Catch ex As Exception
