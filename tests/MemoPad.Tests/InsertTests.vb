@@ -82,15 +82,18 @@ Public Class InsertTests
                                                    End Try
                                                End Sub
                    AddHandler F.C1TaskDialog3.Initialized, Click
-                   Using Server As System.Net.HttpListener = Serve("Downloaded by MemoPad")
-                       Write("", Server.Prefixes.First() & "notes.txt")
+                   Dim Server = Serve("Content-Length: 21", Sub(Output) Output.Write(System.Text.Encoding.UTF8.GetBytes("Downloaded by MemoPad"), 0, 21))
+                   Try
+                       Write("", "http://127.0.0.1:" & CType(Server.LocalEndpoint, System.Net.IPEndPoint).Port & "/notes.txt")
                        WhenShown(Of Form)(ScreensTests.Choose(Target))
                        F.BarButtonItem24.PerformClick()
                        RemoveHandler F.C1TaskDialog3.Initialized, Click
                        Do
                            Pump()
                        Loop Until F.C1TaskDialog3.CustomButtons(0).Enabled
-                   End Using
+                   Finally
+                       Server.Stop()
+                   End Try
                    Assert.Null(Clicked)
                    Assert.Equal("Downloaded by MemoPad", File.ReadAllText(Target))
                    Dim Links As IEnumerable(Of Object) = GetType(DevExpress.XtraRichEdit.API.Native.Document).GetProperty("Hyperlinks", Hidden).GetValue(F.RichEditControl.Document)
@@ -117,8 +120,9 @@ Public Class InsertTests
                    Using Picture As New Bitmap(3, 4)
                        Picture.Save(Dropped, Imaging.ImageFormat.Png)
                    End Using
-                   Using Server As System.Net.HttpListener = Serve(Png.ToArray())
-                       Write("", Server.Prefixes.First() & "picture.png")
+                   Dim Server = Serve("Content-Length: " & Png.Length, Sub(Output) Png.WriteTo(Output))
+                   Try
+                       Write("", "http://127.0.0.1:" & CType(Server.LocalEndpoint, System.Net.IPEndPoint).Port & "/picture.png")
                        Later(Of DrgPic)(Sub(d)
                                             ' The picture box shows its loading image until the picture has come.
                                             Dim Wait = Function(Expected As Size) As Size
@@ -138,36 +142,15 @@ Public Class InsertTests
                                             d.Close()
                                         End Sub)
                        Forms.Form1.BarButtonItem34.PerformClick()
-                   End Using
+                   Finally
+                       Server.Stop()
+                   End Try
                    Assert.Equal({New Size(7, 5), New Size(3, 4), New Size(2, 6)}, {Shown, DroppedFile, DroppedBitmap})
                    Clean()
                End Sub)
     End Sub
 
     ''' <summary>Serves Body (text or bytes) to every request on a free port of 127.0.0.1 until disposed.</summary>
-    Private Shared Function Serve(ByVal Body As Object) As System.Net.HttpListener
-        Dim Bytes As Byte() = If(TypeOf Body Is String, System.Text.Encoding.UTF8.GetBytes(CStr(Body)), Body)
-        Dim Probe As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
-        Probe.Start()
-        Dim Port As Integer = CType(Probe.LocalEndpoint, System.Net.IPEndPoint).Port
-        Probe.Stop()
-        Dim Server As New System.Net.HttpListener
-        Server.Prefixes.Add("http://127.0.0.1:" & Port & "/")
-        Server.Start()
-        Task.Run(Sub()
-                     Try
-                         Do
-                             Dim Context = Server.GetContext()
-                             Context.Response.ContentLength64 = Bytes.Length
-                             Context.Response.OutputStream.Write(Bytes, 0, Bytes.Length)
-                             Context.Response.Close()
-                         Loop
-                     Catch ex As Exception
-                     End Try
-                 End Sub)
-        Return Server
-    End Function
-
     ''' <summary>Runs the action once the dialog of type T is up, from its own message loop; its failure goes to Messages.</summary>
     Friend Shared Sub Later(Of T As Form)(ByVal Action As Action(Of T))
         WhenShown(Of T)(Sub(f) f.BeginInvoke(New MethodInvoker(Sub()

@@ -156,4 +156,27 @@ Friend Module Ui
         Forms.Form1.Show()
         Pump()
     End Sub
+
+    ''' <summary>Answers one request on a free port of 127.0.0.1 with 200, the header given and what Send writes,
+    ''' then closes the connection.</summary>
+    Public Function Serve(ByVal Header As String, ByVal Send As Action(Of Stream)) As Net.Sockets.TcpListener
+        Dim Server As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Server.Start()
+        Task.Run(Sub()
+            Try
+                Using Client = Server.AcceptTcpClient(), Output = Client.GetStream()
+                    Dim Request As String = "", Buffer(4095) As Byte, Read As Integer
+                    Do
+                        Read = Output.Read(Buffer, 0, Buffer.Length)
+                        Request &= Text.Encoding.ASCII.GetString(Buffer, 0, Read)
+                    Loop Until Read = 0 OrElse Request.Contains(vbCrLf & vbCrLf)
+                    Dim Head = Text.Encoding.ASCII.GetBytes("HTTP/1.1 200 OK" & vbCrLf & Header & vbCrLf & vbCrLf)
+                    Output.Write(Head, 0, Head.Length)
+                    Send(Output)
+                End Using
+            Catch ex As Exception
+            End Try
+        End Sub)
+        Return Server
+    End Function
 End Module
